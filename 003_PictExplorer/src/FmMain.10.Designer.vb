@@ -1,0 +1,54 @@
+Partial Class FmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ライセンスキーを登録するToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As ToolStripSeparator
+    Friend WithEvents 各設定の初期化ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 初期化するToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator29 As ToolStripSeparator
+    Friend WithEvents ファイルToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 工事写真エクスプローラのデータの仕組みToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 編集ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 進むToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 元に戻すToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator27 As ToolStripSeparator
+    Friend WithEvents 切り取りToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents コピーToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 貼り付けToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 削除ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator30 As ToolStripSeparator
+    Friend WithEvents すべて選択ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 表示ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 縮小画像の大きさToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents データToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ツールToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents データToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ヘルプToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CMSクイック As ContextMenuStrip
+    Friend WithEvents ToolStripSeparator28 As ToolStripSeparator
+    Friend WithEvents 文字のコピー貼付けToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Lbタイトルコピペ文字列 As Label
+    Friend WithEvents LBコメントコピペ文字列 As Label
+    Friend WithEvents Pチェックパネル As Panel
+    Friend WithEvents 文字に着色するToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem36 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem37 As ToolStripMenuItem
+    Friend WithEvents SCコピペ As SplitContainer
+    Friend WithEvents Chコピペ上書き As CheckBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents 写真帳のページレイアウトToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents 写真帳のフォント設定ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents エクセル保存のひな形ファイル編集ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 工事写真エクスプローラが自動生成したファイルを一括で削除するToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator67 As ToolStripSeparator
+    Friend WithEvents コメント保存方式ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 方式を変更するToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents コメントデータを相互変換するToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator61 As ToolStripSeparator
+    Friend WithEvents コメント保存形式の説明ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 設定初期化ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 設定を初期化するToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator70 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator68 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator69 As ToolStripSeparator
+End Class

@@ -1,0 +1,53 @@
+Partial Class FmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents クイック仕分けフォルダを登録ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ページレイアウト書式ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents コメント欄のレイアウトフォントToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents エクセルのひな形ファイルToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 文字のサイズ変更ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator73 As ToolStripSeparator
+    Friend WithEvents データToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem20 As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator36 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator54 As ToolStripSeparator
+    Friend WithEvents アプリライセンスキーはどうなるToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator74 As ToolStripSeparator
+    Friend WithEvents TSBタイトル３１仕分け As ToolStripDropDownButton
+    Friend WithEvents 写真帳のページレイアウトToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ライセンスキー登録ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator15 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator33 As ToolStripSeparator
+    Friend WithEvents TSM強制プレゼン７ As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator92 As ToolStripSeparator
+    Friend WithEvents TSM強制プレゼン５ As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator90 As ToolStripSeparator
+    Friend WithEvents TSM強制プレゼン６ As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator91 As ToolStripSeparator
+    Friend WithEvents TSM強制プレゼン４ As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator93 As ToolStripSeparator
+    Friend WithEvents ノーマルBTN安藤里道 As ToolStripButton
+    Friend WithEvents ノーマルBTN安藤安藤 As ToolStripButton
+    Friend WithEvents ToolStripSeparator94 As ToolStripSeparator
+    Friend WithEvents 文字欄コピーToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 文字欄貼付けToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem22 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem33 As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator56 As ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem45 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem46 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem47 As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator83 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator97 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator96 As ToolStripSeparator
+    Friend WithEvents TSM強制プレゼン３ As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator88 As ToolStripSeparator
+    Friend WithEvents 削除したファイルを復元するToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents 削除の仕組みの説明ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As ToolStripSeparator
+    Friend WithEvents ボツ箱フォルダの場所の設定ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ボツ箱フォルダの一括削除ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents フォルダツリーを使うToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem10 As ToolStripMenuItem
+    Friend WithEvents 束ねる機能を使うToolStripMenuItem As ToolStripMenuItem
+End Class

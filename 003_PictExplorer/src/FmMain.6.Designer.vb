@@ -1,0 +1,53 @@
+Partial Class FmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 上バーメイン中 As System.Windows.Forms.ToolStrip
+    Friend WithEvents 上バーヘルプバー As System.Windows.Forms.ToolStrip
+    Friend WithEvents IL1 As System.Windows.Forms.ImageList
+    Friend WithEvents IL2 As System.Windows.Forms.ImageList
+    Friend WithEvents CMS右パネル As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CMS右パネル_余白挿入 As ToolStripMenuItem
+    Friend WithEvents SB1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents 余白写真ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ウインドウズのエクスプローラで開くToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 中止ボタン As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents CMSアルツリー As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CMSお気 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents Pn1 As System.Windows.Forms.Panel
+    Public WithEvents プログレスバー As System.Windows.Forms.ToolStripProgressBar
+    Public WithEvents CMSフォルダ As System.Windows.Forms.ContextMenuStrip
+    Public WithEvents CMSフォルダ_タイル削除 As ToolStripMenuItem
+    Public WithEvents CMSフォルダ_名前の変更btn As ToolStripMenuItem
+    Public WithEvents CMSサム As ContextMenuStrip
+    Public WithEvents 開くToolStripMenuItem As ToolStripMenuItem
+    Public WithEvents 回転ToolStripMenuItem As ToolStripMenuItem
+    Public WithEvents 右回転ToolStripMenuItem As ToolStripMenuItem
+    Public WithEvents 左回転ToolStripMenuItem As ToolStripMenuItem
+    Public WithEvents 度回転ToolStripMenuItem As ToolStripMenuItem
+    Public WithEvents タイトル欄一括入力ToolStripMenuItem As ToolStripMenuItem
+    Public WithEvents ファイルを削除ToolStripMenuItem As ToolStripMenuItem
+    Public WithEvents ToolStripSeparator17 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator18 As ToolStripSeparator
+    Friend WithEvents CMS右パネル_プロパ As ToolStripMenuItem
+    Friend WithEvents CMSフォルダ_プロパBTN As ToolStripMenuItem
+    Friend WithEvents CMSその他 As ContextMenuStrip
+    Friend WithEvents CMSその他_開く As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator21 As ToolStripSeparator
+    Friend WithEvents CMSその他_削除 As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator23 As ToolStripSeparator
+    Friend WithEvents CMSその他_プロパ As ToolStripMenuItem
+    Friend WithEvents CMSフォルダ_WINで開く As ToolStripMenuItem
+    Public WithEvents CMSフォルダ_ノード削除 As ToolStripMenuItem
+    Friend WithEvents CMSフォルダ_ボツ箱削除 As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator41 As ToolStripSeparator
+    Friend WithEvents TC2 As TabControl
+    Friend WithEvents TabPage1 As TabPage
+    Friend WithEvents TabPage2 As TabPage
+    Friend WithEvents TabPage3 As TabPage
+    Friend WithEvents TC1 As TabControl
+    Friend WithEvents TabPage7 As TabPage
+    Friend WithEvents TabPage8 As TabPage
+    Friend WithEvents TabPage9 As TabPage
+    Friend WithEvents TabPage4 As TabPage
+End Class

@@ -1,0 +1,9 @@
+Partial Public Class FmMain
+    Inherits Form
+
+
+
+
+
+
+End Class

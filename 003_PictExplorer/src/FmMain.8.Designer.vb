@@ -1,0 +1,51 @@
+Partial Class FmMain
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents ToolStripMenuItem14 As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents ToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator40 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BTN仕分元ツールバー_写真帳 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents cmsフォルダ_クイック追加BTN1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmsフォルダ_クイック追加BTN2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmsフォルダ_クイック追加BTN3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSアル_クイック登録BTN1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMSアル_クイック登録BTN2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CMSアル_クイック登録BTN3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Pn左 As System.Windows.Forms.Panel
+    Friend WithEvents Pn右 As System.Windows.Forms.Panel
+    Friend WithEvents パネルバー左 As System.Windows.Forms.Label
+    Friend WithEvents パネルバー右 As System.Windows.Forms.Label
+    Friend WithEvents Pnメインコンテナ As System.Windows.Forms.Panel
+    Friend WithEvents 周囲Lb左 As System.Windows.Forms.Label
+    Friend WithEvents 周囲Lb右 As System.Windows.Forms.Label
+    Friend WithEvents 周囲Lb上 As System.Windows.Forms.Label
+    Friend WithEvents メインバーBTN２縮小画像 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents 表示Btn2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 表示Btn3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 表示Btn4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator75 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TSMI並べ As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem28 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem23 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem25 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem26 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem27 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents メインバーBTN３大きさ As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents サイズBTN1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents サイズBTN2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents サイズBTN3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents サイズBTN4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents サイズBTN5 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents サイズBTN6 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator19 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents メインバーBTNの５削除 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CMSフォルダ_写真帳サブ含む As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSMフォルダを束ねる As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator31 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator32 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator38 As System.Windows.Forms.ToolStripSeparator
+End Class

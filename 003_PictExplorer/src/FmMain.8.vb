@@ -1,0 +1,4 @@
+Partial Public Class FmMain
+    Inherits System.Windows.Forms.Form
+
+End Class

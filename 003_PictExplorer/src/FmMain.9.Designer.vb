@@ -1,0 +1,52 @@
+Partial Class FmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TSB戻る大4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSB戻る小1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TSB戻る小2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TSB戻る小3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TSB戻る小4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents アドレスをクリアToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CH設定作らない As System.Windows.Forms.CheckBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Chツリー展開 As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolStripSeparator59 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ライセンスキーを入力して広告を消すToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator60 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TSB左下取込 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TSBヒント設定作らない As System.Windows.Forms.ToolStripButton
+    Friend WithEvents 保存形式 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator64 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Ch設定を隠しファイル As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TS上バー As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripSeparator53 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator55 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 月単位でフォルダをまとめるToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator65 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TSB右下ばつ As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BTN左ツールフォルダ As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripSeparator48 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents オリジナル写真の登録ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator66 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents エクセル保存の説明ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents エクセル書式の編集ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSB左下写真 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents フォルダ新規作成ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem21 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator44 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CMSBTNコピ１ As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMS取込1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents メインバーのBTN２写真帳ドロップ As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents T全部写真帳 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem29 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem30 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 赤色チェックのファイルを写真帳形式で表示ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents サブフォルダを含めて写真帳にするToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator34 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 写真帳の表紙を表示するToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator63 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 設定ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,4 @@
+'クイックフォルダフォーム
+Friend Class クイックフォルダ
+
+End Class
