@@ -5,7 +5,7 @@ Imports System.Security.Permissions
 Imports System.Reflection
 
 Module Program
-    Friend メイン画面 As FMフォルダービュー
+    Friend メイン画面 As FmMain
 
     Friend Sub Main()
         Application.EnableVisualStyles()
@@ -31,7 +31,7 @@ Module Program
         Dim l As String = Environment.GetEnvironmentVariable("PATH", EnvironmentVariableTarget.Process) & d & "\00app\zallalor-print"
         Environment.SetEnvironmentVariable("PATH", l, EnvironmentVariableTarget.Process)
 
-        メイン画面 = New FMフォルダービュー
+        メイン画面 = New FmMain
         モジュ自動メッセージフォームインスタンス = New FM自動で閉じる
 
         ' Blocks until the main form closes.
