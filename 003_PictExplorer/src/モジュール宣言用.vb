@@ -34,6 +34,10 @@ Module モジュール宣言用
     Friend モジュ_設定ファイルを生成しない本日警告しました As Boolean = False
     Friend モジュ_フォルダがない_初回起動です As Boolean = False
 
+    '起動時のスプラッシュ
+    Friend SpSc As スプラッシュフォーム
+    Friend モジュFSOくん As New Scripting.FileSystemObject
+
     '特殊フォルダ
     Friend モジュ_デスクトップパス As String = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
     Friend モジュ_マイピクチャパス As String = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures)

@@ -1,3 +1,4 @@
+<Collection("user.config")>
 Public Class 取込設定Tests
     <Fact>
     Public Sub 取込設定は設定に保存して読み戻せる()
