@@ -69,4 +69,15 @@ Partial Module 標準
         Next
     End Sub
 
+    ''' <summary>
+    ''' フォルダ・文書・URL をデスクトップで開く（Mono では Process.Start(パス) ができないので xdg-open に渡す）
+    ''' </summary>
+    Public Sub デスクトップで開く(パス As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", "" & パス.Replace("\", "/") & "")
+        Else
+            Process.Start(パス)
+        End If
+    End Sub
+
 End Module
