@@ -74,7 +74,7 @@ Partial Module 標準
     ''' </summary>
     Public Sub デスクトップで開く(パス As String)
         If Environment.OSVersion.Platform = PlatformID.Unix Then
-            Process.Start("xdg-open", "" & パス.Replace("\", "/") & "")
+            Process.Start("xdg-open", """" & パス.Replace("\", "/") & """")
         Else
             Process.Start(パス)
         End If
