@@ -76,7 +76,7 @@ Public Class PDF出力クラス
                 ' A cancel still opens the output folder so the partly written files can be seen.
                 Case "キャンセルボタン"
                     MsgBox("キャンセルボタンが押されましたので出力を終了します。")
-                    Process.Start(rbベースフォルダパス)
+                    デスクトップで開く(rbベースフォルダパス)
                     prg.Close()
                     Exit Sub
                 Case Else 'ファイル不足などの全体に関わる問題ならその後の処理を中断
@@ -84,7 +84,7 @@ Public Class PDF出力クラス
                     ' Answering No stops the export; Yes goes on to the next folder.
                     Dim rb継続 As MsgBoxResult = MsgBox("不明のエラーを検知しましたが、出力を継続しますか？", MsgBoxStyle.YesNo)
                     If (rb継続 = MsgBoxResult.No) Then
-                        Process.Start(rbベースフォルダパス)
+                        デスクトップで開く(rbベースフォルダパス)
                         prg.Close()
                         Exit Sub
                     End If
@@ -123,7 +123,7 @@ Public Class PDF出力クラス
 
         prg.PB1.Value = 10
         prg.Close()
-        System.Diagnostics.Process.Start(rbベースフォルダパス)
+        デスクトップで開く(rbベースフォルダパス)
     End Sub
     Public Function 表紙ダイアログから表紙保存(引アルバム型 As アルバム型) As String
         Dim デスクトップパス = System.Environment.GetFolderPath(System.Environment.SpecialFolder.DesktopDirectory)
@@ -318,7 +318,7 @@ Public Class PDF出力クラス
         '    'フォントファミリー登録'これしないとMS-PMinchoでエラーになるらしいね
         Try
             ' Font directories must be registered before GetFont can find a font by family name.
-            iTextSharp.text.FontFactory.RegisterDirectories()
+            PDF用フォント登録()
         Catch ex As Exception
             MsgBox("やっぱりここや")
         End Try
@@ -423,7 +423,7 @@ Public Class PDF出力クラス
 
         Dim BOX As New iTextSharp.text.Rectangle(仮レクト.Left, 仮レクト.Top, 仮レクト.Left + 仮レクト.Width, 仮レクト.Top + 仮レクト.Height)
 
-        BOX.BorderColor = New iTextSharp.text.Color(150, 150, 150)
+        BOX.BorderColor = New iTextSharp.text.BaseColor(150, 150, 150)
         BOX.BorderWidth = 1
         ' Only the bottom border is drawn, which underlines each value.
         BOX.Border = iTextSharp.text.Rectangle.BOTTOM_BORDER
@@ -654,7 +654,7 @@ str_アナライズ_ファイル名
 
                     'フォントファミリー登録'これしないとMS-PMinchoでエラーになるらしいね
                     Dim fnt As iTextSharp.text.Font
-                    iTextSharp.text.FontFactory.RegisterDirectories()
+                    PDF用フォント登録()
                     fnt = rbPDF出力設定.iフォント
 
                     'コンテンツバイトにPDF操作オブジェクトが生成される(②)
@@ -1053,7 +1053,7 @@ EXIT_Sub:
         End Try
 
         ' The output folder is opened only after a run that was not cancelled and had no error.
-        Process.Start(rbベースフォルダパス)
+        デスクトップで開く(rbベースフォルダパス)
 
 
     End Sub
@@ -1100,7 +1100,9 @@ EXIT_Sub:
         ' carries that extension.
         Dim Str代用保存用絶対パス As String = Path.ChangeExtension(fileName2, stp)
 
-        bmp.Save(Str代用保存用絶対パス, jpgEncodeInfo, encoderParams)
+        Using 保存先 As New IO.FileStream(Str代用保存用絶対パス, IO.FileMode.Create)
+            bmp.Save(保存先, jpgEncodeInfo, encoderParams)
+        End Using
         ' The image is disposed here, so a caller must not use it after this call.
         bmp.Dispose()
 
@@ -1291,7 +1293,7 @@ reTry:
         ' and Top + Height as the upper edge. Every frame in this class follows that rule.
         Dim BOX As New iTextSharp.text.Rectangle(仮四角形.Left, 仮四角形.Top, 仮四角形.Left + 仮四角形.Width, 仮四角形.Top + 仮四角形.Height)
 
-        BOX.BorderColor = New iTextSharp.text.Color(150, 150, 150)
+        BOX.BorderColor = New iTextSharp.text.BaseColor(150, 150, 150)
         BOX.BorderWidth = 1
         BOX.Border = iTextSharp.text.Rectangle.BOX
 

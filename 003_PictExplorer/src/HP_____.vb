@@ -62,7 +62,7 @@ Public Class HP出力クラス
         If メッセージ = "失敗" Then
             MsgBox("出力が中断されました。")
             プログレス.Close()
-            Process.Start(ベースフォルダパス)
+            デスクトップで開く(ベースフォルダパス)
             Exit Sub
         End If
 
@@ -74,7 +74,7 @@ Public Class HP出力クラス
         If メッセージ <> "成功" Then
             MsgBox("出力が中断されました。")
             プログレス.Close()
-            Process.Start(ベースフォルダパス)
+            デスクトップで開く(ベースフォルダパス)
             Exit Sub
         End If
 
@@ -85,7 +85,7 @@ Public Class HP出力クラス
         If メッセージ <> "成功" Then
             MsgBox("出力が中断されました。")
             プログレス.Close()
-            Process.Start(ベースフォルダパス)
+            デスクトップで開く(ベースフォルダパス)
             Exit Sub
         End If
 
@@ -108,7 +108,7 @@ Public Class HP出力クラス
             If モジュール宣言用_処理中断 = True Then
                 MsgBox("キャンセルボタンが押されましたので出力を終了します。")
                 プログレス.Close()
-                Process.Start(ベースフォルダパス)
+                デスクトップで開く(ベースフォルダパス)
                 Exit Sub
             End If
             メッセージ = HP各ページ出力(ベースフォルダパス, foo, "閲覧用", プログレス)
@@ -116,21 +116,21 @@ Public Class HP出力クラス
             If メッセージ <> "成功" Then
                 MsgBox("出力が中断されました。")
                 プログレス.Close()
-                Process.Start(ベースフォルダパス)
+                デスクトップで開く(ベースフォルダパス)
                 Exit Sub
             End If
             If モジュール宣言用_処理中断 = True Then
                 プログレス.Close()
                 MsgBox("キャンセルボタンが押されましたので" & vbCrLf & "出力を終了します。" & vbCrLf & "出力途中のファイルは、手動で削除してください。")
                 プログレス.Close()
-                Process.Start(ベースフォルダパス)
+                デスクトップで開く(ベースフォルダパス)
                 Exit Sub
             End If
             メッセージ = HP各ページ出力(ベースフォルダパス, foo, "印刷用", プログレス)
             If メッセージ <> "成功" Then
                 MsgBox("出力が中断されました。")
                 プログレス.Close()
-                Process.Start(ベースフォルダパス)
+                デスクトップで開く(ベースフォルダパス)
                 Exit Sub
             End If
         Next
@@ -139,12 +139,12 @@ Public Class HP出力クラス
         If メッセージ <> "成功" Then
             MsgBox("出力が中断されました。")
             プログレス.Close()
-            Process.Start(ベースフォルダパス)
+            デスクトップで開く(ベースフォルダパス)
             Exit Sub
         End If
 
         Dim おおもとのHTM As String = Path.Combine(ベースフォルダパス, アルバムタイトル & ".htm")
-        Process.Start(ベースフォルダパス)
+        デスクトップで開く(ベースフォルダパス)
         プログレス.Close()
     End Sub
     Private Function HPインデックス出力(ByVal 引htmフォルダパス As String, ByVal 引アルバムタイトル As String) As String

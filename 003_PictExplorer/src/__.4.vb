@@ -600,7 +600,7 @@ Partial Module 標準
                 ' Any other non-"成功" text is shown, and the user chooses between skipping that
                 ' folder and aborting.
                 If 出力結果 = "キャンセルボタン" Then
-                    Call Process.Start(ベースフォルダ)
+                    Call デスクトップで開く(ベースフォルダ)
                     Exit Sub
                 Else
                     MsgBox(出力結果)
@@ -636,7 +636,7 @@ Partial Module 標準
             プログレスフォーム新.Close()
             プログレスフォーム新.Dispose()
             ' Runs in Finally, so the output folder opens even if killing Excel throws.
-            Call Process.Start(ベースフォルダ)
+            Call デスクトップで開く(ベースフォルダ)
         End Try
     End Sub
 

@@ -426,7 +426,7 @@ Partial Module 標準
             消去Form.Close()
             消去Form.Dispose()
             ' Opens the output folder even if ending the Excel process failed.
-            Process.Start(BaseFolderPath)
+            デスクトップで開く(BaseFolderPath)
         End Try
     End Sub
 

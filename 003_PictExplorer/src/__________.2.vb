@@ -32,7 +32,7 @@ Public Class 新エクセル出力クラス
                     Continue For
                 Case "キャンセルボタン"
                     ' A cancel stops the remaining albums, but the output folder is still opened.
-                    Diagnostics.Process.Start(ベースフォルダパス)
+                    デスクトップで開く(ベースフォルダパス)
                     Exit Sub
                 Case Else
                     MsgBox(戻り値)
@@ -46,7 +46,7 @@ Public Class 新エクセル出力クラス
         Next
         If 出力用フォルダ要素リスト.Count > 1 Then
         End If
-        Diagnostics.Process.Start(ベースフォルダパス)
+        デスクトップで開く(ベースフォルダパス)
     End Sub
 
     ''' <summary>
@@ -402,7 +402,7 @@ Public Class 新エクセル出力クラス
         プログレス.Close()
 
         ' The folder is opened after each album, and 全体出力 opens it once more at the end.
-        Process.Start(引数ベースフォルダパス)
+        デスクトップで開く(引数ベースフォルダパス)
 
         Console.WriteLine("各ページ出力　の結果")
         Console.WriteLine(戻り値)
@@ -714,7 +714,7 @@ Public Class 新エクセル出力クラス
 
 
             プログレス.Close()
-            Diagnostics.Process.Start(ベースフォルダパス)
+            デスクトップで開く(ベースフォルダパス)
 
             '一応一時保存は削除しとく
             Try
@@ -794,6 +794,6 @@ Public Class 新エクセル出力クラス
             ' This saves over the template copy in place.
             wb.SaveAs(エクセルファイルフルパス)
         End Using
-        Process.Start(ベースフォルダパス)
+        デスクトップで開く(ベースフォルダパス)
     End Sub
 End Class

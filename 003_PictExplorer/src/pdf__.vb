@@ -408,9 +408,9 @@ Public Class PDF生成クラス
 	End Sub
 	Private Sub 枠書き込み(doc As iTextSharp.text.Document, 仮四角形 As RectangleF)
 		Dim 枠 As New iTextSharp.text.Rectangle(仮四角形.Left, 仮四角形.Top, 仮四角形.Left + 仮四角形.Width, 仮四角形.Top + 仮四角形.Height)
-		枠.BorderColor = New iTextSharp.text.Color(150, 150, 150)
+		枠.BorderColor = New iTextSharp.text.BaseColor(150, 150, 150)
 		枠.BorderWidth = 1.0F
-		枠.Border = iTextSharp.text.pdf.PdfPCell.LEFT Or iTextSharp.text.pdf.PdfPCell.RIGHT Or iTextSharp.text.pdf.PdfPCell.TOP Or iTextSharp.text.pdf.PdfPCell.BOTTOM
+		枠.Border = iTextSharp.text.Rectangle.LEFT_BORDER Or iTextSharp.text.Rectangle.RIGHT_BORDER Or iTextSharp.text.Rectangle.TOP_BORDER Or iTextSharp.text.Rectangle.BOTTOM_BORDER
 		doc.Add(枠)
 	End Sub
 End Class

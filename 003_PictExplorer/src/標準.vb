@@ -56,19 +56,6 @@ Partial Module 標準
         Return System.IO.Path.Combine(フォルダパス, My.Resources.ゴミ箱フォルダの名称)
     End Function
 
-    Public Function 判定起動中かどうか(プロセス名 As String) As Boolean
-        Return Process.GetProcessesByName(プロセス名).Length > 0
-    End Function
-
-    Public Sub 起動中のプロセスを強制終了(プロセス名 As String)
-        For Each p As Process In Process.GetProcessesByName(プロセス名)
-            Try
-                p.Kill()
-            Catch ex As Exception
-            End Try
-        Next
-    End Sub
-
     ''' <summary>
     ''' フォルダ・文書・URL をデスクトップで開く（Mono では Process.Start(パス) ができないので xdg-open に渡す）
     ''' </summary>
