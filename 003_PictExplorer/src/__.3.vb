@@ -901,7 +901,7 @@ Partial Module 標準
     Public Function パス取得マイドキュ内アプリフォルダ宣言() As String
 
         Dim 前半 = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
-        Dim 後半 = "工事写真エクスプローラ３\"
+        Dim 後半 = "工事写真エクスプローラ３" & IO.Path.DirectorySeparatorChar
 
         Dim 結果フルパス = IO.Path.Combine(前半, 後半)
 
@@ -968,7 +968,7 @@ Partial Module 標準
         ' Based on the executable's own folder. The second part ends with a backslash, so the
         ' result does too, unlike the document-folder paths without one.
         Dim 前半フォルダ = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
-        Dim 後半フォルダ = "FILE\"
+        Dim 後半フォルダ = "FILE" & IO.Path.DirectorySeparatorChar
 
         Dim 結果フルパス = IO.Path.Combine(前半フォルダ, 後半フォルダ)
 
@@ -990,7 +990,7 @@ Partial Module 標準
     Public Function パス取得ユーザーアプリフォルダ() As String
 
         Dim 前半フォルダ = モジュ_マイドキュ内アプリフォルダ
-        Dim 後半フォルダ = "FILE\"
+        Dim 後半フォルダ = "FILE" & IO.Path.DirectorySeparatorChar
         Dim 結果フルパス = IO.Path.Combine(前半フォルダ, 後半フォルダ)
 
         Return 結果フルパス

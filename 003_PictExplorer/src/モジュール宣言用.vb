@@ -44,5 +44,5 @@ Module モジュール宣言用
     Friend モジュ_マイドキュメントパス As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
     Friend モジュ_ダウンロードパス As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "Downloads")
     Friend モジュ_システムドライブ As String = IO.Path.GetPathRoot(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile))
-    Friend モジュ_マイドキュ内アプリフォルダ As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "工事写真エクスプローラ３\")
+    Friend モジュ_マイドキュ内アプリフォルダ As String = パス取得マイドキュ内アプリフォルダ宣言()
 End Module
