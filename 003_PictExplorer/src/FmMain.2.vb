@@ -87,7 +87,7 @@ Partial Public Class FmMain
         写真帳表示_あかのファイル()
     End Sub
 
-    Private Sub 写真帳の書式レイアウトを設定するToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 写真帳の書式レイアウトを設定するToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles コメント欄のレイアウトフォントToolStripMenuItem.Click
         呼出コマンドページレイアウト設定ダイアログ()
     End Sub
 
@@ -154,11 +154,11 @@ Partial Public Class FmMain
 
     End Sub
 
-    Private Sub 保存方式を設定するToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 保存方式を設定するToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 方式を変更するToolStripMenuItem.Click
         コマンドコメントデータの保存先変更()
     End Sub
 
-    Private Sub 文字データ形式を一括変換するToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 文字データ形式を一括変換するToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles コメントデータを相互変換するToolStripMenuItem.Click
         コマンドコメントデータの相互変換呼出()
 
     End Sub
@@ -939,7 +939,7 @@ Partial Public Class FmMain
         コマンドプレゼン７エクセルひな形編集()
     End Sub
 
-    Private Sub 写真帳の表紙を表示するToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 写真帳の表紙を表示するToolStripMenuItem.Click
+    Private Sub 写真帳の表紙を表示するToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 写真帳の表紙を表示するToolStripMenuItem.Click, 表紙ToolStripMenuItem.Click
         呼出コマンド表紙フォーム呼出()
 
     End Sub

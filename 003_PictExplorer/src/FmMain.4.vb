@@ -554,7 +554,7 @@ Partial Public Class FmMain
 
     End Sub
 
-    Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles 編集バーBTN２比べ.Click
+    Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles 編集バーBTN２比べ.Click, 開くToolStripMenuItem.Click
         写真を比較()
 
     End Sub
@@ -569,7 +569,7 @@ Partial Public Class FmMain
 
     End Sub
 
-    Private Sub ToolStripButton5_Click_2(sender As Object, e As EventArgs) Handles 編集バーBTN５コピタイ.Click
+    Private Sub ToolStripButton5_Click_2(sender As Object, e As EventArgs) Handles 編集バーBTN５コピタイ.Click, 文字欄コピーToolStripMenuItem.Click
         コピペコマンドコピー両方()
 
     End Sub
@@ -624,7 +624,7 @@ Partial Public Class FmMain
 
     End Sub
 
-    Private Sub ToolStripButton4_Click_2(sender As Object, e As EventArgs) Handles 編集バーBTN７コピコメ.Click
+    Private Sub ToolStripButton4_Click_2(sender As Object, e As EventArgs) Handles 編集バーBTN７コピコメ.Click, 文字欄貼付けToolStripMenuItem.Click
         コピペコマンド貼付両方()
 
     End Sub
@@ -639,7 +639,7 @@ Partial Public Class FmMain
 
     End Sub
 
-    Private Sub ToolStripButton10_Click_2(sender As Object, e As EventArgs) Handles 編集バーBTN９一括.Click
+    Private Sub ToolStripButton10_Click_2(sender As Object, e As EventArgs) Handles 編集バーBTN９一括.Click, タイトル欄一括入力ToolStripMenuItem.Click
         コメント一括呼び出し()
     End Sub
 

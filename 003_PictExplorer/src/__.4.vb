@@ -335,6 +335,7 @@ Partial Module 標準
 
     Public Sub RoteJPG(元パス As String, Swch As String)
         Dim Jpegn = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location), "jpegtran.exe")
+        If Not System.IO.File.Exists(Jpegn) Then Jpegn = "/usr/bin/jpegtran"
         Dim path1 As String = 元パス
         Dim path2 As String = 元パス & "仮"
 
@@ -358,7 +359,7 @@ Partial Module 標準
             ' Swch is passed unquoted into the jpegtran command line. The output goes to the
             ' original path with "仮" appended. The True argument makes Shell block until the tool
             ' exits, so the file exists, or doesn't, by the time the next check runs.
-            Call Shell("""" & Jpegn & """ " & Swch & " """ & path1 & """ """ & path2 & """", AppWinStyle.Hide, True)
+            Call Shell("""" & Jpegn & """ " & Swch & " -outfile """ & path2 & """ """ & path1 & """", AppWinStyle.Hide, True)
             プログレスフォーム.Close()
             プログレスフォーム.Dispose()
             System.Windows.Forms.Application.DoEvents()

@@ -230,7 +230,7 @@ Public Class AFormTests
     Private Function 読んだ自動記入(引フォルダ As String) As Boolean
         Dim 順 As New フォルダ順配列クラス
         順.読込(引フォルダ, False)
-        Return 順.フォルダ名自動記入
+        Return 順.フォルダ名自動記入先 <> 0
     End Function
 End Class
 
