@@ -324,7 +324,7 @@ Friend Class DsoModel
 
             N0 = "システムドライブ"
             Try
-                WinDV = Environment.GetEnvironmentVariable("SystemDrive")
+                WinDV = If(Environment.GetEnvironmentVariable("SystemDrive"), "C:")  '変数がない（Windows 以外）ときも C:
             Catch ex As Exception
                 WinDV = "C:"
             End Try

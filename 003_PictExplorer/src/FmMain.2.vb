@@ -236,7 +236,7 @@ Partial Public Class FmMain
 
     End Sub
 
-    Private Sub ツールToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ツールToolStripMenuItem.Click
+    Private Sub ツールToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ツールToolStripMenuItem.Click, TSBタイトル０ラベル.Click
         MsgBox("本ソフトでできることは、" & vbCrLf &
                "ヘルプバーで全部わかります" & vbCrLf &
                "項目ごとに探してみてください")
@@ -246,7 +246,7 @@ Partial Public Class FmMain
         コマンドプレゼン８ファイルの仕組み()
     End Sub
 
-    Private Sub ヘルプToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ヘルプToolStripMenuItem.Click
+    Private Sub ヘルプToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ヘルプToolStripMenuItem.Click, TSB教えてボタン.Click
         表示コマンドヘルプバーオン()
         MsgBox("ヘルプバーを開きました" & vbCrLf)
 
@@ -305,7 +305,7 @@ Partial Public Class FmMain
 
     End Sub
 
-    Private Sub ライセンスキー購入方法ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ライセンスキー購入方法ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Ｓｔｅｐ１購入方法ToolStripMenuItem.Click
 
 
         ホームページコマンド_購入方法ホームページ()

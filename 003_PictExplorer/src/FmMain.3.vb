@@ -421,7 +421,7 @@ Partial Public Class FmMain
             Dim SearchUrl = "https://www.google.co.jp/search?ie=UTF-8&q=" & str
             ' Process.Start hands the URL to the default browser. If it throws, the PDF guide
             ' below is not reached.
-            System.Diagnostics.Process.Start(SearchUrl)
+            標準.デスクトップで開く(SearchUrl)
         End If
 
 
@@ -453,7 +453,7 @@ Partial Public Class FmMain
 
             Dim pageUrl = "https://www.google.co.jp/search?ie=UTF-8&q=" & str
             ' If Process.Start throws here, the PDF guide step is skipped.
-            System.Diagnostics.Process.Start(pageUrl)
+            標準.デスクトップで開く(pageUrl)
 
         End If
         Dim fm As New 説明PDF表示クラス

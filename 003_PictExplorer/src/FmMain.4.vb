@@ -92,7 +92,7 @@ Partial Public Class FmMain
 
     End Sub
 
-    Private Sub 複数の写真帳をまとめて扱うToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 複数の写真帳をまとめて扱うToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 取り込みToolStripMenuItem.Click
         コマンドプレゼン２アルバムを作る()
 
     End Sub
@@ -524,7 +524,7 @@ Partial Public Class FmMain
     End Sub
 
 
-    Private Sub 工事写真エクスプローラが自動生成したファイルを一括で削除するToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 工事写真エクスプローラが自動生成したファイルを一括で削除するToolStripMenuItem.Click
+    Private Sub 工事写真エクスプローラが自動生成したファイルを一括で削除するToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 工事写真エクスプローラが自動生成したファイルを一括で削除するToolStripMenuItem.Click, ToolStripMenuItem20.Click
         呼び出しコマンド設定ファイルフォルダ一括削除()
 
     End Sub
@@ -544,7 +544,7 @@ Partial Public Class FmMain
 
     End Sub
 
-    Private Sub 設定を初期化するToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 設定を初期化するToolStripMenuItem.Click
+    Private Sub 設定を初期化するToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 設定を初期化するToolStripMenuItem.Click, 初期化するToolStripMenuItem.Click, 設定を初期化するToolStripMenuItem1.Click
         コマンド設定初期化()
 
     End Sub
@@ -599,7 +599,7 @@ Partial Public Class FmMain
     End Sub
 
 
-    Private Sub 印刷時の広告を消す方法ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 印刷時の広告を消す方法ToolStripMenuItem.Click
+    Private Sub 印刷時の広告を消す方法ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 印刷時の広告を消す方法ToolStripMenuItem.Click, 広告を非表示にするにはToolStripMenuItem.Click
         コマンドプレゼン０広告消す方法()
 
     End Sub

@@ -13,7 +13,7 @@ Public Class 説明PDF表示クラス
             Exit Sub
         End If
         Try
-            Call System.Diagnostics.Process.Start(PDFパス)
+            標準.デスクトップで開く(PDFパス)
         Catch ex As Exception
             MsgBox("説明画像を表示できません")
         End Try
@@ -35,7 +35,7 @@ Public Class 説明PDF表示クラス
         モジュール宣言用.モジュ今日PDF表示した_１取込 = True
         ' Opens the URL with the shell's default handler. The flag is already set, so a failed
         ' start still counts as shown, and the exception goes to the caller.
-        Call System.Diagnostics.Process.Start(PDFパス)
+        標準.デスクトップで開く(PDFパス)
     End Sub
     Public Sub プレゼン２写真帳にするを表示する(Optional 強制です As Boolean = False)
         Dim PDFパス As String
@@ -49,7 +49,7 @@ Public Class 説明PDF表示クラス
             End If
         End If
         モジュール宣言用.モジュ今日PDF表示した_２写真帳 = True
-        Call System.Diagnostics.Process.Start(PDFパス)
+        標準.デスクトップで開く(PDFパス)
     End Sub
     Public Sub プレゼン３仕分け整理を表示する(Optional 強制です As Boolean = False)
         Dim PDFパス As String
@@ -62,7 +62,7 @@ Public Class 説明PDF表示クラス
             End If
         End If
         モジュール宣言用.モジュ今日PDF表示した_３仕分け = True
-        Call System.Diagnostics.Process.Start(PDFパス)
+        標準.デスクトップで開く(PDFパス)
     End Sub
     ''' <summary>
     ''' Always opens, with no prompt and no session flag.
@@ -71,13 +71,13 @@ Public Class 説明PDF表示クラス
         Dim PDFパス As String
 
         PDFパス = "https://docs.example/PDF/PXP3_MANUAL_101.PDF"
-        Call System.Diagnostics.Process.Start(PDFパス)
+        標準.デスクトップで開く(PDFパス)
     End Sub
     Public Sub プレゼン０新説明書起動()
         Dim PDFパス As String
 
         PDFパス = "https://docs.example/PDF/PXP3_MANUAL_00.PDF"
-        Call System.Diagnostics.Process.Start(PDFパス)
+        標準.デスクトップで開く(PDFパス)
     End Sub
     ''' <summary>
     ''' Opens two documents on every call, with no prompt and no session flag.
@@ -86,9 +86,9 @@ Public Class 説明PDF表示クラス
         Dim PDFパス As String
 
         PDFパス = "https://docs.example/PDF/PXP3_MANUAL_100.PDF"
-        Call System.Diagnostics.Process.Start(PDFパス)
+        標準.デスクトップで開く(PDFパス)
         PDFパス = "https://docs.example/PDF/PXP3_MANUAL_102.PDF"
-        Call System.Diagnostics.Process.Start(PDFパス)
+        標準.デスクトップで開く(PDFパス)
     End Sub
     Public Sub プレゼン４文字入れを表示する(Optional 強制です As Boolean = False)
         Dim PDFパス As String
@@ -101,7 +101,7 @@ Public Class 説明PDF表示クラス
             End If
         End If
         モジュール宣言用.モジュ今日PDF表示した_４文字 = True
-        Call System.Diagnostics.Process.Start(PDFパス)
+        標準.デスクトップで開く(PDFパス)
     End Sub
     Public Sub プレゼン５画像編集を表示する(Optional 強制です As Boolean = False)
         Dim PDFパス As String
@@ -114,7 +114,7 @@ Public Class 説明PDF表示クラス
             End If
         End If
         モジュール宣言用.モジュ今日PDF表示した_５画像 = True
-        Call System.Diagnostics.Process.Start(PDFパス)
+        標準.デスクトップで開く(PDFパス)
     End Sub
     Public Sub プレゼン６印刷データ化を表示する(Optional 強制です As Boolean = False)
         Dim PDFパス As String
@@ -127,7 +127,7 @@ Public Class 説明PDF表示クラス
             End If
         End If
         モジュール宣言用.モジュ今日PDF表示した_６出力 = True
-        Call System.Diagnostics.Process.Start(PDFパス)
+        標準.デスクトップで開く(PDFパス)
     End Sub
 
     Friend Sub プレゼン７ファイルの仕組み表示(Optional 強制です As Boolean = False)
@@ -141,7 +141,7 @@ Public Class 説明PDF表示クラス
             End If
         End If
         モジュール宣言用.モジュ今日PDF表示した_７データ = True
-        Call System.Diagnostics.Process.Start(PDFパス)
+        標準.デスクトップで開く(PDFパス)
     End Sub
 
     ''' <summary>

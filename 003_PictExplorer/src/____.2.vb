@@ -801,8 +801,8 @@ Class 振込通知
             & "<br>" & vbCrLf _
             & "<br>下記の情報でよろしければ一番下の<br>「送信する」ボタンを押してライセンスを請求してください。" & vbCrLf _
             & "<br>" & vbCrLf _
-            & "<form method=post action='https://vendor.example/claim/claim2.cgi'>" & vbCrLf _
-            & "<input type=hidden name='location' value='https://vendor.example/claim/after.htm'>" & vbCrLf _
+            & "<form method=post action='" & 設定.Default.ライセンス請求サーバ & "claim2.cgi'>" & vbCrLf _
+            & "<input type=hidden name='location' value='" & 設定.Default.ライセンス請求サーバ & "after.htm'>" & vbCrLf _
             & "<input name='email' type=hidden value='" & 使っている人のアドレス & "' size='50' readonly='true'>" & vbCrLf _
             & "<input SIZE='50' type=hidden name='subject' readonly='true' value='【自動返信】ライセンス申込＿＿＿" & LacID & "'>" & vbCrLf _
             & "ライセンス請求ログ：" & "<br>" & "<TEXTAREA NAME='CONTENTS' ROWS='20' COLS='70' readonly='true'>" & vbCrLf & msg & vbCrLf & "</TEXTAREA>" & "<br><br>" _
@@ -832,7 +832,7 @@ msg
              "内容を全文コピーして、サンプル工房にメールで送ってください"
              )
                 End Select
-                Shell("explorer """ & ファイル名2 & """")
+                標準.デスクトップで開く(ファイル名2)
 
             Else
                 Dim FILE2 As New System.IO.StreamWriter(ファイル名, False, System.Text.Encoding.GetEncoding(932))
@@ -849,7 +849,7 @@ msg
             Dim version As String = ver.ToString()
 
             Dim URI As String =
-                "https://vendor.example/claim/claim1.cgi"
+                設定.Default.ライセンス請求サーバ & "claim1.cgi"
             Dim postData As String = ""
 
             'URLエンコードを行って連結
@@ -911,32 +911,9 @@ msg
                 System.Text.Encoding.ASCII.GetBytes(postData)
 
 
-            'HttpWebRequestの作成
-            Dim objRequest As System.Net.HttpWebRequest =
-                CType(System.Net.WebRequest.Create(URI),
-                      System.Net.HttpWebRequest)
-
-            'メソッドにPOSTを指定
-            objRequest.ProtocolVersion = System.Net.HttpVersion.Version10
-            objRequest.Method = "POST"
-
-            'ContentTypeを"application/x-www-form-urlencoded"にする
-            objRequest.ContentType = "application/x-www-form-urlencoded"
-            'POST送信するデータの長さを指定
-            objRequest.ContentLength = byteDatas.Length
-
-            'データをPOST送信するためのStreamを取得
+            'データをPOST送信する
             Try
-                ' The Or keeps the protocols already enabled. This must run before
-                ' GetRequestStream, which opens the connection.
-                System.Net.ServicePointManager.SecurityProtocol =
-    System.Net.ServicePointManager.SecurityProtocol Or
-    System.Net.SecurityProtocolType.Tls12
-                Dim reqStream As IO.Stream =
-                    objRequest.GetRequestStream()
-                '送信するデータを書き込む
-                reqStream.Write(byteDatas, 0, byteDatas.Length)
-                reqStream.Close()
+                請求を送信する(URI, byteDatas)
 
                 ' R6ベク and R8固定 already opened their text file. Only the other methods open the
                 ' HTML page here.
@@ -946,7 +923,7 @@ msg
                     Case Else
                         Dim fname As String = 標準.文字列_拡張子有りファイル名(ファイル名)
                         MsgBox("デスクトップに" & vbCrLf & fname & vbCrLf & "という名称のファイルを出力しました。" & vbCrLf & "今からファイルを開きますので、「------　送信する　------」ボタンを押してください")
-                        Shell("explorer """ & ファイル名 & """")
+                        標準.デスクトップで開く(ファイル名)
                 End Select
 
 
@@ -963,6 +940,38 @@ msg
             MsgBox("「実行時にセキュリティエラーになる場合」を押してください")
             有効化()
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' 請求をPOSTする。サーバが断ったとき（HTTPエラー）や通信できないときは例外になる
+    ''' </summary>
+    Friend Shared Sub 請求を送信する(ByVal URI As String, ByVal byteDatas As Byte())
+        'HttpWebRequestの作成
+        Dim objRequest As System.Net.HttpWebRequest =
+            CType(System.Net.WebRequest.Create(URI),
+                  System.Net.HttpWebRequest)
+
+        'メソッドにPOSTを指定
+        objRequest.ProtocolVersion = System.Net.HttpVersion.Version10
+        objRequest.Method = "POST"
+
+        'ContentTypeを"application/x-www-form-urlencoded"にする
+        objRequest.ContentType = "application/x-www-form-urlencoded"
+        'POST送信するデータの長さを指定
+        objRequest.ContentLength = byteDatas.Length
+
+        ' The Or keeps the protocols already enabled. This must run before
+        ' GetRequestStream, which opens the connection.
+        System.Net.ServicePointManager.SecurityProtocol =
+System.Net.ServicePointManager.SecurityProtocol Or
+System.Net.SecurityProtocolType.Tls12
+        Dim reqStream As IO.Stream =
+            objRequest.GetRequestStream()
+        '送信するデータを書き込む
+        reqStream.Write(byteDatas, 0, byteDatas.Length)
+        reqStream.Close()
+        'サーバの返事（断られたら WebException）
+        objRequest.GetResponse().Close()
     End Sub
 #End Region
 #Region "入力項目チェック"
@@ -1104,7 +1113,7 @@ msg
         If 開いた = True Then Exit Sub
         If MsgBox("「ご利用規約のホームページ」を開いてもよろしいですか。", MsgBoxStyle.YesNo, "確認") = MsgBoxResult.Yes Then
             開いた = True
-            System.Diagnostics.Process.Start("https://vendor.example/neokyodaku.htm")
+            標準.デスクトップで開く("https://vendor.example/neokyodaku.htm")
             CH9.Checked = True
         Else
             MsgBox("ライセンスキーの発行には、「ご利用規約」への同意が必要です。" & vbCrLf & "ホームページで内容を確認してください。")
@@ -1123,9 +1132,9 @@ msg
     Private Sub Bトラブル_Click(sender As Object, e As EventArgs) Handles Bトラブル.Click
         Select Case True
             Case R6ベク.Checked
-                System.Diagnostics.Process.Start("https://vendor.example/PictExpDif3.htm")
+                標準.デスクトップで開く("https://vendor.example/PictExpDif3.htm")
             Case Else
-                System.Diagnostics.Process.Start("https://vendor.example/PictExpDif4.htm")
+                標準.デスクトップで開く("https://vendor.example/PictExpDif4.htm")
         End Select
     End Sub
 #End Region

@@ -676,6 +676,18 @@ Friend NotInheritable Class 設定
         End Set
     End Property
 
+    'ライセンス請求の送り先（振込通知。このマシンのスタブ stubs/ライセンス請求サーバ.vb）
+    <Global.System.Configuration.UserScopedSettingAttribute(),  _
+     Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/claim/")>  _
+    Public Property ライセンス請求サーバ() As String
+        Get
+            Return CType(Me("ライセンス請求サーバ"), String)
+        End Get
+        Set
+            Me("ライセンス請求サーバ") = value
+        End Set
+    End Property
+
     '確認ダイアログ「今後表示しない」
     <Global.System.Configuration.UserScopedSettingAttribute(),  _
      Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
