@@ -529,12 +529,12 @@ Partial Public Class FmMain
 
     End Sub
 
-    Private Sub お気に入りフォルダを登録ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles お気に入りフォルダを登録ToolStripMenuItem.Click
+    Private Sub お気に入りフォルダを登録ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles お気に入りフォルダを登録ToolStripMenuItem.Click, BTN左ツールお気に.Click
         お気に入りに追加ボタン()
 
     End Sub
 
-    Private Sub 新しいアルバムを登録ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 新しいアルバムを登録ToolStripMenuItem.Click
+    Private Sub 新しいアルバムを登録ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 新しいアルバムを登録ToolStripMenuItem.Click, BTN左ツール新規アルバム.Click
         新しいアルバム作成ボタンを押した()
 
     End Sub
@@ -720,20 +720,20 @@ Partial Public Class FmMain
 
     End Sub
 
-    Private Sub クイックコマンド_追加_CMSから()
+    Private Sub クイックコマンド_追加_CMSから(Optional 固定 As Boolean = False)
         'CMSをクリックしたか？
         If プラ_CMSフォルダがミニピクトから呼び出されました = True Then
             Dim lst2 As List(Of String) = プラ_メインタイルズ.各種リスト取得(タイルズ.名orパス.Fパス, タイルズ.ファフォJPG.フォ, タイルズ.選択必要.選択中, タイルズ.赤緑未.全て)
 
             If lst2.Count > 1 Then
 
-                プラ_仕分けストリップ.クイックノード複数追加して更新(lst2, False)
+                プラ_仕分けストリップ.クイックノード複数追加して更新(lst2, 固定)
             Else
 
                 If lst2.Count = 1 Then
                     Dim fn2 As String = lst2.Item(0)
                     If 標準.判定_フォルダは存在します(fn2) = True Then
-                        プラ_仕分けストリップ.クイックノードFMメインから複数ダイアログ呼出して追加_更新(fn2, False)
+                        プラ_仕分けストリップ.クイックノードFMメインから複数ダイアログ呼出して追加_更新(fn2, 固定)
                     End If
                 Else
                 End If
@@ -741,8 +741,8 @@ Partial Public Class FmMain
         ElseIf プラ_CMS呼び出しノード IsNot Nothing Then
 
 
-            Dim ps As String = プラ_CMS呼び出しタイル.Fパス
-            プラ_仕分けストリップ.クイックノードFMメインから複数ダイアログ呼出して追加_更新(ps, False)
+            Dim ps As String = 右クリックのフォルダパス()
+            プラ_仕分けストリップ.クイックノードFMメインから複数ダイアログ呼出して追加_更新(ps, 固定)
 
         Else
         End If
