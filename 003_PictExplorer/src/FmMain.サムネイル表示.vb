@@ -15,6 +15,22 @@ Partial Public Class FmMain
     ''' タイル同士とパネル左端の間隔（パネル配置もこの間隔で並べる）
     ''' </summary>
     Private Const サム間隔 As Integer = 6
+
+    Private 詳細表示ToolTip As New ToolTip
+
+    ''' <summary>
+    ''' 写真だけ：文字欄を隠してタイルを写真の幅にする　詳細表示：写真にファイル名・日時・大きさを出す
+    ''' </summary>
+    Private Sub 表示内容をタイルに反映(タイル As MiniPict)
+        If サム表示内容 = 2 Then
+            タイル.TXタイトル.Visible = False
+            タイル.TXコメント.Visible = False
+            タイル.Width = タイル.LB1.Right + タイル.LB1.Left
+        ElseIf サム表示内容 = 4 AndAlso IO.File.Exists(タイル.Fパス) Then
+            Dim 情報 As New IO.FileInfo(タイル.Fパス)
+            詳細表示ToolTip.SetToolTip(タイル.LB1, 情報.Name & vbCrLf & 情報.LastWriteTime.ToString("yyyy/MM/dd HH:mm") & vbCrLf & (情報.Length \ 1024) & " KB")
+        End If
+    End Sub
 #End Region
 
 #Region "大きさ"

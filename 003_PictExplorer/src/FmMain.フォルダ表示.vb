@@ -98,6 +98,7 @@ Partial Public Class FmMain
         タイル.親フォーム = 1
         タイル.コントロール配置(7, サム基準サイズ0)
         タイル.Setファイル(パス, 写真です)
+        表示内容をタイルに反映(タイル)
         AddHandler タイル.LBマウスクリック, AddressOf タイルクリック
         AddHandler タイル.LBダブルクリック, AddressOf タイルダブルクリック
         AddHandler タイル.LB右クリック, AddressOf タイル右クリック
@@ -107,14 +108,16 @@ Partial Public Class FmMain
     End Sub
 
     ''' <summary>
-    ''' タイルを左から右へ、Pn1 の幅で折り返して並べる
+    ''' タイルを並べる　ヨコ並べ：左から右へ Pn1 の幅で折り返す　タテ並べ：上から下へ Pn1 の高さで折り返す
+    ''' タテ段組：上から下へ段の数ずつ並べて次の列へ（サム並べ方）
     ''' </summary>
     Public Sub パネル配置()
         If IsNothing(プラ_メインタイルズ) Then Exit Sub
-        Const 隙間 As Integer = 6
-        Dim 左 As Integer = 隙間
-        Dim 上 As Integer = 隙間
+        Dim 左 As Integer = サム間隔
+        Dim 上 As Integer = サム間隔
+        Dim 列の幅 As Integer = 0
         Dim 行の高さ As Integer = 0
+        Dim 段目 As Integer = 0
 
         Pn1.SuspendLayout()
         For Each タイル As MiniPict In プラ_メインタイルズ
@@ -123,14 +126,28 @@ Partial Public Class FmMain
                 タイル.Visible = False
                 Continue For
             End If
-            If 左 > 隙間 AndAlso 左 + タイル.Width > Pn1.ClientSize.Width Then
-                左 = 隙間
-                上 += 行の高さ + 隙間
-                行の高さ = 0
+            If サム並べ方 = 0 Then
+                If 左 > サム間隔 AndAlso 左 + タイル.Width > Pn1.ClientSize.Width Then
+                    左 = サム間隔
+                    上 += 行の高さ + サム間隔
+                    行の高さ = 0
+                End If
+            ElseIf (サム並べ方 = 1 AndAlso 上 > サム間隔 AndAlso 上 + タイル.Height > Pn1.ClientSize.Height) OrElse
+                   (サム並べ方 > 1 AndAlso 段目 = サム並べ方) Then
+                上 = サム間隔
+                左 += 列の幅 + サム間隔
+                列の幅 = 0
+                段目 = 0
             End If
             タイル.Location = New Point(左 + Pn1.AutoScrollPosition.X, 上 + Pn1.AutoScrollPosition.Y)
-            左 += タイル.Width + 隙間
-            行の高さ = Math.Max(行の高さ, タイル.Height)
+            If サム並べ方 = 0 Then
+                左 += タイル.Width + サム間隔
+                行の高さ = Math.Max(行の高さ, タイル.Height)
+            Else
+                上 += タイル.Height + サム間隔
+                列の幅 = Math.Max(列の幅, タイル.Width)
+                段目 += 1
+            End If
         Next
         Pn1.ResumeLayout()
     End Sub
