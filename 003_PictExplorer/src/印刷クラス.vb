@@ -183,4 +183,73 @@ Public Class 印刷クラス
         Return New RectangleF(枠.Left + (枠.Width - 幅) / 2, 枠.Top + (枠.Height - 高) / 2, 幅, 高)
     End Function
 
+#Region "カタログ印刷"
+    Private プラ_カタログ写真 As List(Of String)
+    Private プラ_カタログ縦 As Integer
+    Private プラ_カタログ横 As Integer
+
+    ''' <summary>
+    ''' 写真を並べて一覧印刷する。並べ方は PDF カタログと同じダイアログ（縦×横の枚数、用紙の向き）
+    ''' </summary>
+    Public Sub カタログ印刷(ファイルパスリスト As List(Of String))
+        If ファイルパスリスト.Count = 0 Then
+            MsgBox("印刷する写真がありません。")
+            Exit Sub
+        End If
+        Dim ダイアログ As New 電子納品ダイアログ_PDFカタログ
+        ダイアログ.セット枚数(ファイルパスリスト.Count)
+        If ダイアログ.ShowDialog() = DialogResult.Cancel Then Exit Sub
+        プラ_カタログ写真 = ファイルパスリスト
+        プラ_カタログ縦 = ダイアログ.タテ分割
+        プラ_カタログ横 = ダイアログ.ヨコ分割
+
+        Using 文書 As New PrintDocument
+            文書.DocumentName = 文字列フォルダ名取得(設定.Default.dir現在)
+            Using 印刷ダイアログ As New PrintDialog
+                印刷ダイアログ.Document = 文書
+                印刷ダイアログ.UseEXDialog = True
+                If 印刷ダイアログ.ShowDialog() <> DialogResult.OK Then Exit Sub
+            End Using
+            文書.DefaultPageSettings.Landscape = ダイアログ.用紙ヨコです
+            AddHandler 文書.BeginPrint, AddressOf 印刷開始
+            AddHandler 文書.PrintPage, AddressOf カタログ頁印刷
+            文書.Print()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' 1 ページに縦×横の枠を取り、枠の上に写真、下にファイル名とタイトル（頁印刷と同じく頁画像に描く）
+    ''' </summary>
+    Private Sub カタログ頁印刷(sender As Object, e As PrintPageEventArgs)
+        Dim 用紙 As Rectangle = e.PageBounds
+        Dim 範囲 As Rectangle = e.MarginBounds
+        Using 頁画像 As New Bitmap(用紙.Width * 頁画像の解像度 \ 100, 用紙.Height * 頁画像の解像度 \ 100)
+            頁画像.SetResolution(100, 100)
+            Using g As Graphics = Graphics.FromImage(頁画像)
+                g.Clear(Color.White)
+                g.ScaleTransform(頁画像の解像度 / 100.0F, 頁画像の解像度 / 100.0F)
+                Dim 枠幅 As Single = 範囲.Width / プラ_カタログ横
+                Dim 枠高 As Single = 範囲.Height / プラ_カタログ縦
+                Dim 文字高 As Single = 設定.Default.印刷フォント.GetHeight(g) * 2
+                For 行 As Integer = 0 To プラ_カタログ縦 - 1
+                    For 列 As Integer = 0 To プラ_カタログ横 - 1
+                        If プラ_写真番号 >= プラ_カタログ写真.Count Then Exit For
+                        Dim ファイル名 As String = プラ_カタログ写真(プラ_写真番号)
+                        Dim 写真枠 As New RectangleF(範囲.Left + 列 * 枠幅 + 5, 範囲.Top + 行 * 枠高 + 5, 枠幅 - 10, 枠高 - 10 - 文字高)
+                        Dim pc As New ファイルプロパティクラス(ファイル名)
+                        Using 画像 As Image = 画像読込(印刷用画像パス(ファイル名, pc))
+                            g.DrawImage(画像, 収まる枠(写真枠, 画像.Size))
+                        End Using
+                        g.DrawString(Path.GetFileName(ファイル名) & vbCrLf & pc.ttl, 設定.Default.印刷フォント, Brushes.Black,
+                                     New RectangleF(写真枠.Left, 写真枠.Bottom, 写真枠.Width, 文字高))
+                        プラ_写真番号 += 1
+                    Next
+                Next
+            End Using
+            e.Graphics.DrawImage(頁画像, 用紙)
+        End Using
+        e.HasMorePages = (プラ_写真番号 < プラ_カタログ写真.Count)
+    End Sub
+#End Region
+
 End Class
