@@ -559,12 +559,12 @@ Partial Public Class FmMain
 
     End Sub
 
-    Private Sub ToolStripButton20_Click(sender As Object, e As EventArgs) Handles 編集バーBTN３束ね.Click
+    Private Sub ToolStripButton20_Click(sender As Object, e As EventArgs) Handles 編集バーBTN３束ね.Click, CMSサム_束ねる.Click, TSMフォルダを束ねる.Click
         コマンド３束ねる()
 
     End Sub
 
-    Private Sub ToolStripButton3_Click_1(sender As Object, e As EventArgs) Handles 編集バーBTN４移す.Click
+    Private Sub ToolStripButton3_Click_1(sender As Object, e As EventArgs) Handles 編集バーBTN４移す.Click, CMSサム_上のフォルダに移動.Click
         ひとつ上のフォルダに写真を移動()
 
     End Sub

@@ -533,7 +533,7 @@ Public Class アルバム編集フォーム
                     MsgBox("フォルダが見つかりません")
                     Exit Sub
                 End If
-                Process.Start(対象フォルダパス)
+                標準.デスクトップで開く(対象フォルダパス)
             Next
         Else
             MsgBox("フォルダをひとつだけ選択してください")

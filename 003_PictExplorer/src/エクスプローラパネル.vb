@@ -11,6 +11,7 @@ Public Class エクスプローラパネル
     Public Sub New()
         ShowNodeToolTips = True
         HideSelection = False
+        AllowDrop = True
     End Sub
 
 #Region "タブごとの表示"
