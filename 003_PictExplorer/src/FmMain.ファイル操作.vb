@@ -407,4 +407,61 @@ Partial Public Class FmMain
     End Sub
 #End Region
 
+#Region "タイルのドラッグ（並べ替え、フォルダのタイルやツリーへ移動）"
+    Private Sub タイルマウスダウン(sender As Object, e As MouseEventArgs)
+        mouseDownPoint = If(e.Button = MouseButtons.Left, e.Location, Point.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' 押した位置からドラッグの範囲を出たら、選択中のタイル（押したタイルが未選択ならそれだけ）をファイルのドロップとして運ぶ
+    ''' </summary>
+    Private Sub タイルマウスムーブ(sender As Object, e As MouseEventArgs)
+        If mouseDownPoint.IsEmpty OrElse e.Button <> MouseButtons.Left Then Exit Sub
+        Dim 範囲 As New Rectangle(mouseDownPoint.X - SystemInformation.DragSize.Width \ 2, mouseDownPoint.Y - SystemInformation.DragSize.Height \ 2,
+                                SystemInformation.DragSize.Width, SystemInformation.DragSize.Height)
+        If 範囲.Contains(e.Location) Then Exit Sub
+        Dim タイル As MiniPict = CType(sender, MiniPict)
+        If タイル.枠.Checked = False Then
+            プラ_メインタイルズ.サムネイルすべて選択解除()
+            タイル.タイル選択()
+        End If
+        並べ替え用フラグ_タイルドラッグ中 = True
+        タイル.DoDragDrop(New DataObject(DataFormats.FileDrop, 選択中のパスリスト().ToArray()), DragDropEffects.Move Or DragDropEffects.Copy)
+        MINIPICTのドラッグドロップ関係のフラグ全部初期化()
+    End Sub
+
+    Private Sub タイルドラッグオーバー(sender As Object, e As DragEventArgs)
+        If e.Data.GetDataPresent(DataFormats.FileDrop) = False Then
+            e.Effect = DragDropEffects.None
+        ElseIf (e.KeyState And 8) = 8 OrElse Not 並べ替え用フラグ_タイルドラッグ中 Then
+            e.Effect = DragDropEffects.Copy
+        Else
+            e.Effect = DragDropEffects.Move
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' フォルダのタイルに落とすとそのフォルダへ移動（Ctrl でコピー）。写真のタイルに落とすと、このフォルダの写真なら並べ替え、
+    ''' よそのファイルならこのフォルダへコピー
+    ''' </summary>
+    Private Sub タイルドラッグドロップ(sender As Object, e As DragEventArgs)
+        If e.Data.GetDataPresent(DataFormats.FileDrop) = False Then Exit Sub
+        Dim 先タイル As MiniPict = CType(sender, MiniPict)
+        Dim リスト As List(Of String) = リスト取得外部ファイル(e)
+        リスト.Remove(先タイル.Fパス)
+        If リスト.Count = 0 Then Exit Sub
+        If Directory.Exists(先タイル.Fパス) Then
+            PXPで複数ファイル移動(リスト, 先タイル.Fパス, If((e.KeyState And 8) = 8, "コピー", "移動"))
+        ElseIf 並べ替え用フラグ_タイルドラッグ中 Then
+            プラ_サムネイルのカタログ要素.並べ替え(リスト.Select(Function(パス) Path.GetFileName(パス)).ToList(), 先タイル.F名)
+            プラ_サムネイルのカタログ要素.保存()
+        Else
+            Pn1_DragDrop(Pn1, e)
+            Exit Sub
+        End If
+        MINIPICTのドラッグドロップ関係のフラグ全部初期化()
+        PictLoad(設定.Default.dir現在, False)
+    End Sub
+#End Region
+
 End Class

@@ -103,6 +103,10 @@ Partial Public Class FmMain
         AddHandler タイル.LBダブルクリック, AddressOf タイルダブルクリック
         AddHandler タイル.LB右クリック, AddressOf タイル右クリック
         AddHandler タイル.TXゲットフォーカス, AddressOf タイルゲットフォーカス
+        AddHandler タイル.LBマウスダウン, AddressOf タイルマウスダウン
+        AddHandler タイル.LBマウスムーブ, AddressOf タイルマウスムーブ
+        AddHandler タイル.LBドラッグオーバー, AddressOf タイルドラッグオーバー
+        AddHandler タイル.LBドラッグドロップ, AddressOf タイルドラッグドロップ
         プラ_メインタイルズ.Add(タイル)
         Pn1.Controls.Add(タイル)
     End Sub

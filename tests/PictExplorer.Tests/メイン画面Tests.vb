@@ -153,4 +153,27 @@ Public Class メイン画面Tests
             設定.Default.クイックフォルダリスト = 元のリスト
         End Try
     End Sub
+
+    <Fact>
+    Public Sub タイルを写真に落とすと並べ替えフォルダに落とすと移る()
+        写真を作る(Path.Combine(現場, "中"), "x.jpg")
+        Dim 開いた As FmMain = メイン画面を開く()
+        開いた.PictLoad(現場)
+        Dim タイル = Function(名前 As String) 開いた.Pn1.Controls.OfType(Of MiniPict).Single(Function(t) t.F名 = 名前)
+        Dim 落とす = Sub(先 As String, 運ぶ As String)
+                      開いた.GetType().GetField("並べ替え用フラグ_タイルドラッグ中", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(開いた, True)
+                      Dim データ As New DataObject(DataFormats.FileDrop, {Path.Combine(現場, 運ぶ)})
+                      呼ぶ(開いた, "タイルドラッグドロップ", タイル(先), New DragEventArgs(データ, 0, 0, 0, DragDropEffects.All, DragDropEffects.Move))
+                  End Sub
+
+        落とす("a.jpg", "c.jpg")
+        Assert.Equal({"中", "c.jpg", "a.jpg", "b.jpg"}, タイルの名前(開いた))
+        Dim 順 As New フォルダ順配列クラス
+        順.読込(現場, True)
+        Assert.Equal({"c.jpg", "a.jpg", "b.jpg"}, 順.写真順配列.Select(Function(e) e.ファイル名))
+
+        落とす("中", "b.jpg")
+        Assert.True(File.Exists(Path.Combine(現場, "中", "b.jpg")))
+        Assert.Equal({"中", "c.jpg", "a.jpg"}, タイルの名前(開いた))
+    End Sub
 End Class
