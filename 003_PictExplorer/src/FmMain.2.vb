@@ -803,7 +803,7 @@ Partial Public Class FmMain
     Private Sub コメント保存形式の説明ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles コメント保存形式の説明ToolStripMenuItem.Click
 
         Const URL保存形式の記述 As String = "http://manual.example/MNL/PXP003042.htm"
-        System.Diagnostics.Process.Start(URL保存形式の記述)
+        標準.デスクトップで開く(URL保存形式の記述)
 
     End Sub
     Private Sub すべて選択ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles すべて選択ToolStripMenuItem1.Click

@@ -67,6 +67,8 @@ Partial Public Class FmMain
         Pn1.ResumeLayout()
 
         枚数BOX.Text = "（写真" & プラ_サムネイルのカタログ要素.写真順配列.Count & "枚）"
+        '初回の案内は写真のあるフォルダを開いたら消す（データ保存オフの警告は残す）
+        If プラ_サムネイルのカタログ要素.写真順配列.Count > 0 AndAlso Not 設定.Default.設定ファイルを生成しない Then PN起動時.Visible = False
         表示更新メニューボタン更新()
         Cursor.Current = Cursors.Default
 

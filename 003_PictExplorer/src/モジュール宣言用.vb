@@ -12,7 +12,8 @@ Module モジュール宣言用
     '長い処理の中止ボタンで True にする
     Friend モジュール宣言用_処理中断 As Boolean = False
 
-    Friend モジュ_起動ソフト名フラグ As Integer = 0
+    '1 は無料版のソフト（起動時何するダイアログ２の表示）
+    Friend モジュ_起動ソフト名フラグ As Integer = 1
     Friend モジュ今日PDF表示した_１取込 As Boolean = False
     Friend モジュ今日PDF表示した_２写真帳 As Boolean = False
     Friend モジュ今日PDF表示した_３仕分け As Boolean = False
