@@ -83,7 +83,7 @@ Public Class 印刷クラス
         Dim 写真帳 As 写真帳要素クラス = プラ_写真帳リスト(プラ_写真帳番号)
         Dim 行数 As Integer = If(二枚です(写真帳), 2, 3)
         ' 用紙と余白は 1/100 インチ。頁画像にも同じ単位で描く
-        Dim 用紙 As Rectangle = e.PageBounds
+        Dim 用紙 As Rectangle = 用紙の範囲(e)
         Dim 範囲 As Rectangle = e.MarginBounds
 
         Using 頁画像 As New Bitmap(用紙.Width * 頁画像の解像度 \ 100, 用紙.Height * 頁画像の解像度 \ 100)
@@ -118,6 +118,17 @@ Public Class 印刷クラス
         End If
         e.HasMorePages = (プラ_写真帳番号 < プラ_写真帳リスト.Count)
     End Sub
+
+    ''' <summary>
+    ''' 用紙の範囲（1/100 インチ）。Mono は用紙ヨコでも PageBounds をタテのまま返すので、余白の範囲に合わせて入れ替える
+    ''' </summary>
+    Private Function 用紙の範囲(e As PrintPageEventArgs) As Rectangle
+        Dim 用紙 As Rectangle = e.PageBounds
+        If (用紙.Width < 用紙.Height) <> (e.MarginBounds.Width < e.MarginBounds.Height) Then
+            Return New Rectangle(0, 0, 用紙.Height, 用紙.Width)
+        End If
+        Return 用紙
+    End Function
 
     ''' <summary>
     ''' PDF と同じ割合：横 180 のうち写真 120、隙間 5、文字欄 55。縦 90 のうちタイトル 15、コメント 75（下 5 は隙間）
@@ -221,7 +232,7 @@ Public Class 印刷クラス
     ''' 1 ページに縦×横の枠を取り、枠の上に写真、下にファイル名とタイトル（頁印刷と同じく頁画像に描く）
     ''' </summary>
     Private Sub カタログ頁印刷(sender As Object, e As PrintPageEventArgs)
-        Dim 用紙 As Rectangle = e.PageBounds
+        Dim 用紙 As Rectangle = 用紙の範囲(e)
         Dim 範囲 As Rectangle = e.MarginBounds
         Using 頁画像 As New Bitmap(用紙.Width * 頁画像の解像度 \ 100, 用紙.Height * 頁画像の解像度 \ 100)
             頁画像.SetResolution(100, 100)

@@ -139,6 +139,24 @@ Public Class 出力Tests
     End Sub
 
     <Fact>
+    Public Sub 写真を並べて一覧印刷するとPDFプリンタに写真の入ったページが出る()
+        Dim 出力先 As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim 前 As String() = If(Directory.Exists(出力先), Directory.GetFiles(出力先), {})
+        Using New ダイアログに答える()
+            Call New 印刷クラス().カタログ印刷(写真帳.fileフルパスlist)
+        End Using
+
+        Dim 刷った As String = Nothing
+        For 待ち As Integer = 1 To 60
+            刷った = If(Directory.Exists(出力先), Directory.GetFiles(出力先).Except(前).FirstOrDefault(), Nothing)
+            If 刷った IsNot Nothing AndAlso New FileInfo(刷った).Length > 0 Then Exit For
+            Threading.Thread.Sleep(500)
+        Next
+        Threading.Thread.Sleep(1000)
+        Assert.True(PDFに画像がある(刷った))
+    End Sub
+
+    <Fact>
     Public Sub 図形があれば写真に描き込んで保存し図形がなければ失敗を返す()
         Dim 写真 As String = 写真帳.fileフルパスlist(0)
         Dim 保存 As String = Path.Combine(保存先, "図形入り.jpg")
