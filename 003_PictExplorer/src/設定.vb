@@ -15,6 +15,16 @@ Friend NotInheritable Class 設定
         End Get
     End Property
 
+    ''' <summary>
+    ''' Mono は既定値のままの設定を空で書き、読み戻すと色が空（黒）になるので、全部の値を入れ直してから保存する
+    ''' </summary>
+    Public Overrides Sub Save()
+        For Each 項目 As Global.System.Configuration.SettingsProperty In Me.Properties
+            Me(項目.Name) = Me(項目.Name)
+        Next
+        MyBase.Save()
+    End Sub
+
     '表示中のフォルダ
     <Global.System.Configuration.UserScopedSettingAttribute(),  _
      Global.System.Configuration.DefaultSettingValueAttribute("")>  _
