@@ -39,7 +39,13 @@ Public Class 印刷クラス
             Exit Sub
         End If
         プラ_表示形式 = 表示形式
+        印刷する(文書名, 列数() = 2, AddressOf 頁印刷)
+    End Sub
 
+    ''' <summary>
+    ''' 印刷ダイアログでプリンタを選んで印刷する
+    ''' </summary>
+    Private Sub 印刷する(文書名 As String, 用紙ヨコ As Boolean, 頁の処理 As PrintPageEventHandler)
         Using 文書 As New PrintDocument
             文書.DocumentName = 文書名
             Using 印刷ダイアログ As New PrintDialog
@@ -47,9 +53,9 @@ Public Class 印刷クラス
                 印刷ダイアログ.UseEXDialog = True
                 If 印刷ダイアログ.ShowDialog() <> DialogResult.OK Then Exit Sub
             End Using
-            文書.DefaultPageSettings.Landscape = (列数() = 2)
+            文書.DefaultPageSettings.Landscape = 用紙ヨコ
             AddHandler 文書.BeginPrint, AddressOf 印刷開始
-            AddHandler 文書.PrintPage, AddressOf 頁印刷
+            AddHandler 文書.PrintPage, 頁の処理
             文書.Print()
         End Using
     End Sub
@@ -82,16 +88,9 @@ Public Class 印刷クラス
     Private Sub 頁印刷(sender As Object, e As PrintPageEventArgs)
         Dim 写真帳 As 写真帳要素クラス = プラ_写真帳リスト(プラ_写真帳番号)
         Dim 行数 As Integer = If(二枚です(写真帳), 2, 3)
-        ' 用紙と余白は 1/100 インチ。頁画像にも同じ単位で描く
-        Dim 用紙 As Rectangle = 用紙の範囲(e)
         Dim 範囲 As Rectangle = e.MarginBounds
 
-        Using 頁画像 As New Bitmap(用紙.Width * 頁画像の解像度 \ 100, 用紙.Height * 頁画像の解像度 \ 100)
-            頁画像.SetResolution(100, 100)
-            Using g As Graphics = Graphics.FromImage(頁画像)
-                g.Clear(Color.White)
-                g.ScaleTransform(頁画像の解像度 / 100.0F, 頁画像の解像度 / 100.0F)
-
+        頁画像に描いて貼る(e, Sub(g)
                 ' 見出し（写真帳の名前）は上余白に書く
                 Using 見出しフォント As New Font(設定.Default.印刷フォント.FontFamily, 10)
                     g.DrawString(写真帳.オリジナル名, 見出しフォント, Brushes.Black, 範囲.Left, 範囲.Top - 見出しフォント.GetHeight(g) - 4)
@@ -108,15 +107,29 @@ Public Class 印刷クラス
                         プラ_写真番号 += 1
                     Next
                 Next
-            End Using
-            e.Graphics.DrawImage(頁画像, 用紙)
-        End Using
+            End Sub)
 
         If プラ_写真番号 >= 写真帳.fileフルパスlist.Count Then
             プラ_写真帳番号 += 1
             プラ_写真番号 = 0
         End If
         e.HasMorePages = (プラ_写真帳番号 < プラ_写真帳リスト.Count)
+    End Sub
+
+    ''' <summary>
+    ''' 1 ページを頁画像に描いて用紙に貼る。用紙と余白は 1/100 インチで、頁画像にも同じ単位で描く
+    ''' </summary>
+    Private Sub 頁画像に描いて貼る(e As PrintPageEventArgs, 描く As Action(Of Graphics))
+        Dim 用紙 As Rectangle = 用紙の範囲(e)
+        Using 頁画像 As New Bitmap(用紙.Width * 頁画像の解像度 \ 100, 用紙.Height * 頁画像の解像度 \ 100)
+            頁画像.SetResolution(100, 100)
+            Using g As Graphics = Graphics.FromImage(頁画像)
+                g.Clear(Color.White)
+                g.ScaleTransform(頁画像の解像度 / 100.0F, 頁画像の解像度 / 100.0F)
+                描く(g)
+            End Using
+            e.Graphics.DrawImage(頁画像, 用紙)
+        End Using
     End Sub
 
     ''' <summary>
@@ -213,32 +226,15 @@ Public Class 印刷クラス
         プラ_カタログ写真 = ファイルパスリスト
         プラ_カタログ縦 = ダイアログ.タテ分割
         プラ_カタログ横 = ダイアログ.ヨコ分割
-
-        Using 文書 As New PrintDocument
-            文書.DocumentName = 文字列フォルダ名取得(設定.Default.dir現在)
-            Using 印刷ダイアログ As New PrintDialog
-                印刷ダイアログ.Document = 文書
-                印刷ダイアログ.UseEXDialog = True
-                If 印刷ダイアログ.ShowDialog() <> DialogResult.OK Then Exit Sub
-            End Using
-            文書.DefaultPageSettings.Landscape = ダイアログ.用紙ヨコです
-            AddHandler 文書.BeginPrint, AddressOf 印刷開始
-            AddHandler 文書.PrintPage, AddressOf カタログ頁印刷
-            文書.Print()
-        End Using
+        印刷する(文字列フォルダ名取得(設定.Default.dir現在), ダイアログ.用紙ヨコです, AddressOf カタログ頁印刷)
     End Sub
 
     ''' <summary>
     ''' 1 ページに縦×横の枠を取り、枠の上に写真、下にファイル名とタイトル（頁印刷と同じく頁画像に描く）
     ''' </summary>
     Private Sub カタログ頁印刷(sender As Object, e As PrintPageEventArgs)
-        Dim 用紙 As Rectangle = 用紙の範囲(e)
         Dim 範囲 As Rectangle = e.MarginBounds
-        Using 頁画像 As New Bitmap(用紙.Width * 頁画像の解像度 \ 100, 用紙.Height * 頁画像の解像度 \ 100)
-            頁画像.SetResolution(100, 100)
-            Using g As Graphics = Graphics.FromImage(頁画像)
-                g.Clear(Color.White)
-                g.ScaleTransform(頁画像の解像度 / 100.0F, 頁画像の解像度 / 100.0F)
+        頁画像に描いて貼る(e, Sub(g)
                 Dim 枠幅 As Single = 範囲.Width / プラ_カタログ横
                 Dim 枠高 As Single = 範囲.Height / プラ_カタログ縦
                 Dim 文字高 As Single = 設定.Default.印刷フォント.GetHeight(g) * 2
@@ -256,9 +252,7 @@ Public Class 印刷クラス
                         プラ_写真番号 += 1
                     Next
                 Next
-            End Using
-            e.Graphics.DrawImage(頁画像, 用紙)
-        End Using
+            End Sub)
         e.HasMorePages = (プラ_写真番号 < プラ_カタログ写真.Count)
     End Sub
 #End Region
