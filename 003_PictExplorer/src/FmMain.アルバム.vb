@@ -160,10 +160,7 @@ Partial Public Class FmMain
     ''' 本棚モード（本棚に登録したアルバムを本のように並べる画面）
     ''' </summary>
     Private Sub 本棚モードを開く()
-        If Not 設定.Default.確認30 Then
-            Dim 説明 As New 確認ダイアログ(30)
-            説明.ShowDialog()
-        End If
+        はじめての説明(30)
         Dim 本棚 As New 本棚フォーム(IL1)
         本棚.ShowDialog()
         If 本棚.並べ替えにフォルダに戻るぞ Then PictLoad(設定.Default.dir現在)
@@ -291,10 +288,7 @@ Partial Public Class FmMain
             共有.保存できないメッセージ()
             Exit Sub
         End If
-        If Not 設定.Default.確認16 Then
-            Dim 説明 As New 確認ダイアログ(16)
-            説明.ShowDialog()
-        End If
+        はじめての説明(16)
         Dim ダイアログ As New フォルダ並べ替えダイアログ(引フォルダパス)
         If ダイアログ.ShowDialog() = DialogResult.OK Then TV更新()
     End Sub

@@ -289,10 +289,7 @@ Partial Public Class FmMain
         PXPで複数ファイル移動(リスト, コピー先パス, 処理方法)
         PictLoad(設定.Default.dir現在)
 
-        If 設定.Default.確認7 = False Then
-            Dim 説明 As New 確認ダイアログ(7)
-            説明.ShowDialog()
-        End If
+        はじめての説明(7)
     End Sub
 #End Region
 

@@ -80,10 +80,7 @@ Partial Public Class FmMain
     End Sub
 
     Private Sub FmMain_Shown(sender As Object, e As EventArgs) Handles Me.Shown
-        If モジュ_フォルダがない_初回起動です AndAlso 設定.Default.確認28 = False Then
-            Dim 説明 As New 確認ダイアログ(28)
-            説明.ShowDialog()
-        End If
+        If モジュ_フォルダがない_初回起動です Then はじめての説明(28)
         If プラ_本棚モードで始める Then
             TSB本棚モード新.PerformClick()
         End If
