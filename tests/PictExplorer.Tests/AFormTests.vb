@@ -26,22 +26,6 @@ Public Class AFormTests
         Directory.Delete(フォルダ, True)
     End Sub
 
-    Private Function 写真を作る(引フォルダ As String, ParamArray 名前() As String) As List(Of String)
-        Directory.CreateDirectory(引フォルダ)
-        Dim パスズ As New List(Of String)
-        For Each 名前1 As String In 名前
-            Dim パス As String = Path.Combine(引フォルダ, 名前1)
-            Using 画像 As New Bitmap(64, 48)
-                Using g As Graphics = Graphics.FromImage(画像)
-                    g.Clear(Color.SkyBlue)
-                End Using
-                画像.Save(パス, Imaging.ImageFormat.Jpeg)
-            End Using
-            パスズ.Add(パス)
-        Next
-        Return パスズ
-    End Function
-
     Private Function 写真帳を開く(パスズ As List(Of String), 表示形式 As Integer) As AForm
         設定.Default.写真帳_表示形式 = 表示形式
         Dim 画面 As New AForm(New 写真帳要素クラス(フォルダ, パスズ), False, False, New ImageList)

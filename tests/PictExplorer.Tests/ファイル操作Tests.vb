@@ -45,19 +45,6 @@ Public Class ファイル操作Tests
         Directory.Delete(一時, True)
     End Sub
 
-    Private Function 写真を作る(引フォルダ As String, ParamArray 名前() As String) As List(Of String)
-        Directory.CreateDirectory(引フォルダ)
-        Dim パスズ As New List(Of String)
-        For Each 名前1 As String In 名前
-            Dim パス As String = Path.Combine(引フォルダ, 名前1)
-            Using 画像 As New Bitmap(32, 24)
-                画像.Save(パス, Imaging.ImageFormat.Jpeg)
-            End Using
-            パスズ.Add(パス)
-        Next
-        Return パスズ
-    End Function
-
     ''' <summary>
     ''' フォルダ画面を開いて、そのフォルダを表示する
     ''' </summary>

@@ -41,15 +41,6 @@ Public Class メイン画面Tests
         Directory.Delete(一時, True)
     End Sub
 
-    Private Sub 写真を作る(フォルダ As String, ParamArray 名前() As String)
-        Directory.CreateDirectory(フォルダ)
-        For Each 名前1 As String In 名前
-            Using 画像 As New Bitmap(64, 48)
-                画像.Save(Path.Combine(フォルダ, 名前1), Imaging.ImageFormat.Jpeg)
-            End Using
-        Next
-    End Sub
-
     Private Function メイン画面を開く() As FmMain
         設定.Default.dir現在 = ホーム
         画面 = New FmMain
