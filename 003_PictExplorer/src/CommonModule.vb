@@ -303,8 +303,8 @@ Partial Module 標準
         End If
         ' Trailing "\" is added and case is ignored, so "C:\a" and "c:\A\" compare equal.
         ' GetFullPath is applied only to folders that exist.
-        If Not A.EndsWith("\") Then A = A & "\"
-        If Not B.EndsWith("\") Then B = B & "\"
+        If Not A.EndsWith(Path.DirectorySeparatorChar) Then A = A & Path.DirectorySeparatorChar
+        If Not B.EndsWith(Path.DirectorySeparatorChar) Then B = B & Path.DirectorySeparatorChar
         A = A.ToUpper
         B = B.ToUpper
         判定フォルダパス比較 = (StrComp(A, B, CompareMethod.Text) = 0)
@@ -517,8 +517,8 @@ Partial Module 標準
         左 = 関数頭の文字除去(左, " ")
         右 = 関数頭の文字除去(右, " ")
         ' The trailing "\" keeps "C:\AB\" from counting as a child of "C:\A\".
-        If Not (左.EndsWith("\")) Then 左 = 左 & "\"
-        If Not (右.EndsWith("\")) Then 右 = 右 & "\"
+        If Not (左.EndsWith(Path.DirectorySeparatorChar)) Then 左 = 左 & Path.DirectorySeparatorChar
+        If Not (右.EndsWith(Path.DirectorySeparatorChar)) Then 右 = 右 & Path.DirectorySeparatorChar
         左 = 左.ToUpper
         右 = 右.ToUpper
         If 判定ファイルパス比較(左, 右) Then
@@ -536,8 +536,8 @@ Partial Module 標準
         判定元先の関係 = "許可"
         ' Same trailing "\" rule as above. The result is "許可" unless the two folders are the same
         ' or 先 is inside 元.
-        If Not 元.EndsWith("\") Then 元 = 元 & "\"
-        If Not 先.EndsWith("\") Then 先 = 先 & "\"
+        If Not 元.EndsWith(Path.DirectorySeparatorChar) Then 元 = 元 & Path.DirectorySeparatorChar
+        If Not 先.EndsWith(Path.DirectorySeparatorChar) Then 先 = 先 & Path.DirectorySeparatorChar
         元 = 元.ToUpper
         先 = 先.ToUpper
         If StrComp(元, 先, CompareMethod.Text) = 0 Then Return "送り元と送り先が同じフォルダです"

@@ -28,7 +28,7 @@ Module Program
         Dim d As String = AppDomain.CurrentDomain.BaseDirectory()
         ' Only this process's PATH changes, so DLLs in the bundled print driver folder can be
         ' found when loaded later, and the user's PATH stays as it was.
-        Dim l As String = Environment.GetEnvironmentVariable("PATH", EnvironmentVariableTarget.Process) & d & "\00app\zallalor-print"
+        Dim l As String = Environment.GetEnvironmentVariable("PATH", EnvironmentVariableTarget.Process) & Path.PathSeparator & d & "\00app\zallalor-print"
         Environment.SetEnvironmentVariable("PATH", l, EnvironmentVariableTarget.Process)
 
         メイン画面 = New FmMain

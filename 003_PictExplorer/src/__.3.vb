@@ -571,7 +571,7 @@ Partial Module 標準
         Dim パラメータ = ""
         If Not (IsNothing(引アルバム型)) Then パラメータ = 文字列取得_リストを連結文字列(引アルバム型.パブ_親フォルダフルパスリスト)
 
-        If Not (引フォルダパス.EndsWith("\")) Then 引フォルダパス = 引フォルダパス & "\"
+        If Not (引フォルダパス.EndsWith(IO.Path.DirectorySeparatorChar)) Then 引フォルダパス = 引フォルダパス & IO.Path.DirectorySeparatorChar
 
         Dim フォルダ順配列ベース = New フォルダ順配列クラス
         フォルダ順配列ベース.読込(引フォルダパス, False)            'フォルダ内写真は図面を含む

@@ -521,7 +521,7 @@ Partial Module 標準
         Dim 今日の年月 As String = 今日の日時.ToString("yyyy年MM月dd日")
         '日付は固定しておく。仕事が深夜にかかる場合に同じフォルダに保存されなくなるため。
         Dim 今この時刻 As String = 今日の日時.ToString("HH時mm分ss秒")
-        Dim 固定前半フォルダ名 As String = "PictExp電子納品-" & 今日の年月 & "出力\" & アルバム名初期値
+        Dim 固定前半フォルダ名 As String = "PictExp電子納品-" & 今日の年月 & "出力" & IO.Path.DirectorySeparatorChar & アルバム名初期値
         If Not デスクトップ指定です Then
             Dim FBD As New System.Windows.Forms.FolderBrowserDialog
             FBD.Description = "保存する場所を選択してください"

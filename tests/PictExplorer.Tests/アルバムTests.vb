@@ -217,6 +217,9 @@ Public Class アルバムTests
         Assert.Equal({"無.jpg", "緑.jpg", "赤.jpg"}.OrderBy(Function(n) n), 開いた写真帳の写真(Sub() 画面.CMSフォルダ_写真帳サブ含まず.PerformClick()).OrderBy(Function(n) n))
         設定.Default.新アルバムパスツリー = New List(Of String) From {フォルダ}
         Assert.Equal({"無.jpg", "緑.jpg", "赤.jpg", "下.jpg"}.OrderBy(Function(n) n), 開いた写真帳の写真(Sub() 画面.CMSフォルダ_写真帳サブ含む.PerformClick()).OrderBy(Function(n) n))
+        ' アルバムの中のフォルダからも
+        右クリックしたことにする(Path.Combine(フォルダ, "下"))
+        Assert.Equal({"下.jpg"}, 開いた写真帳の写真(Sub() 画面.CMSフォルダ_写真帳サブ含む.PerformClick()))
         設定.Default.新アルバムパスツリー.Remove(フォルダ)
     End Sub
 

@@ -101,6 +101,26 @@ Public Class 出力Tests
     End Sub
 
     <Fact>
+    Public Sub 保存先を選んだことがなくても出力フォルダにアルバム名で書かれる()
+        ' 保存先の画面をそのまま OK にすると、今のフォルダの中に出力フォルダができる
+        Dim 作業 As String = Path.Combine(保存先, "初めて")
+        Directory.CreateDirectory(作業)
+        Dim 元のフォルダ As String = Environment.CurrentDirectory
+        Environment.CurrentDirectory = 作業
+        設定.Default.前回保存先 = ""
+        Try
+            Using New ダイアログに答える()
+                Call New 新エクセル出力クラス().全体出力(New List(Of 写真帳要素クラス) From {写真帳}, New アルバム型 With {.アルバムタイトル = "工事X"})
+            End Using
+        Finally
+            Environment.CurrentDirectory = 元のフォルダ
+        End Try
+        Dim 出力 As String = Path.Combine(作業, "PictExp電子納品-" & Date.Now.ToString("yyyy年MM月dd日") & "出力", "工事X")
+        Assert.Single(Directory.GetFiles(出力, "001-*"))
+        Assert.Single(Directory.GetDirectories(作業))
+    End Sub
+
+    <Fact>
     Public Sub 選んだ写真をカタログに並べるとPDFとエクセルに写真が入る()
         Using New ダイアログに答える()
             保存先にする("PDF") : Call New PDF出力クラス().PDFカタログ出力(写真帳.fileフルパスlist)
