@@ -316,7 +316,7 @@ Partial Public Class FmMain
         オンオフ切替_隠しファイル()
 
     End Sub
-    Private Sub CH複数選択モード_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub CH複数選択モード_MouseDown(sender As Object, e As EventArgs) Handles 設定ファイル選択モードToolStripMenuItem.Click
         オンオフ切替_複数選択モード()
     End Sub
 

@@ -789,7 +789,7 @@ Partial Class FmMain
         '
         Me.通知バー2.BackColor = System.Drawing.SystemColors.Control
         Me.通知バー2.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.通知バー2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.通知バーのラベル２})
+        Me.通知バー2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.通知バーのラベル２, Me.通知バーのバー２})
         Me.通知バー2.Location = New System.Drawing.Point(69, 389)
         Me.通知バー2.Name = "通知バー2"
         Me.通知バー2.Size = New System.Drawing.Size(914, 58)

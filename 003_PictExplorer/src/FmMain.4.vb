@@ -385,6 +385,7 @@ Partial Public Class FmMain
             Exit Sub
         Else
             無効化()
+            モジュール宣言用.モジュール宣言用_処理中断 = False
 
             プログレスバー.Maximum = lst.Count + 1
             プログレスバー.Minimum = 0
@@ -587,6 +588,10 @@ Partial Public Class FmMain
     Private Sub ToolStripButton26_Click(sender As Object, e As EventArgs) Handles サイズBTNのピッタリ小３.Click
         写真をウインドウ幅に合わす(3)
 
+    End Sub
+
+    Private Sub サイズBTNのピッタリ小４_Click(sender As Object, e As EventArgs) Handles サイズBTNのピッタリ小４.Click
+        写真をウインドウ幅に合わす(4)
     End Sub
 
     Private Sub ToolStripMenuItem13_Click_2(sender As Object, e As EventArgs) Handles ToolStripMenuItem13.Click

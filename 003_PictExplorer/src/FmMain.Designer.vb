@@ -393,6 +393,7 @@ Partial Class FmMain
         Me.周囲Lb上 = New System.Windows.Forms.Label()
         Me.通知バー2 = New System.Windows.Forms.ToolStrip()
         Me.通知バーのラベル２ = New System.Windows.Forms.ToolStripLabel()
+        Me.通知バーのバー２ = New System.Windows.Forms.ToolStripProgressBar()
         Me.上バーTS編集 = New System.Windows.Forms.ToolStrip()
         Me.編集バーBTN20開閉 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripSeparator87 = New System.Windows.Forms.ToolStripSeparator()

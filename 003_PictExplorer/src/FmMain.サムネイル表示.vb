@@ -16,8 +16,6 @@ Partial Public Class FmMain
     ''' </summary>
     Private Const サム間隔 As Integer = 6
 
-    Private 詳細表示ToolTip As New ToolTip
-
     ''' <summary>
     ''' 写真だけ：文字欄を隠してタイルを写真の幅にする　詳細表示：写真にファイル名・日時・大きさを出す
     ''' </summary>
@@ -28,7 +26,8 @@ Partial Public Class FmMain
             タイル.Width = タイル.LB1.Right + タイル.LB1.Left
         ElseIf サム表示内容 = 4 AndAlso IO.File.Exists(タイル.Fパス) Then
             Dim 情報 As New IO.FileInfo(タイル.Fパス)
-            詳細表示ToolTip.SetToolTip(タイル.LB1, 情報.Name & vbCrLf & 情報.LastWriteTime.ToString("yyyy/MM/dd HH:mm") & vbCrLf & (情報.Length \ 1024) & " KB")
+            タイル.LB1.Controls.Add(New Label With {.Dock = DockStyle.Bottom, .AutoSize = True, .BackColor = Color.White,
+                                    .Text = 情報.Name & vbCrLf & 情報.LastWriteTime.ToString("yyyy/MM/dd HH:mm") & vbCrLf & (情報.Length \ 1024) & " KB"})
         End If
     End Sub
 #End Region
@@ -84,7 +83,7 @@ Partial Public Class FmMain
         If プラ_メインタイルズ IsNot Nothing AndAlso プラ_メインタイルズ.Count > 0 Then
             Return プラ_メインタイルズ(0).Width - プラ_メインタイルズ(0).LB1.Width
         End If
-        Using 見本 As New MiniPict
+        Using 見本 As New MiniPict With {.親フォーム = 1}
             見本.コントロール配置(7, サム基準サイズ1)
             Return 見本.Width - 見本.LB1.Width
         End Using
@@ -109,6 +108,14 @@ Partial Public Class FmMain
     ''' </summary>
     Private Sub サムネイルの表示内容を変える(表示内容 As Integer)
         サム表示内容 = 表示内容
+        PictLoad(設定.Default.dir現在)
+    End Sub
+
+    ''' <summary>
+    ''' 写真の向きの情報で回して表示する（出力と印刷も同じ設定を見る）
+    ''' </summary>
+    Private Sub T自動回転_Click(sender As Object, e As EventArgs) Handles T自動回転.Click
+        設定.Default.自動回転 = Not 設定.Default.自動回転
         PictLoad(設定.Default.dir現在)
     End Sub
 

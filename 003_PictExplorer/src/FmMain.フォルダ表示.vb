@@ -72,13 +72,27 @@ Partial Public Class FmMain
         表示更新メニューボタン更新()
         Cursor.Current = Cursors.Default
 
-        'サムネイルと文字は後から（別のフォルダを開いたらやめる）
-        プラ_メインタイルズ.低画質サムネイルに更新(今回)
+        'サムネイルと文字は後から（別のフォルダを開いたらやめる）。進み具合は Timer1 が通知バー2に出す
+        SyncLock 変数のロックに必要なダミーオブジェクト時間
+            進捗状況通知用変数 = 0
+            進捗状況通知用分母 = プラ_サムネイルのカタログ要素.写真順配列.Count * 2
+        End SyncLock
+        Timer1.Start()
+        Dim 一枚進める As Action = Sub()
+                                  SyncLock 変数のロックに必要なダミーオブジェクト時間
+                                      進捗状況通知用変数 += 1
+                                  End SyncLock
+                              End Sub
+        プラ_メインタイルズ.低画質サムネイルに更新(今回, 一枚進める)
         プラ_メインタイルズ.図形読込(今回)
         プラ_メインタイルズ.写真の情報を更新(今回)
         プラ_メインタイルズ.豆図読込(今回)
-        プラ_メインタイルズ.高画質サムネイルに更新(今回)
-        If 今回 = モジュ_重複実行チェック用時間文字列 Then モジュ_重複実行チェック用時間文字列 = ""
+        プラ_メインタイルズ.高画質サムネイルに更新(今回, 一枚進める)
+        If 今回 = モジュ_重複実行チェック用時間文字列 Then
+            モジュ_重複実行チェック用時間文字列 = ""
+            Timer1.Stop()
+            通知バー2.Visible = False
+        End If
     End Sub
 
     ''' <summary>
@@ -177,10 +191,11 @@ Partial Public Class FmMain
 
 #Region "タイルの操作"
     ''' <summary>
-    ''' Ctrl（または複数選択モード）は切り替え、Shift は範囲、それ以外はそのタイルだけ選択
+    ''' 左ボタンだけ：Ctrl（または複数選択モード）は切り替え、Shift は範囲、それ以外はそのタイルだけ選択
     ''' </summary>
     Private Sub タイルクリック(sender As Object, e As MouseEventArgs)
         mouseDownPoint = Point.Empty
+        If e.Button <> MouseButtons.Left Then Exit Sub
         Dim タイル As MiniPict = CType(sender, MiniPict)
         Dim 切り替え As Boolean = (Control.ModifierKeys And Keys.Control) = Keys.Control Or 設定.Default.複数選択モード
         If (Control.ModifierKeys And Keys.Shift) = Keys.Shift Then
@@ -303,6 +318,7 @@ Partial Public Class FmMain
         Chツリー展開.Checked = 設定.Default.ドラッグオーバーでツリー反応する
         Chコピペ上書き.Checked = モジュ_コピペ追記する
         設定ファイル選択モードToolStripMenuItem.Checked = 設定.Default.複数選択モード
+        T自動回転.Checked = 設定.Default.自動回転
         TSBヒント設定作らない.Visible = 設定.Default.設定ファイルを生成しない
 
         Select Case 設定.Default.コメント記録方式

@@ -11,7 +11,7 @@ Public Class MiniPict
     ''' <summary>
     ''' 呼び出し元の画面　1:フォルダ画面　2:写真帳画面
     ''' </summary>
-    Public 親フォーム As Integer = 1
+    Public 親フォーム As Integer = 2
     ''' <summary>
     ''' True:写真ファイルのタイル　False:フォルダのタイル
     ''' </summary>
@@ -44,12 +44,12 @@ Public Class MiniPict
 
     ''' <summary>
     ''' 引配置が 8 なら文字欄が左で写真が右、それ以外（7）は写真が左で文字欄が右。
-    ''' 引写真幅は写真の横幅で、高さはその 3/4。文字欄の幅とタイトル欄の高さは設定から取る。
+    ''' 引写真幅は写真の横幅で、高さはその 3/4。文字欄の幅とタイトル欄の高さは設定から取る（フォルダ画面はミニの値）。
     ''' </summary>
     Public Sub コントロール配置(引配置 As Double, 引写真幅 As Integer)
         Dim 写真高さ As Integer = 引写真幅 * 3 \ 4
-        Dim 文字幅 As Integer = 設定.Default.setコメント幅
-        Dim タイトル高さ As Integer = 設定.Default.setコメント高
+        Dim 文字幅 As Integer = If(親フォーム = 1, 設定.Default.setコメント幅ミニ, 設定.Default.setコメント幅)
+        Dim タイトル高さ As Integer = If(親フォーム = 1, 設定.Default.setコメント高ミニ, 設定.Default.setコメント高)
 
         Dim 写真左 As Integer = 隙間
         Dim 文字左 As Integer = 隙間 + 引写真幅 + 隙間

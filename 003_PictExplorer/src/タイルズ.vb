@@ -130,18 +130,23 @@ Public Class タイルズ
         Next
     End Sub
 
-    Public Sub 低画質サムネイルに更新(ByVal 引時間 As String)
+    ''' <summary>
+    ''' 引一枚読んだら：一枚ごとに呼ぶ（進み具合の通知）
+    ''' </summary>
+    Public Sub 低画質サムネイルに更新(ByVal 引時間 As String, Optional ByVal 引一枚読んだら As Action = Nothing)
         For Each タイル As MiniPict In 写真のタイル()
             If 中断します(引時間) Then Exit Sub
             タイル.低画質サムネイル読込()
+            If 引一枚読んだら IsNot Nothing Then 引一枚読んだら()
             Application.DoEvents()
         Next
     End Sub
 
-    Public Sub 高画質サムネイルに更新(ByVal 引時間 As String)
+    Public Sub 高画質サムネイルに更新(ByVal 引時間 As String, Optional ByVal 引一枚読んだら As Action = Nothing)
         For Each タイル As MiniPict In 写真のタイル()
             If 中断します(引時間) Then Exit Sub
             タイル.高画質サムネイル読込()
+            If 引一枚読んだら IsNot Nothing Then 引一枚読んだら()
             Application.DoEvents()
         Next
     End Sub

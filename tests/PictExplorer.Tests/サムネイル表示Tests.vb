@@ -105,6 +105,40 @@ Public Class サムネイル表示Tests
         Assert.True(上(2) > 上(1))
     End Sub
 
+    Private Sub クリック(タイル As MiniPict, ボタン As MouseButtons)
+        GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).
+            Invoke(タイル.LB1, {New MouseEventArgs(ボタン, 1, 5, 5, 0)})
+    End Sub
+
+    <Fact>
+    Public Sub 右クリックは選択を残し複数選択モードでは左クリックで選び足す()
+        設定.Default.複数選択モード = False
+        Dim パスズ = 写真を置く(0, 0, 0)
+        Dim タイル = 写真のタイル()
+        クリック(タイル(0), MouseButtons.Left)
+        タイル(1).タイル選択()
+        クリック(タイル(1), MouseButtons.Right)
+        Assert.Equal({パスズ(0), パスズ(1)}, 選択中())
+
+        画面.設定ファイル選択モードToolStripMenuItem.PerformClick()
+        Assert.True(画面.設定ファイル選択モードToolStripMenuItem.Checked)
+        だけ選択("")
+        クリック(タイル(0), MouseButtons.Left)
+        クリック(タイル(2), MouseButtons.Left)
+        Assert.Equal({パスズ(0), パスズ(2)}, 選択中())
+        画面.設定ファイル選択モードToolStripMenuItem.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub 自動回転ボタンで設定が切り替わる()
+        設定.Default.自動回転 = False
+        画面.T自動回転.PerformClick()
+        Assert.True(設定.Default.自動回転)
+        Assert.True(画面.T自動回転.Checked)
+        画面.T自動回転.PerformClick()
+        Assert.False(設定.Default.自動回転)
+    End Sub
+
     <Fact>
     Public Sub 目印で選択するとその目印の写真だけが選ばれる()
         Dim パスズ = 写真を置く(1, 2, 0, 1, 0)
@@ -140,6 +174,8 @@ Public Class サムネイル表示Tests
         Assert.Equal("足場組立", モジュール宣言用.モジュ_コピペ文字列タイトル)
         Assert.Equal("北側", モジュール宣言用.モジュ_コピペ文字列コメント)
 
+        ' 何も動いていないときの中止は、後の貼り付けを止めない
+        画面.中止ボタン.PerformClick()
         だけ選択(パスズ(1))
         キーを押す(Keys.Control Or Keys.W)
         だけ選択(パスズ(2))
