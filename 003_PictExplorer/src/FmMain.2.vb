@@ -919,9 +919,9 @@ Partial Public Class FmMain
     End Sub
 
     Private Sub CMSアル_新規フォルダBTN_Click(sender As Object, e As EventArgs) Handles CMSアル_新規フォルダBTN.Click
-        ' The new folder is created under the tile that opened the context menu, not under the
+        ' The new folder is created in the right-clicked album tree node's folder, not under the
         ' current folder.
-        Dim 現在URL = プラ_CMS呼び出しタイル.Fパス
+        Dim 現在URL = 右クリックのフォルダパス()
 
         複数フォルダ新規作成ダイアログ呼び出し(現在URL)
 

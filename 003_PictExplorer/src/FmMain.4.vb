@@ -519,7 +519,7 @@ Partial Public Class FmMain
 
     End Sub
 
-    Private Sub エクセル保存のひな形ファイル編集ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles エクセル保存のひな形ファイル編集ToolStripMenuItem.Click
+    Private Sub エクセル保存のひな形ファイル編集ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles エクセル保存のひな形ファイル編集ToolStripMenuItem.Click, エクセルのひな形ファイルToolStripMenuItem.Click
         標準.呼出コマンドエクセルひな形フォーム()
 
     End Sub

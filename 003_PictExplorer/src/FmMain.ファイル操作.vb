@@ -171,7 +171,7 @@ Partial Public Class FmMain
         If フォルダを移した Then TV更新()
     End Sub
 
-    Private Sub 選択中の削除_Click(sender As Object, e As EventArgs) Handles ファイルを削除ToolStripMenuItem.Click, メインバーBTNの５削除.Click
+    Private Sub 選択中の削除_Click(sender As Object, e As EventArgs) Handles ファイルを削除ToolStripMenuItem.Click, メインバーBTNの５削除.Click, 削除ToolStripMenuItem.Click
         Dim リスト As List(Of String) = 選択中のパスリスト()
         If リスト.Count = 0 Then
             MsgBox("削除する写真やフォルダを選択してください")

@@ -13,6 +13,8 @@ Partial Public Class FmMain
         End If
 
         標準.設定初期化()
+        '表示中のフォルダはそのまま（なくなっていれば起動時と同じアプリフォルダ）
+        設定.Default.dir現在 = If(判定_フォルダは存在します(プラ_表示中フォルダ), プラ_表示中フォルダ, モジュ_マイドキュ内アプリフォルダ)
 
         表示モード反映()
         TV更新()
@@ -58,6 +60,15 @@ Partial Public Class FmMain
     Private Sub Ｓｔｅｐ３ライセンスキーの入力ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Ｓｔｅｐ３ライセンスキーの入力ToolStripMenuItem.Click
         Dim dlg As New ライセンスキー入力フォーム
         dlg.ShowDialog()
+        ライセンス表示更新()
+    End Sub
+
+    ''' <summary>
+    ''' 今の版（モジュール宣言用_LcVer）を状態バーに出す
+    ''' </summary>
+    Public Sub ライセンス表示更新()
+        TB無料か製品か.Text = DsoModel.LcName(モジュール宣言用_LcVer)
+        ライセンスBOX.Text = If(モジュール宣言用_LcVer > 0, "登録済", "未登録")
     End Sub
 
     Private Sub 発行ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 発行ToolStripMenuItem.Click

@@ -33,6 +33,13 @@ Partial Public Class FmMain
         必要ファイルの有無確認()
         初回実行設定.Default.起動回数 += 1
 
+        '登録したライセンスキー（版を決めるのは DsoModel.LcCh だけ。通らなければ無料版のまま）
+        If IO.File.Exists(パス取得マイドキュ内ライセンスキーファイル()) Then
+            Dim 版 As Integer = ライセンスキー入力フォーム.キーの版(IO.File.ReadAllText(パス取得マイドキュ内ライセンスキーファイル()))
+            If 版 > 0 Then モジュール宣言用_LcVer = 版
+        End If
+        ライセンス表示更新()
+
         '起動時の案内：データ保存オフの警告、初回はツリーから開く案内
         L初期警告上.Visible = 設定.Default.設定ファイルを生成しない
         PN起動時.Visible = 設定.Default.設定ファイルを生成しない Or モジュ_フォルダがない_初回起動です

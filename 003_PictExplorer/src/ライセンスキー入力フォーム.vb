@@ -16,21 +16,28 @@ Public Class ライセンスキー入力フォーム
     ''' 通らなければ -1 を返し、版はそのまま
     ''' </summary>
     Friend Function キーを登録する(キー As String) As Integer
-        Dim 結果 As Integer
-        Try
-            結果 = DsoModel.LcCh(キー)
-        Catch ex As Exception
-            'キーの計算に要るファイル（hashtable.dll, Uninstall.exe）が読めないときも通らない
-            結果 = -1
-        End Try
-
+        Dim 結果 As Integer = キーの版(キー)
         If 結果 > 0 Then
             モジュール宣言用_LcVer = 結果
+            '次の起動でも DsoModel.LcCh で確かめ直す
+            IO.File.WriteAllText(標準.パス取得マイドキュ内ライセンスキーファイル(), キー)
             LB結果.Text = DsoModel.LcName(結果) & " で登録しました"
         Else
             LB結果.Text = "ライセンスキーが違います" & vbCrLf & "現在：" & DsoModel.LcName(モジュール宣言用_LcVer)
         End If
         Return 結果
+    End Function
+
+    ''' <summary>
+    ''' DsoModel.LcCh の版（1:Standard 2:Professional）。通らなければ -1
+    ''' </summary>
+    Friend Shared Function キーの版(キー As String) As Integer
+        Try
+            Return DsoModel.LcCh(キー)
+        Catch ex As Exception
+            'キーの計算に要るファイル（hashtable.dll, Uninstall.exe）が読めないときも通らない
+            Return -1
+        End Try
     End Function
 
 End Class

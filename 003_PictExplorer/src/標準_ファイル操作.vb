@@ -134,9 +134,9 @@ Partial Module 標準
         If Not 判定_フォルダは存在します(フォルダ) Then Return 0
         Dim まとめた数 As Integer = 0
         For Each 子フォルダ As String In Directory.GetDirectories(フォルダ)
-            Dim 日付 As Match = Regex.Match(Path.GetFileName(子フォルダ), "^(\d{4})[年\-_.]?(\d{1,2})[月\-_.]?(\d{1,2})")
+            Dim 日付 As Match = Regex.Match(Path.GetFileName(子フォルダ), "^(\d{4})(?:[年\-_.](\d{1,2})[月\-_.]|(\d{2}))(\d{1,2})")
             If Not 日付.Success Then Continue For
-            Dim 月 As Integer = CInt(日付.Groups(2).Value)
+            Dim 月 As Integer = CInt(日付.Groups(2).Value & 日付.Groups(3).Value)
             If 月 < 1 OrElse 月 > 12 Then Continue For
 
             Dim 月フォルダ As String = Path.Combine(フォルダ, 日付.Groups(1).Value & "年" & 月.ToString("00") & "月")

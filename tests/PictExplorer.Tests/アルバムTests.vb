@@ -161,6 +161,17 @@ Public Class アルバムTests
     End Sub
 
     <Fact>
+    Public Sub アルバムツリーの新規フォルダは右クリックしたノードのフォルダにできる()
+        設定.Default.新アルバムパスツリー = New List(Of String) From {フォルダ}
+        画面.EV1.アルバムツリー表示()
+        GetType(FmMain).GetField("プラ_CMS呼び出しノード", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(画面, 画面.EV1.Nodes(0))
+        Using New ダイアログに答える()
+            画面.CMSアル_新規フォルダBTN.PerformClick()
+        End Using
+        Assert.True(Directory.Exists(Path.Combine(フォルダ, "新しいフォルダ")))
+    End Sub
+
+    <Fact>
     Public Sub 新しいアルバムは本棚に並びアルバム画面で開ける()
         Dim アルバムフォルダ As String = Path.Combine(フォルダ, "工事A")
         Dim 写真帳フォルダ As String = Path.Combine(アルバムフォルダ, "01着工前")

@@ -151,17 +151,19 @@ Public Class ファイル操作Tests
 
     <Fact>
     Public Sub 日付のフォルダを月ごとのフォルダにまとめる()
-        For Each 名前 As String In {"2024年05月03日", "2024-05-20 基礎", "20240601", "メモ", "2024年13月01日"}
+        For Each 名前 As String In {"2024年05月03日", "2024-05-20 基礎", "20240601", "2024年12月3日", "メモ", "2024年13月01日"}
             Directory.CreateDirectory(Path.Combine(フォルダ, 名前))
         Next
 
-        Assert.Equal(3, 標準.コマンドフォルダまとめる月単位(フォルダ))
+        Assert.Equal(4, 標準.コマンドフォルダまとめる月単位(フォルダ))
 
-        Assert.Equal({"2024年05月", "2024年06月", "2024年13月01日", "メモ"}, Directory.GetDirectories(フォルダ).Select(Function(p) Path.GetFileName(p)).OrderBy(Function(n) n, StringComparer.Ordinal))
+        Assert.Equal({"2024年05月", "2024年06月", "2024年12月", "2024年13月01日", "メモ"}, Directory.GetDirectories(フォルダ).Select(Function(p) Path.GetFileName(p)).OrderBy(Function(n) n, StringComparer.Ordinal))
         Assert.True(Directory.Exists(Path.Combine(フォルダ, "2024年05月", "2024年05月03日")))
         Assert.True(Directory.Exists(Path.Combine(フォルダ, "2024年05月", "2024-05-20 基礎")))
         Assert.True(Directory.Exists(Path.Combine(フォルダ, "2024年06月", "20240601")))
+        ' 二度目は月のフォルダ（2024年12月）を日付と読まない
         Assert.Equal(0, 標準.コマンドフォルダまとめる月単位(フォルダ))
+        Assert.True(Directory.Exists(Path.Combine(フォルダ, "2024年12月", "2024年12月3日")))
     End Sub
 
     <Fact>

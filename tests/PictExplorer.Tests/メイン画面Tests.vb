@@ -70,6 +70,28 @@ Public Class メイン画面Tests
     End Sub
 
     <Fact>
+    Public Sub 保存された違うキーでは無料版で始まり状態バーにそう出る()
+        File.WriteAllText(標準.パス取得マイドキュ内ライセンスキーファイル(), "KEY=11111111-22222222-33333333-44444444-55555555-66666666")
+        Dim 開いた As FmMain = メイン画面を開く()
+
+        Assert.Equal(0, モジュール宣言用.モジュール宣言用_LcVer)
+        Assert.Equal("Free Edition", 開いた.TB無料か製品か.Text)
+        Assert.Equal("未登録", 開いた.ライセンスBOX.Text)
+    End Sub
+
+    <Fact>
+    Public Sub 設定を初期化しても表示中のフォルダを表示できる()
+        Dim 開いた As FmMain = メイン画面を開く()
+        開いた.PictLoad(現場)
+        Using New ダイアログに答える()
+            開いた.コマンド設定初期化()
+            開いた.最新の情報に更新()
+        End Using
+        Assert.Equal(現場, 設定.Default.dir現在)
+        Assert.Equal({"a.jpg", "b.jpg", "c.jpg"}, タイルの名前(開いた))
+    End Sub
+
+    <Fact>
     Public Sub PictLoadは写真を保存された順にタイルにする()
         Dim 順 As New フォルダ順配列クラス
         順.読込(現場, True)

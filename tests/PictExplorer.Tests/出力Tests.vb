@@ -244,39 +244,4 @@ Public Class 出力Tests
         Return False
     End Function
 
-    ''' <summary>
-    ''' 開いているモーダルの画面に、OK_Button・既定のボタン（OK、はい）を押して答える。
-    ''' エクセルカタログの条件は配置（CH1～CH5）を選ばないと閉じないので、未選択なら 4 枚（CH3）にする
-    ''' </summary>
-    Private NotInheritable Class ダイアログに答える
-        Implements IDisposable
-
-        Private ReadOnly タイマー As New Timer With {.Interval = 300}
-
-        Public Sub New()
-            AddHandler タイマー.Tick, AddressOf 答える
-            タイマー.Start()
-        End Sub
-
-        Private Sub 答える(sender As Object, e As EventArgs)
-            For Each 画面 As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                If Not 画面.Modal Then Continue For
-                Dim 配置 As CheckBox = TryCast(画面.Controls.Find("CH3", True).FirstOrDefault(), CheckBox)
-                If 配置 IsNot Nothing AndAlso Not 画面.Controls.Find("CH1", True).Concat(画面.Controls.Find("CH2", True)).Concat(画面.Controls.Find("CH4", True)).Concat(画面.Controls.Find("CH5", True)).Any(Function(c) DirectCast(c, CheckBox).Checked) Then 配置.Checked = True
-                Dim OK As Control = 画面.Controls.Find("OK_Button", True).FirstOrDefault()
-                If OK IsNot Nothing Then
-                    DirectCast(OK, Button).PerformClick()
-                ElseIf 画面.AcceptButton IsNot Nothing Then
-                    画面.AcceptButton.PerformClick()
-                Else
-                    画面.DialogResult = DialogResult.OK
-                End If
-            Next
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            タイマー.Dispose()
-        End Sub
-    End Class
-
 End Class

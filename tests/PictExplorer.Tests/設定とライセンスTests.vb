@@ -31,6 +31,7 @@ Public Class 設定とライセンスTests
         Assert.Equal(0, モジュール宣言用.モジュール宣言用_LcVer)
         Assert.Contains("ライセンスキーが違います", 入力.LB結果.Text)
         Assert.Contains("Free Edition", 入力.LB結果.Text)
+        Assert.False(File.Exists(標準.パス取得マイドキュ内ライセンスキーファイル()))
     End Sub
 
     <Fact>
