@@ -1,6 +1,6 @@
 ' Shell32（Microsoft Shell Controls And Automation の COM）の代わり。
 ' ここでは COM が使えないので、プログラムが呼ぶメンバーだけを書いたもの。
-' ファイルの詳細プロパティ（タイトル・作成者・コメント・件名）は JPEG の EXIF にある XP タグから読む。
+' ファイルの詳細プロパティ（タイトル・作成者・コメント）は JPEG の EXIF にある XP タグから読む。
 Namespace Shell32
 
     Public Class ShellClass
@@ -25,12 +25,11 @@ Namespace Shell32
     Public Class FolderItem2
         Private ReadOnly ファイルパス As String
 
-        'プロパティ名（正式名と {FMTID} PID の形）→ EXIF の XP タグ番号（UTF-16 の文字列）
+        '呼ばれるプロパティ（{FMTID} PID の形：2 タイトル、4 作成者、6 コメント）→ EXIF の XP タグ番号（UTF-16 の文字列）
         Private Shared ReadOnly タグ番号 As New Dictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase) From {
-            {"System.Title", &H9C9B}, {"{F29F85E0-4FF9-1068-AB91-08002B27B3D9} 2", &H9C9B},
-            {"System.Author", &H9C9D}, {"{F29F85E0-4FF9-1068-AB91-08002B27B3D9} 4", &H9C9D},
-            {"System.Comment", &H9C9C}, {"{F29F85E0-4FF9-1068-AB91-08002B27B3D9} 6", &H9C9C},
-            {"System.Subject", &H9C9F}}
+            {"{F29F85E0-4FF9-1068-AB91-08002B27B3D9} 2", &H9C9B},
+            {"{F29F85E0-4FF9-1068-AB91-08002B27B3D9} 4", &H9C9D},
+            {"{F29F85E0-4FF9-1068-AB91-08002B27B3D9} 6", &H9C9C}}
 
         Friend Sub New(ByVal 引ファイルパス As String)
             ファイルパス = 引ファイルパス

@@ -419,8 +419,7 @@ Partial Public Class FmMain
             End If
 
             Dim SearchUrl = "https://www.google.co.jp/search?ie=UTF-8&q=" & str
-            ' Process.Start hands the URL to the default browser. If it throws, the PDF guide
-            ' below is not reached.
+            ' The URL goes to the default browser.
             標準.デスクトップで開く(SearchUrl)
         End If
 
@@ -452,7 +451,6 @@ Partial Public Class FmMain
             End If
 
             Dim pageUrl = "https://www.google.co.jp/search?ie=UTF-8&q=" & str
-            ' If Process.Start throws here, the PDF guide step is skipped.
             標準.デスクトップで開く(pageUrl)
 
         End If

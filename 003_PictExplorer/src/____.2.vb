@@ -911,9 +911,34 @@ msg
                 System.Text.Encoding.ASCII.GetBytes(postData)
 
 
-            'データをPOST送信する
+            'HttpWebRequestの作成
+            Dim objRequest As System.Net.HttpWebRequest =
+                CType(System.Net.WebRequest.Create(URI),
+                      System.Net.HttpWebRequest)
+
+            'メソッドにPOSTを指定
+            objRequest.ProtocolVersion = System.Net.HttpVersion.Version10
+            objRequest.Method = "POST"
+
+            'ContentTypeを"application/x-www-form-urlencoded"にする
+            objRequest.ContentType = "application/x-www-form-urlencoded"
+            'POST送信するデータの長さを指定
+            objRequest.ContentLength = byteDatas.Length
+
+            'データをPOST送信するためのStreamを取得
             Try
-                請求を送信する(URI, byteDatas)
+                ' The Or keeps the protocols already enabled. This must run before
+                ' GetRequestStream, which opens the connection.
+                System.Net.ServicePointManager.SecurityProtocol =
+    System.Net.ServicePointManager.SecurityProtocol Or
+    System.Net.SecurityProtocolType.Tls12
+                Dim reqStream As IO.Stream =
+                    objRequest.GetRequestStream()
+                '送信するデータを書き込む
+                reqStream.Write(byteDatas, 0, byteDatas.Length)
+                reqStream.Close()
+                'サーバの返事（断られたら失敗へ）
+                objRequest.GetResponse().Close()
 
                 ' R6ベク and R8固定 already opened their text file. Only the other methods open the
                 ' HTML page here.
@@ -940,38 +965,6 @@ msg
             MsgBox("「実行時にセキュリティエラーになる場合」を押してください")
             有効化()
         End Try
-    End Sub
-
-    ''' <summary>
-    ''' 請求をPOSTする。サーバが断ったとき（HTTPエラー）や通信できないときは例外になる
-    ''' </summary>
-    Friend Shared Sub 請求を送信する(ByVal URI As String, ByVal byteDatas As Byte())
-        'HttpWebRequestの作成
-        Dim objRequest As System.Net.HttpWebRequest =
-            CType(System.Net.WebRequest.Create(URI),
-                  System.Net.HttpWebRequest)
-
-        'メソッドにPOSTを指定
-        objRequest.ProtocolVersion = System.Net.HttpVersion.Version10
-        objRequest.Method = "POST"
-
-        'ContentTypeを"application/x-www-form-urlencoded"にする
-        objRequest.ContentType = "application/x-www-form-urlencoded"
-        'POST送信するデータの長さを指定
-        objRequest.ContentLength = byteDatas.Length
-
-        ' The Or keeps the protocols already enabled. This must run before
-        ' GetRequestStream, which opens the connection.
-        System.Net.ServicePointManager.SecurityProtocol =
-System.Net.ServicePointManager.SecurityProtocol Or
-System.Net.SecurityProtocolType.Tls12
-        Dim reqStream As IO.Stream =
-            objRequest.GetRequestStream()
-        '送信するデータを書き込む
-        reqStream.Write(byteDatas, 0, byteDatas.Length)
-        reqStream.Close()
-        'サーバの返事（断られたら WebException）
-        objRequest.GetResponse().Close()
     End Sub
 #End Region
 #Region "入力項目チェック"

@@ -686,7 +686,7 @@ Friend NotInheritable Class 設定
         End Set
     End Property
 
-    'ライセンス請求の送り先（振込通知。このマシンのスタブ stubs/ライセンス請求サーバ.vb）
+    'ライセンス請求の送り先（振込通知）。このマシンを指す。請求はライセンスの仕組み（DsoModel）で止まり、キーは発行されない
     <Global.System.Configuration.UserScopedSettingAttribute(),  _
      Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/claim/")>  _
     Public Property ライセンス請求サーバ() As String

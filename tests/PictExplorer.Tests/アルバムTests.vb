@@ -25,14 +25,7 @@ Public Class アルバムTests
     ''' 起動ダイアログを出さないよう、自分のアプリフォルダ（FILE あり）と 確認19/31 を用意してメイン画面を開く
     ''' </summary>
     Public Sub New()
-        ' xunit はアセンブリを影コピーして動かすので、共有の FILE フォルダが exe の横にない（ないと起動処理が End する）
-        Dim 共有 As String = 標準.パス取得オールユーザーアプリフォルダ()
-        If Directory.Exists(共有) = False Then
-            Directory.CreateDirectory(共有)
-            For Each ファイル As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "FILE"))
-                File.Copy(ファイル, Path.Combine(共有, Path.GetFileName(ファイル)))
-            Next
-        End If
+        共有のFILEフォルダを用意する()
         Directory.CreateDirectory(フォルダ)
         モジュ_マイドキュ内アプリフォルダ = Path.Combine(一時, "アプリ")
         Directory.CreateDirectory(Path.Combine(モジュ_マイドキュ内アプリフォルダ, "FILE"))

@@ -18,14 +18,7 @@ Public Class サムネイル表示Tests
     Private ReadOnly 画面 As FmMain
 
     Public Sub New()
-        ' xunit は exe を影コピーで動かすので、共有の FILE フォルダを用意する（ないと起動処理が End する）
-        Dim 共有 As String = 標準.パス取得オールユーザーアプリフォルダ()
-        If Directory.Exists(共有) = False Then
-            Directory.CreateDirectory(共有)
-            For Each ファイル As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "FILE"))
-                File.Copy(ファイル, Path.Combine(共有, Path.GetFileName(ファイル)))
-            Next
-        End If
+        共有のFILEフォルダを用意する()
         モジュ_マイドキュ内アプリフォルダ = Path.Combine(一時, "アプリ")
         Directory.CreateDirectory(Path.Combine(モジュ_マイドキュ内アプリフォルダ, "FILE"))
         設定.Default.確認19 = True
@@ -52,16 +45,11 @@ Public Class サムネイル表示Tests
     ''' 写真を作り（目印は 0:なし 1:緑 2:赤）、フォルダを読み直す
     ''' </summary>
     Private Function 写真を置く(ParamArray 目印() As Integer) As List(Of String)
-        Dim パスズ As New List(Of String)
+        Dim パスズ = 写真を作る(フォルダ, 目印.Select(Function(m, i) "p" & i & ".jpg").ToArray())
         For i = 0 To 目印.Length - 1
-            Dim パス As String = Path.Combine(フォルダ, "p" & i & ".jpg")
-            Using 画像 As New Bitmap(64, 48)
-                画像.Save(パス, Imaging.ImageFormat.Jpeg)
-            End Using
-            Dim 情報 As New ファイルプロパティクラス(パス)
+            Dim 情報 As New ファイルプロパティクラス(パスズ(i))
             情報.yohi = 目印(i)
             情報.メモ保存("")
-            パスズ.Add(パス)
         Next
         画面.PictLoad(フォルダ)
         Return パスズ

@@ -6,6 +6,45 @@ Imports System.Windows.Forms
 ''' テストで使う小さな JPEG を作る
 ''' </summary>
 Friend Module テスト用写真
+    Friend Function 作業フォルダ() As String
+        Dim d = Path.Combine(Path.GetTempPath(), "pxt_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(d)
+        Return d
+    End Function
+
+    ''' <summary>
+    ''' xunit は exe を影コピーで動かすので、共有の FILE フォルダを用意する（ないと起動処理が End する）
+    ''' </summary>
+    Friend Sub 共有のFILEフォルダを用意する()
+        Dim 共有 As String = PictExplorer.標準.パス取得オールユーザーアプリフォルダ()
+        If Directory.Exists(共有) = False Then
+            Directory.CreateDirectory(共有)
+            For Each ファイル As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "FILE"))
+                File.Copy(ファイル, Path.Combine(共有, Path.GetFileName(ファイル)))
+            Next
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' 印刷して、PDF プリンタ（cups-pdf、~/PDF）が書き終えたファイルを返す
+    ''' </summary>
+    Friend Function 印刷したPDF(印刷 As Action) As String
+        Dim 出力先 As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim 前 As String() = If(Directory.Exists(出力先), Directory.GetFiles(出力先), {})
+        Using New ダイアログに答える()
+            印刷()
+        End Using
+
+        Dim 刷った As String = Nothing
+        For 待ち As Integer = 1 To 60
+            刷った = If(Directory.Exists(出力先), Directory.GetFiles(出力先).Except(前).FirstOrDefault(), Nothing)
+            If 刷った IsNot Nothing AndAlso New FileInfo(刷った).Length > 0 Then Exit For
+            Threading.Thread.Sleep(500)
+        Next
+        Threading.Thread.Sleep(1000)
+        Return 刷った
+    End Function
+
     Friend Function 写真を作る(引フォルダ As String, ParamArray 名前() As String) As List(Of String)
         Directory.CreateDirectory(引フォルダ)
         Dim パスズ As New List(Of String)

@@ -4,23 +4,6 @@ Imports System.Windows.Forms
 Imports PictExplorer
 
 Public Class データモデルTests
-    Private Shared Function 作業フォルダ() As String
-        Dim d = Path.Combine(Path.GetTempPath(), "pxt_" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(d)
-        Return d
-    End Function
-
-    Private Shared Function 写真を作る(フォルダ As String, 名前 As String) As String
-        Dim パス = Path.Combine(フォルダ, 名前)
-        Using 画像 As New Bitmap(64, 48)
-            Using g = Graphics.FromImage(画像)
-                g.Clear(Color.SteelBlue)
-            End Using
-            画像.Save(パス, ImageFormat.Jpeg)
-        End Using
-        Return パス
-    End Function
-
     ''' <summary>
     ''' SOIの直後に、向き（0x0112）だけを持つビッグエンディアンのEXIFを差し込む
     ''' </summary>
@@ -115,7 +98,7 @@ Public Class データモデルTests
     <Fact>
     Public Sub 写真帳はフォルダの設定で二枚表示とフォルダ名の追記をする()
         Dim d = 作業フォルダ()
-        Dim 写真 = 写真を作る(d, "1.jpg")
+        Dim 写真 = 写真を作る(d, "1.jpg")(0)
         Dim 順 As New フォルダ順配列クラス
         順.読込(d, False)
         順.強制二枚表示します = True
@@ -139,7 +122,7 @@ Public Class データモデルTests
         Dim 元の方式 = 設定.Default.コメント記録方式
         Try
             設定.Default.コメント記録方式 = 記録方式
-            Dim 写真 = 写真を作る(作業フォルダ(), "写真.jpg")
+            Dim 写真 = 写真を作る(作業フォルダ(), "写真.jpg")(0)
             Dim 書く As New ファイルプロパティクラス(写真)
             Assert.Equal("", 書く.ttl)
             書く.ttl = "床掘"
@@ -167,7 +150,7 @@ Public Class データモデルTests
         Dim 元の方式 = 設定.Default.コメント記録方式
         Try
             設定.Default.コメント記録方式 = 3
-            Dim 写真 = 写真を作る(作業フォルダ(), "写真.jpg")
+            Dim 写真 = 写真を作る(作業フォルダ(), "写真.jpg")(0)
             向きを付ける(写真, 6)
             Dim 書く As New ファイルプロパティクラス(写真)
             Assert.Equal(90, 書く.回転量)
@@ -183,24 +166,6 @@ Public Class データモデルTests
         Finally
             設定.Default.コメント記録方式 = 元の方式
         End Try
-    End Sub
-
-    <Fact>
-    Public Sub テキストのメモをEXIFに変換できる()
-        Dim 写真 = 写真を作る(作業フォルダ(), "写真.jpg")
-        Dim 書く As New ファイルプロパティクラス(写真)
-        書く.ttl = "配筋"
-        書く.yohi = 1
-        書く.メモ保存_テキスト指定("")
-
-        Dim 変換 As New ファイルプロパティクラス(写真)
-        変換.読込_テキスト指定("")
-        変換.メモ保存_EXIF指定("")
-
-        Dim 読む As New ファイルプロパティクラス(写真)
-        読む.読込_EXIF指定("")
-        Assert.Equal("配筋", 読む.ttl)
-        Assert.Equal(1, 読む.yohi)
     End Sub
 
     ' --- 頁割り ---

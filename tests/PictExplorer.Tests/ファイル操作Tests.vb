@@ -19,14 +19,7 @@ Public Class ファイル操作Tests
     Private 画面 As FmMain
 
     Public Sub New()
-        ' xunit は exe を影コピーで動かすので、共有の FILE フォルダを用意する（ないと起動処理が End する）
-        Dim 共有 As String = 標準.パス取得オールユーザーアプリフォルダ()
-        If Directory.Exists(共有) = False Then
-            Directory.CreateDirectory(共有)
-            For Each ファイル As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "FILE"))
-                File.Copy(ファイル, Path.Combine(共有, Path.GetFileName(ファイル)))
-            Next
-        End If
+        共有のFILEフォルダを用意する()
         モジュ_マイドキュ内アプリフォルダ = Path.Combine(一時, "アプリ")
         Directory.CreateDirectory(Path.Combine(モジュ_マイドキュ内アプリフォルダ, "FILE"))
         設定.Default.確認19 = True

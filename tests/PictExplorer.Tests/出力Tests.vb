@@ -140,19 +140,7 @@ Public Class 出力Tests
 
     <Fact>
     Public Sub 写真帳を印刷するとPDFプリンタに3枚ずつのページが出る()
-        Dim 出力先 As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Dim 前 As String() = If(Directory.Exists(出力先), Directory.GetFiles(出力先), {})
-        Using New ダイアログに答える()
-            Call New 印刷クラス().写真帳印刷_単写真帳(写真帳, 1)
-        End Using
-
-        Dim 刷った As String = Nothing
-        For 待ち As Integer = 1 To 60
-            刷った = If(Directory.Exists(出力先), Directory.GetFiles(出力先).Except(前).FirstOrDefault(), Nothing)
-            If 刷った IsNot Nothing AndAlso New FileInfo(刷った).Length > 0 Then Exit For
-            Threading.Thread.Sleep(500)
-        Next
-        Threading.Thread.Sleep(1000)
+        Dim 刷った As String = 印刷したPDF(Sub() Call New 印刷クラス().写真帳印刷_単写真帳(写真帳, 1))
         Dim 読む As New iTextSharp.text.pdf.PdfReader(刷った)
         Assert.Equal(2, 読む.NumberOfPages)
         Assert.True(PDFに画像がある(刷った))
@@ -160,20 +148,7 @@ Public Class 出力Tests
 
     <Fact>
     Public Sub 写真を並べて一覧印刷するとPDFプリンタに写真の入ったページが出る()
-        Dim 出力先 As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Dim 前 As String() = If(Directory.Exists(出力先), Directory.GetFiles(出力先), {})
-        Using New ダイアログに答える()
-            Call New 印刷クラス().カタログ印刷(写真帳.fileフルパスlist)
-        End Using
-
-        Dim 刷った As String = Nothing
-        For 待ち As Integer = 1 To 60
-            刷った = If(Directory.Exists(出力先), Directory.GetFiles(出力先).Except(前).FirstOrDefault(), Nothing)
-            If 刷った IsNot Nothing AndAlso New FileInfo(刷った).Length > 0 Then Exit For
-            Threading.Thread.Sleep(500)
-        Next
-        Threading.Thread.Sleep(1000)
-        Assert.True(PDFに画像がある(刷った))
+        Assert.True(PDFに画像がある(印刷したPDF(Sub() Call New 印刷クラス().カタログ印刷(写真帳.fileフルパスlist))))
     End Sub
 
     <Fact>

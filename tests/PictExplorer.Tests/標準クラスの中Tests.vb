@@ -3,12 +3,6 @@ Imports お試し標準クラス
 Public Class 標準クラスの中Tests
     Private ReadOnly 標準 As New 標準クラスの中
 
-    Private Shared Function 作業フォルダ() As String
-        Dim d = Path.Combine(Path.GetTempPath(), "pxt_" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(d)
-        Return d
-    End Function
-
     <Fact>
     Public Sub 並べ替えは挿入する文字列を挿入先の前に移す()
         Dim 元 As New List(Of String) From {"a", "b", "c", "d"}

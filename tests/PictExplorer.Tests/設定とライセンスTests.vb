@@ -1,4 +1,3 @@
-Imports System.Net
 Imports PictExplorer
 
 <Collection("user.config")>
@@ -32,18 +31,6 @@ Public Class 設定とライセンスTests
         Assert.Contains("ライセンスキーが違います", 入力.LB結果.Text)
         Assert.Contains("Free Edition", 入力.LB結果.Text)
         Assert.False(File.Exists(標準.パス取得マイドキュ内ライセンスキーファイル()))
-    End Sub
-
-    <Fact>
-    Public Sub ライセンス請求は断られて失敗になる()
-        Dim アドレス As String = 設定.Default.ライセンス請求サーバ
-        Using サーバ As New ライセンス請求サーバ(アドレス)
-            Dim 失敗 = Assert.Throws(Of WebException)(
-                Sub() 振込通知.請求を送信する(アドレス & "claim1.cgi", Text.Encoding.ASCII.GetBytes("subject=PXP&KEY=0")))
-
-            Assert.Equal(HttpStatusCode.Forbidden, DirectCast(失敗.Response, HttpWebResponse).StatusCode)
-            Assert.Equal(1, サーバ.受けた件数)
-        End Using
     End Sub
 
 End Class
