@@ -34,8 +34,9 @@ Partial Public Class FmMain
         初回実行設定.Default.起動回数 += 1
 
         '登録したライセンスキー（版を決めるのは DsoModel.LcCh だけ。通らなければ無料版のまま）
-        If IO.File.Exists(パス取得マイドキュ内ライセンスキーファイル()) Then
-            Dim 版 As Integer = ライセンスキー入力フォーム.キーの版(IO.File.ReadAllText(パス取得マイドキュ内ライセンスキーファイル()))
+        Dim キーファイル As String = パス取得マイドキュ内ライセンスキーファイル()
+        If IO.File.Exists(キーファイル) Then
+            Dim 版 As Integer = ライセンスキー入力フォーム.キーの版(IO.File.ReadAllText(キーファイル))
             If 版 > 0 Then モジュール宣言用_LcVer = 版
         End If
         ライセンス表示更新()
