@@ -337,7 +337,7 @@ Partial Module 標準
 
             If (パス.Contains(My.Resources.ゴミ箱フォルダの名称)) Then Continue For
 
-            If Not (パス.EndsWith("\")) Then パス = パス & "\"
+            If Not (パス.EndsWith(IO.Path.DirectorySeparatorChar)) Then パス = パス & IO.Path.DirectorySeparatorChar
 
             戻り.Add(パス)
 
@@ -411,12 +411,12 @@ Partial Module 標準
 
         Dim 階層ベースカウント = 階層取得_フォルダ階数取得_円の個数カウント(引フォルダパス) 'ここで資料パスと本棚パスの１の差が写真は０だったりする
 
-        ' All entries get a trailing backslash so they compare equal to the paths from the walk.
+        ' All entries get a trailing separator so they compare equal to the paths from the walk.
         ' List.Contains is case-sensitive and exact.
         Dim 本物の親のフルパスリスト = New List(Of String)
         For Each 内1 As String In 引アルバム型.パブ_親フォルダフルパスリスト
 
-            If Not (内1.EndsWith("\")) Then 内1 = 内1 & "\"
+            If Not (内1.EndsWith(IO.Path.DirectorySeparatorChar)) Then 内1 = 内1 & IO.Path.DirectorySeparatorChar
 
             本物の親のフルパスリスト.Add(内1)
 
@@ -460,10 +460,10 @@ Partial Module 標準
     Public Function 階層取得_フォルダ階数取得_円の個数カウント(引フォルダフルパス As String) As Integer
 
         Dim 文字列ベース = 引フォルダフルパス
-        If Not (文字列ベース.EndsWith("\")) Then 文字列ベース = 文字列ベース & "\"
+        If Not (文字列ベース.EndsWith(IO.Path.DirectorySeparatorChar)) Then 文字列ベース = 文字列ベース & IO.Path.DirectorySeparatorChar
 
-        ' Counts backslashes after forcing a trailing one, so C:\A\B and C:\A\B\ both give 3.
-        Return Len(文字列ベース) - Len(Replace(文字列ベース, "\", ""))
+        ' Counts separators after forcing a trailing one, so C:\A\B and C:\A\B\ both give 3.
+        Return Len(文字列ベース) - Len(Replace(文字列ベース, IO.Path.DirectorySeparatorChar, ""))
 
     End Function
 

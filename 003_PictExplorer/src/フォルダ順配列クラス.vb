@@ -114,7 +114,6 @@ Public Class フォルダ順配列クラス
     End Property
 
     Private Function サブフォルダのパス(ByVal 名 As String) As String
-        If フォルダパス.EndsWith("\") Then Return フォルダパス & 名
         Return Path.Combine(フォルダパス, 名)
     End Function
 

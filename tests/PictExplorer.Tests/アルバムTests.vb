@@ -189,7 +189,7 @@ Public Class アルバムTests
         アルバム画面.Show()
         Application.DoEvents()
         Assert.Equal("工事A", アルバム画面.Text)
-        Assert.Equal(写真帳フォルダ, アルバム画面.LV1.Items(0).SubItems(3).Text.TrimEnd("\"c))
+        Assert.Equal(写真帳フォルダ, アルバム画面.LV1.Items(0).SubItems(3).Text.TrimEnd("\"c, "/"c))
         アルバム画面.Close()
         本棚.Close()
 

@@ -66,6 +66,23 @@ Public Class データモデルTests
         Assert.Equal({1, 2}, アルバム.プロパ_出力フォルダ要素型リスト(False).Select(Function(要素) 要素.パブ_親以下の写真帳枚数))
     End Sub
 
+    <Fact>
+    Public Sub 親フォルダの中の親フォルダは一段下に並び自分の写真だけを数える()
+        Dim R = 作業フォルダ()
+        Dim A = Path.Combine(R, "A")
+        Dim 詳細 = Path.Combine(A, "詳細")
+        写真を作る(A, "1.jpg") : 写真を作る(詳細, "1.jpg", "2.jpg")
+
+        Dim アルバム As New アルバム型
+        アルバム.読込(R)
+        アルバム.パブ_親フォルダフルパスリスト.AddRange({A, 詳細})
+        Dim 要素リスト = アルバム.プロパ_出力フォルダ要素型リスト(True)
+        Assert.Equal({"A", "詳細"}, 要素リスト.Select(Function(要素) 要素.オリジナル名))
+        Assert.Equal({1, 2}, 要素リスト.Select(Function(要素) 要素.階層))
+        アルバム.登録された親フォルダ要素リスト_を枚数更新(New ProgressBar)
+        Assert.Equal({1, 2}, アルバム.プロパ_出力フォルダ要素型リスト(False).Select(Function(要素) 要素.パブ_親以下の写真帳枚数))
+    End Sub
+
     ' --- フォルダ順 ---
 
     <Fact>
