@@ -55,8 +55,9 @@ Partial Public Class FmMain
 
         '初回起動
         If モジュ_フォルダがない_初回起動です Then
-            Dim 初回 As New 初回起動時のチェックボック
-            初回.ShowDialog()
+            Using 初回 As New 初回起動時のチェックボック
+                初回.ShowDialog()
+            End Using
             '取込先はマイドキュメントのアプリフォルダの中に作り、そのフォルダから始める
             判定してフォルダがなければ作る(設定.Default.コピー先フォルダパス１)
             判定してフォルダがなければ作る(設定.Default.コピー先フォルダパス２)
@@ -64,14 +65,16 @@ Partial Public Class FmMain
         End If
 
         If 設定.Default.確認19 = False Then
-            Dim 案内 As New 起動時何するダイアログ
-            案内.ShowDialog()
+            Using 案内 As New 起動時何するダイアログ
+                案内.ShowDialog()
+            End Using
         End If
 
         If 設定.Default.確認31 = False Then
-            Dim 選択 As New 起動時何するダイアログ２
-            選択.ShowDialog()
-            プラ_本棚モードで始める = (選択.選択番号 = 2)
+            Using 選択 As New 起動時何するダイアログ２
+                選択.ShowDialog()
+                プラ_本棚モードで始める = (選択.選択番号 = 2)
+            End Using
         End If
 
         初回実行設定.Default.初回実行しました_VER2300導入時 = True
