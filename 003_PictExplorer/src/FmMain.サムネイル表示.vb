@@ -18,6 +18,7 @@ Partial Public Class FmMain
 
     ''' <summary>
     ''' 写真だけ：文字欄を隠してタイルを写真の幅にする　詳細表示：写真にファイル名・日時・大きさを出す
+    ''' （詳細の欄のクリック、右クリック、ダブルクリック、ドラッグは写真と同じ）
     ''' </summary>
     Private Sub 表示内容をタイルに反映(タイル As MiniPict)
         If サム表示内容 = 2 Then
@@ -26,8 +27,14 @@ Partial Public Class FmMain
             タイル.Width = タイル.LB1.Right + タイル.LB1.Left
         ElseIf サム表示内容 = 4 AndAlso IO.File.Exists(タイル.Fパス) Then
             Dim 情報 As New IO.FileInfo(タイル.Fパス)
-            タイル.LB1.Controls.Add(New Label With {.Dock = DockStyle.Bottom, .AutoSize = True, .BackColor = Color.White,
-                                    .Text = 情報.Name & vbCrLf & 情報.LastWriteTime.ToString("yyyy/MM/dd HH:mm") & vbCrLf & (情報.Length \ 1024) & " KB"})
+            Dim 詳細 As New Label With {.Dock = DockStyle.Bottom, .AutoSize = True, .BackColor = Color.White,
+                                    .Text = 情報.Name & vbCrLf & 情報.LastWriteTime.ToString("yyyy/MM/dd HH:mm") & vbCrLf & (情報.Length \ 1024) & " KB"}
+            AddHandler 詳細.MouseClick, Sub(s, a) タイルクリック(タイル, a)
+            AddHandler 詳細.MouseDoubleClick, Sub(s, a) タイルダブルクリック(タイル, a)
+            AddHandler 詳細.MouseUp, Sub(s, a) If a.Button = MouseButtons.Right Then タイル右クリック(タイル, a)
+            AddHandler 詳細.MouseDown, Sub(s, a) タイルマウスダウン(タイル, a)
+            AddHandler 詳細.MouseMove, Sub(s, a) タイルマウスムーブ(タイル, a)
+            タイル.LB1.Controls.Add(詳細)
         End If
     End Sub
 #End Region

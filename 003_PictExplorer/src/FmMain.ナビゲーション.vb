@@ -290,20 +290,20 @@ Partial Public Class FmMain
     Private Sub パネルバー左_MouseMove(sender As Object, e As MouseEventArgs) Handles パネルバー左.MouseMove
         If e.Button <> MouseButtons.Left OrElse クリック位置.IsEmpty OrElse プラ_左パネル閉じています Then Exit Sub
         Dim ずれ As Integer = パネルバー左.PointToScreen(e.Location).X - クリック位置.X
-        Pn左.Width = ドラッグ後の幅(元のヨコ幅左 + ずれ)
+        Pn左.Width = ドラッグ後の幅(元のヨコ幅左 + ずれ, Pn右.Width)
     End Sub
 
     Private Sub パネルバー右_MouseMove(sender As Object, e As MouseEventArgs) Handles パネルバー右.MouseMove
         If e.Button <> MouseButtons.Left OrElse クリック位置.IsEmpty OrElse プラ_右パネル閉じています Then Exit Sub
         Dim ずれ As Integer = パネルバー右.PointToScreen(e.Location).X - クリック位置.X
-        Pn右.Width = ドラッグ後の幅(元のヨコ幅右 - ずれ)
+        Pn右.Width = ドラッグ後の幅(元のヨコ幅右 - ずれ, Pn左.Width)
     End Sub
 
     ''' <summary>
-    ''' 閉じた幅より狭くせず、画面の半分より広くしない
+    ''' 閉じた幅より狭くせず、画面の半分より広くせず、反対のパネルと合わせても真ん中（サムネイル）に画面の４分の１を残す
     ''' </summary>
-    Private Function ドラッグ後の幅(幅 As Integer) As Integer
-        Return Math.Max(閉じたパネルの幅, Math.Min(幅, ClientSize.Width \ 2))
+    Private Function ドラッグ後の幅(幅 As Integer, 反対の幅 As Integer) As Integer
+        Return Math.Max(閉じたパネルの幅, Math.Min(幅, Math.Min(ClientSize.Width \ 2, ClientSize.Width - 反対の幅 - ClientSize.Width \ 4)))
     End Function
 
     Private Sub パネルバー_MouseUp(sender As Object, e As MouseEventArgs) Handles パネルバー左.MouseUp, パネルバー右.MouseUp

@@ -198,4 +198,34 @@ Public Class サムネイル表示Tests
         Assert.False(File.Exists(パスズ(3)))
         Assert.True(File.Exists(パスズ(2)))
     End Sub
+
+    Private Sub マウス(相手 As Control, 操作 As String, ボタン As MouseButtons, X As Integer)
+        GetType(Control).GetMethod(操作, BindingFlags.NonPublic Or BindingFlags.Instance).
+            Invoke(相手, {New MouseEventArgs(ボタン, 1, X, 5, 0)})
+    End Sub
+
+    <Fact>
+    Public Sub 詳細表示の欄のクリックと右クリックはそのタイルに届く()
+        画面.表示Btn4.PerformClick()
+        Dim パスズ = 写真を置く(0, 0)
+        Dim 欄 = 写真のタイル().Select(Function(t) t.LB1.Controls.OfType(Of Label).Single()).ToList()
+        マウス(欄(0), "OnMouseClick", MouseButtons.Left, 5)
+        Assert.Equal({パスズ(0)}, 選択中())
+        マウス(欄(1), "OnMouseUp", MouseButtons.Right, 5)
+        画面.CMSサム.Close()
+        Assert.Equal({パスズ(1)}, 選択中())
+    End Sub
+
+    <Fact>
+    Public Sub 左右のパネルをどちらも広げきってもサムネイルの幅が残る()
+        マウス(画面.パネルバー左, "OnMouseDown", MouseButtons.Left, 0)
+        マウス(画面.パネルバー左, "OnMouseMove", MouseButtons.Left, 5000)
+        マウス(画面.パネルバー左, "OnMouseUp", MouseButtons.Left, 5000)
+        マウス(画面.パネルバー右, "OnMouseDown", MouseButtons.Left, 0)
+        マウス(画面.パネルバー右, "OnMouseMove", MouseButtons.Left, -5000)
+        マウス(画面.パネルバー右, "OnMouseUp", MouseButtons.Left, -5000)
+        Application.DoEvents()
+        Assert.True(画面.Pn左.Width > 画面.Pn右.Width)
+        Assert.True(画面.Pn1.Width > 画面.ClientSize.Width \ 8, 画面.Pn1.Width.ToString)
+    End Sub
 End Class
