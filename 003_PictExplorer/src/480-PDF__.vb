@@ -107,6 +107,7 @@ Public Class PDF出力クラス
                         rbベースフォルダパス,
                         引アルバム型,
                        出力用フォルダ要素リスト)
+            If (rbエラータイトル = "エラー") Then MsgBox("表紙の出力に失敗しました。")
         End If
 
         prg.PB1.Value = 5
@@ -743,6 +744,7 @@ str_アナライズ_ファイル名
                            "出力を終了します。" & vbCrLf &
                            "出力途中のファイルは、手動で削除してください。")
                     エラータイトル = "キャンセルボタン"
+                    doc.Close()
                     GoTo EXIT_Sub
 
                 End If
@@ -756,6 +758,7 @@ str_アナライズ_ファイル名
                     "出力途中のファイルは、手動で削除してください。")
 
                 エラータイトル = "キャンセルボタン"
+                doc.Close()
                 Exit For
             End If
 
@@ -1002,6 +1005,7 @@ EXIT_Sub:
                             MsgBox("キャンセルボタンが押されましたので" & vbCrLf &
                                    "出力を終了します。" & vbCrLf &
                                    "出力途中のファイルは、手動で削除してください。")
+                            doc.Close()
                             prg.Close()
                             Exit Sub
                         End If
@@ -1013,6 +1017,7 @@ EXIT_Sub:
                         MsgBox("キャンセルボタンが押されましたので" & vbCrLf &
                             "出力を終了します。" & vbCrLf &
                             "出力途中のファイルは、手動で削除してください。")
+                        doc.Close()
                         prg.Close()
                         Exit Sub
                     End If
@@ -1156,10 +1161,15 @@ EXIT_Sub:
 
 
                 g.DrawImage(image, dst_rect)
+                g.Dispose()
+                image.Dispose()
                 Return canvas
             End Using
         Catch ex As Exception
-            ' On failure a blank bitmap of the computed size is returned in place of the photo.
+            ' On failure a blank bitmap of the computed size (or 長辺 when no size was computed) is
+            ' returned in place of the photo.
+            If (横幅 = 0) Then 横幅 = 長辺
+            If (縦幅 = 0) Then 縦幅 = 長辺
             Dim canvas As New Drawing.Bitmap(横幅, 縦幅)
             Return canvas
 
