@@ -673,6 +673,7 @@ Partial Friend Class AForm
         Dim sFormは As New SForm(it.Fパス, すべての写真のファイルorフルパス_シーケンス, プラ写真帳タイルズ)
 
         sFormは.ShowDialog()
+        sFormは.Dispose()
 
     End Sub
 
@@ -963,6 +964,7 @@ Partial Friend Class AForm
         Dim 表紙F As New 表紙フォーム
         表紙F.setデフォルトアルバム型()
         表紙F.ShowDialog()
+        表紙F.Dispose()
     End Sub
 
     Private Sub ToolStripLabel1_Click(sender As Object, e As EventArgs)
@@ -1237,6 +1239,7 @@ Partial Friend Class AForm
                     '絞り込んだファイルの名を繰り返し処理する
                     For Each FILE As String In FILES2
                         ファイルリスト.Add(FILE)
+                        フォルダ内ファイル数 = フォルダ内ファイル数 + 1
 
                     Next
 
