@@ -248,10 +248,11 @@ Partial Module 標準
             Dim SUCCESS1 As Boolean = FSOクラス.読み取り専用あったので解除しました(保存先フルパス)
 
             Dim serializer As System.Xml.Serialization.XmlSerializer = New System.Xml.Serialization.XmlSerializer(GetType(アルバムツリー型()))
-            Dim fs As System.IO.FileStream = New System.IO.FileStream(保存先フルパス, System.IO.FileMode.Create)
-            serializer.Serialize(fs, 操作配列)
-            fs.Close()
+            Using fs As System.IO.FileStream = New System.IO.FileStream(保存先フルパス, System.IO.FileMode.Create)
+                serializer.Serialize(fs, 操作配列)
+            End Using
         Catch ex As Exception
+            配列保存のアルバムツリー型 = False
             MsgBox("アルバム指定でエラー")
         End Try
 
@@ -281,10 +282,11 @@ Partial Module 標準
 
         Try
             Dim SUCCESS1 As Boolean = FSOクラス.読み取り専用あったので解除しました(保存先フルパス)
-            Dim fs As FileStream = New FileStream(保存先フルパス, FileMode.Create)
-            serializer.Serialize(fs, 操作配列)
-            fs.Close()
+            Using fs As FileStream = New FileStream(保存先フルパス, FileMode.Create)
+                serializer.Serialize(fs, 操作配列)
+            End Using
         Catch ex As Exception
+            配列保存のアルバム配列型 = False
             MsgBox("配列保存でエラー")
         End Try
 
@@ -554,10 +556,10 @@ Partial Module 標準
             Dim bf As New BinaryFormatter()
             ' FileMode.Create replaces any existing file. The object graph must be serializable
             ' for BinaryFormatter.
-            Dim fsbin As New FileStream(保存先ファイルフルパス, FileMode.Create)
+            Using fsbin As New FileStream(保存先ファイルフルパス, FileMode.Create)
 
-            bf.Serialize(fsbin, オブジェクト)
-            fsbin.Close()
+                bf.Serialize(fsbin, オブジェクト)
+            End Using
             MEをバイナリデータに保存する = True
         Catch ex As Exception
             MsgBox("MEをバイナリに保存するときにエラーです。要素を保存できません")
