@@ -47,11 +47,12 @@ Module FSOクラス
     End Sub
     Public Function LoadFromBinaryFile(ByVal path As String) As Object
 
-        Dim fs As New FileStream(path, FileMode.Open, FileAccess.Read)
-        Dim bf As New BinaryFormatter()
-        Dim obj As Object = bf.Deserialize(fs)
-        fs.Close()
-        fs.Dispose()
+        Dim obj As Object
+        Using fs As New FileStream(path, FileMode.Open, FileAccess.Read)
+            Dim bf As New BinaryFormatter()
+            obj = bf.Deserialize(fs)
+            fs.Close()
+        End Using
 
         Return obj
     End Function
@@ -67,11 +68,11 @@ Module FSOクラス
 
 
             'Binaryファイルにオブジェクトを保存する
-            Dim fs As New FileStream(path, FileMode.Create, FileAccess.Write)
-            Dim bf As New BinaryFormatter()
-            bf.Serialize(fs, obj)
-            fs.Close()
-            fs.Dispose()
+            Using fs As New FileStream(path, FileMode.Create, FileAccess.Write)
+                Dim bf As New BinaryFormatter()
+                bf.Serialize(fs, obj)
+                fs.Close()
+            End Using
         Catch ex As Exception
             Return False
         End Try
@@ -82,8 +83,7 @@ Module FSOクラス
 
     Public Function 現在ファイル保存_表紙設定(ByRef 引親父 As アルバム型, 仮ファイルフルパス As String) As Boolean
 
-        SaveToBinaryFile(引親父, 仮ファイルフルパス)
-        Return True
+        Return SaveToBinaryFile(引親父, 仮ファイルフルパス)
 
     End Function
 
