@@ -114,7 +114,7 @@ Public Class HP出力クラス
             メッセージ = HP各ページ出力(ベースフォルダパス, foo, "閲覧用", プログレス)
 
             If メッセージ <> "成功" Then
-                MsgBox("出力が中断されました。")
+                If メッセージ <> "キャンセルボタン" Then MsgBox("出力が中断されました。")
                 プログレス.Close()
                 デスクトップで開く(ベースフォルダパス)
                 Exit Sub
@@ -128,7 +128,7 @@ Public Class HP出力クラス
             End If
             メッセージ = HP各ページ出力(ベースフォルダパス, foo, "印刷用", プログレス)
             If メッセージ <> "成功" Then
-                MsgBox("出力が中断されました。")
+                If メッセージ <> "キャンセルボタン" Then MsgBox("出力が中断されました。")
                 プログレス.Close()
                 デスクトップで開く(ベースフォルダパス)
                 Exit Sub
@@ -156,7 +156,7 @@ Public Class HP出力クラス
         ' Code page 932 is Shift_JIS, which matches the charset declared in each page.
         Dim SW As New StreamWriter(FilePath, False, System.Text.Encoding.GetEncoding(932))
         SW.WriteLine("<html><head>")
-        SW.WriteLine("<title>【PictExplore】" & 引アルバムタイトル & "</title>")
+        SW.WriteLine("<title>【PictExplore】" & System.Web.HttpUtility.HtmlEncode(引アルバムタイトル) & "</title>")
         SW.WriteLine("<meta http-equiv='Content-Type' content='text/html; charset=Shift_JIS'>")
         SW.WriteLine("</head>")
         ' The left 400-pixel frame holds the tree, whose links open pages in mainFrame by that
@@ -251,7 +251,7 @@ Public Class HP出力クラス
         Dim メッセージ As String = "成功"
 
         Dim アルバム名 As String
-        アルバム名 = 引数写真帳要素.オリジナル名
+        アルバム名 = System.Web.HttpUtility.HtmlEncode(引数写真帳要素.オリジナル名)
         If アルバム名 = "" Then アルバム名 = "工事写真アルバム"
 
         Dim 枚数 As Integer = 引数写真帳要素.fileフルパスlist.Count
@@ -283,6 +283,7 @@ Public Class HP出力クラス
             End Select
 
             Dim SW As New StreamWriter(書込ファイル, False, System.Text.Encoding.GetEncoding(932))
+            Try
             '見出し
             SW.WriteLine("<!DOCTYPE html PUBLIC '-//W3C//DTD html 4.01 Transitional//EN'>")
             SW.WriteLine("<html><head><meta http-equiv='Content-Type' content='text/html; charset=Shift_JIS'>")
@@ -427,11 +428,12 @@ Public Class HP出力クラス
                     Dim imgYsize As Integer
                     Try
                         Using fs As FileStream = System.IO.File.OpenRead(写真ファイルフルパス)
-                            Dim Img As System.Drawing.Image = System.Drawing.Image.FromStream(fs, False, False)
+                            Using Img As System.Drawing.Image = System.Drawing.Image.FromStream(fs, False, False)
                             ' imgXsize receives the height and imgYsize the width, and every ratio
                             ' below keeps that pairing.
                             imgXsize = Img.Height
                             imgYsize = Img.Width
+                            End Using
                         End Using
                     Catch ex As Exception
                         ' If the photo cannot be opened or decoded, a 3:4 height-to-width ratio is
@@ -477,9 +479,10 @@ Public Class HP出力クラス
                         Dim 豆オリジナルImgYsize As Integer
                         Using fs As FileStream = System.IO.File.OpenRead(編集済み豆図フルパス)
                             Try
-                                Dim Img As System.Drawing.Image = System.Drawing.Image.FromStream(fs, False, False)
+                                Using Img As System.Drawing.Image = System.Drawing.Image.FromStream(fs, False, False)
                                 豆オリジナルImgXsize = Img.Height
                                 豆オリジナルImgYsize = Img.Width
+                                End Using
                             Catch ex As Exception
                                 豆オリジナルImgXsize = 3 : 豆オリジナルImgYsize = 4 'あくまでも仮の値。
                             End Try
@@ -518,6 +521,11 @@ Public Class HP出力クラス
             ' check above left it empty.
             SW.WriteLine("</td></tr>" & 広告行 & "</table></body></html>")
             SW.Close()
+            Catch ex As Exception
+                SW.Close()
+                メッセージ = "失敗"
+                Exit For
+            End Try
             引プログレスくん.Activate()
             引プログレスくん.Focus()
 
@@ -622,6 +630,7 @@ Public Class HP出力クラス
         If IsNothing(文字列) Then 文字列 = ""
         ' Nothing or empty text becomes a full-width space, so table cells never end up blank.
         If 文字列 = "" Then 文字列 = "　"
+        文字列 = System.Web.HttpUtility.HtmlEncode(文字列)
         文字列 = 文字列.Replace("\n", "<br>")
         文字列 = 文字列.Replace(vbCrLf, "<br>")
         文字列 = 文字列.Replace(vbCr, "<br>")
@@ -666,7 +675,7 @@ Public Class HP出力クラス
 
 
         SW.WriteLine("<br><div align='center'><table width='95%' bgcolor='#3366CC'><tr><td class='unnamed2' ><font color='#FFFFFF'>")
-        SW.WriteLine(アルバムタイトル)
+        SW.WriteLine(System.Web.HttpUtility.HtmlEncode(アルバムタイトル))
         SW.WriteLine("</font></td></tr><tr><td class='unnamed2' align='center'><font color='#FFFFFF'>目次</font></td></tr></table></div>")
 
         SW.WriteLine(" <div align='center'><table width='95%' border='2' cellspacing='0' bordercolor='#FFFFFF'><tr><td>")
@@ -690,10 +699,10 @@ Public Class HP出力クラス
             Select Case foo.fileフルパスlist.Count
                 Case 0
                     SW.WriteLine("　" & private_KAIDO & "<img src='../pics/" & プラ_インデックス & "' width='16' height='16'>")
-                    SW.WriteLine(foo.オリジナル名)
+                    SW.WriteLine(System.Web.HttpUtility.HtmlEncode(foo.オリジナル名))
                 Case Else
                     SW.WriteLine("　" & private_KAIDO & "<img src='../pics/" & プラ_インデックス & "' width='16' height='16'><a href='" & foo.出力ID & "001.htm' " & " target='mainFrame'>")
-                    SW.WriteLine(foo.オリジナル名)
+                    SW.WriteLine(System.Web.HttpUtility.HtmlEncode(foo.オリジナル名))
                     SW.WriteLine("　[" & foo.fileフルパスlist.Count & "]</a>")
             End Select
             SW.WriteLine("</td></tr>")
