@@ -229,21 +229,24 @@ Partial Module 標準
 
         'Bitmapオブジェクトとそれに関連付けられるGraphicsオブジェクトの作成
         Dim bmp As New System.Drawing.Bitmap(Source.Width, Source.Height)
-        Dim g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(bmp)
+        Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(bmp)
         '画像の描画
         g.DrawImage(Source, New System.Drawing.Point(0, 0))
 
         If Alpha > 0 Then   '明度を上げる
 
-            Dim b As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(Alpha, 255, 255, 255))
-            g.FillRectangle(b, Source.GetBounds(System.Drawing.GraphicsUnit.Pixel))
+            Using b As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(Alpha, 255, 255, 255))
+                g.FillRectangle(b, Source.GetBounds(System.Drawing.GraphicsUnit.Pixel))
+            End Using
 
         Else                '明度を下げる
 
-            Dim b As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(-Alpha, 0, 0, 0))
-            g.FillRectangle(b, Source.GetBounds(System.Drawing.GraphicsUnit.Pixel))
+            Using b As New System.Drawing.SolidBrush(System.Drawing.Color.FromArgb(-Alpha, 0, 0, 0))
+                g.FillRectangle(b, Source.GetBounds(System.Drawing.GraphicsUnit.Pixel))
+            End Using
 
         End If
+        End Using
 
         Return bmp
     End Function
