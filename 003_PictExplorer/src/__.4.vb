@@ -346,9 +346,10 @@ Partial Module 標準
             MsgBox("JPG回転用のアドインファイルがありません。" & vbCrLf & "再インストールしてご利用ください。")
         End If
 
+        Dim プログレスフォーム As プログレスフォーム = Nothing
         Try
 
-            Dim プログレスフォーム As New プログレスフォーム
+            プログレスフォーム = New プログレスフォーム
             プログレスフォーム.Text = "処理状況"
             プログレスフォーム.PB1.Maximum = 2
             プログレスフォーム.PB1.Value = 1
@@ -364,6 +365,9 @@ Partial Module 標準
             プログレスフォーム.Dispose()
             System.Windows.Forms.Application.DoEvents()
         Catch ex As Exception
+            If Not プログレスフォーム Is Nothing Then
+                プログレスフォーム.Dispose()
+            End If
             MsgBox("回転に失敗しました")
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
             Exit Sub
@@ -443,8 +447,8 @@ Partial Module 標準
 
         ' Any exception, including an unknown font name or a failed save, gives False instead of
         ' propagating.
+        Dim pb As New System.Windows.Forms.PictureBox
         Try
-            Dim pb As New System.Windows.Forms.PictureBox
             Dim g As Graphics
             Dim font As Font
             Dim sf As StringFormat
@@ -494,6 +498,12 @@ Partial Module 標準
             文字列画像出力 = True
         Catch ex As Exception
             文字列画像出力 = False
+        Finally
+            If Not pb.Image Is Nothing Then
+                pb.Image.Dispose()
+                pb.Image = Nothing
+            End If
+            pb.Dispose()
         End Try
 
     End Function
