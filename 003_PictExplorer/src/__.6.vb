@@ -66,7 +66,17 @@ Partial Module 標準
         ' failures after this point.
         Dim xlApp As Object = CreateObject("Excel.application")
         Dim xlWorkBooks As Object = xlApp.Workbooks
-        Dim xlWorkBook As Object = xlWorkBooks.Open(出力ファイルフル)
+        Dim xlWorkBook As Object = Nothing
+        Try
+            xlWorkBook = xlWorkBooks.Open(出力ファイルフル)
+        Catch ex As Exception
+            xlApp.Quit()
+            フォーム_prog.Close()
+            Marshal.ReleaseComObject(xlWorkBooks)
+            Marshal.ReleaseComObject(xlApp)
+            返_結果 = "失敗1"
+            Return 返_結果
+        End Try
         Dim xlWorkSheets As Object = xlWorkBook.Worksheets
         ' Sheet 1 is the master. It is cleared and copied once per page, and it is the only sheet
         ' kept between batches.
@@ -232,6 +242,7 @@ Partial Module 標準
                             End Select
                             ' The leading apostrophe stores the text as-is, so a title starting
                             ' with "=" or a digit is not parsed.
+                            i1.Value = 変_写真説明
                             i2.Value = "'" + 画像ページ割振り文字
                             i3.Value = "'" + 画像メモ
 
@@ -240,6 +251,7 @@ Partial Module 標準
                             Dim elTop As Integer = i4.Top
                             Dim elLeft As Integer = i4.Left
 
+                            Marshal.ReleaseComObject(i1)
                             Marshal.ReleaseComObject(i2)
                             Marshal.ReleaseComObject(i3)
                             Marshal.ReleaseComObject(i4)
