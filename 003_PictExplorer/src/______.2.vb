@@ -11,6 +11,7 @@ Module 画像処理関係
             Dim g As Graphics = Graphics.FromImage(bmpResize)
             g.InterpolationMode = System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic
             g.DrawImage(イメージ, rctImage)
+            g.Dispose()
             Return bmpResize
         Catch ex As Exception
             ' The error picture keeps its own size here and is not scaled by the factor.
@@ -26,6 +27,7 @@ Module 画像処理関係
             Dim g As Graphics = Graphics.FromImage(bmpResize)
             g.InterpolationMode = System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic
             g.DrawImage(イメージ, rctImage)
+            g.Dispose()
             Return bmpResize
         Catch ex As Exception
             ' The error picture is stretched to the requested size.
@@ -41,6 +43,7 @@ Module 画像処理関係
             Dim bmpResize As Bitmap = New Bitmap(CInt(rctImage.Width), CInt(rctImage.Height))
             Dim g As Graphics = Graphics.FromImage(bmpResize)
             g.DrawImage(イメージ, rctImage)
+            g.Dispose()
             Return bmpResize
         Catch ex As Exception
             Return New Bitmap(My.Resources.読込エラー, 幅, 高)
@@ -53,6 +56,7 @@ Module 画像処理関係
             Dim g As Graphics = Graphics.FromImage(bmpResize)
             g.InterpolationMode = System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic
             g.DrawImage(イメージ, rctImage)
+            g.Dispose()
             Return bmpResize
         Catch ex As Exception
             Return New Bitmap(My.Resources.読込エラー, 幅, 高)
@@ -81,9 +85,14 @@ Module 画像処理関係
                 Dim g As Graphics = Graphics.FromImage(bmpResize)
                 g.InterpolationMode = System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic
                 g.DrawImage(bmp, rctImage)
+                g.Dispose()
+                bmp.Dispose()
                 Return bmpResize
             End Using
         Catch ex As Exception
+            If w = 0 Or h = 0 Then
+                Return New Bitmap(My.Resources.読込エラー)
+            End If
             Return New Bitmap(My.Resources.読込エラー, w, h)
         End Try
     End Function
@@ -92,8 +101,7 @@ Module 画像処理関係
         Dim w As Integer
         Dim h As Integer
         Try
-            Using fs As System.IO.FileStream = System.IO.File.OpenRead(フルパス)
-                Dim bmp As Image = Image.FromStream(fs, False, False)
+            Using fs As System.IO.FileStream = System.IO.File.OpenRead(フルパス), bmp As Image = Image.FromStream(fs, False, False)
 
                 ' "/" divides as floating point and the result is rounded into Integer. For
                 ' example, 1920 at 50 percent gives 960.
@@ -104,9 +112,13 @@ Module 画像処理関係
                 Dim g As Graphics = Graphics.FromImage(bmpResize)
                 g.InterpolationMode = System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic
                 g.DrawImage(bmp, rctImage)
+                g.Dispose()
                 Return bmpResize
             End Using
         Catch ex As Exception
+            If w = 0 Or h = 0 Then
+                Return New Bitmap(My.Resources.読込エラー)
+            End If
             Return New Bitmap(My.Resources.読込エラー, w, h)
         End Try
     End Function
@@ -141,6 +153,8 @@ Module 画像処理関係
                 Dim grp As Graphics = Graphics.FromImage(bmpResize)
                 grp.InterpolationMode = System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic
                 grp.DrawImage(bmp, rctImage)
+                grp.Dispose()
+                bmp.Dispose()
                 Return bmpResize
             End Using
         Catch ex As Exception
@@ -158,8 +172,7 @@ Module 画像処理関係
         Try
             Dim cmv As New ImageConverter
 
-            Using fs As System.IO.FileStream = System.IO.File.OpenRead(フルパス)
-                Dim bmp As Image = Image.FromStream(fs, False, False)
+            Using fs As System.IO.FileStream = System.IO.File.OpenRead(フルパス), bmp As Image = Image.FromStream(fs, False, False)
 
                 Dim objX() As Integer = bmp.PropertyIdList()
                 ' The property with id 20507 is taken as the embedded preview, and its bytes are
@@ -196,8 +209,7 @@ Module 画像処理関係
             Dim cmv As New ImageConverter
 
 
-            Using fs As System.IO.FileStream = System.IO.File.OpenRead(フルパス)
-                Dim bmp As Image = Image.FromStream(fs, False, False)
+            Using fs As System.IO.FileStream = System.IO.File.OpenRead(フルパス), bmp As Image = Image.FromStream(fs, False, False)
 
                 Dim objX() As Integer = bmp.PropertyIdList()
                 Dim Num As Integer = Array.IndexOf(objX, 20507)
@@ -211,7 +223,9 @@ Module 画像処理関係
                 Dim bmp1 As Bitmap = cmv.ConvertFrom(imageBuffer)
                 ' If either size is 0 or less, the preview is returned at its stored size.
                 If 高 > 0 And 幅 > 0 Then
-                    bmp1 = New Bitmap(bmp1, 幅, 高)
+                    Dim bmp元 As Bitmap = bmp1
+                    bmp1 = New Bitmap(bmp元, 幅, 高)
+                    bmp元.Dispose()
                 End If
                 Return bmp1
 
@@ -235,8 +249,7 @@ Module 画像処理関係
             Dim cmv As New ImageConverter
 
 
-            Using fs As System.IO.FileStream = System.IO.File.OpenRead(フルパス)
-                Dim bmp As Image = Image.FromStream(fs, False, False)
+            Using fs As System.IO.FileStream = System.IO.File.OpenRead(フルパス), bmp As Image = Image.FromStream(fs, False, False)
 
                 Dim objX() As Integer = bmp.PropertyIdList()
                 Dim Num As Integer = Array.IndexOf(objX, 20507)
@@ -249,7 +262,9 @@ Module 画像処理関係
 
                 Dim bmp1 As Bitmap = cmv.ConvertFrom(imageBuffer)
                 If 高 > 0 And 幅 > 0 Then
-                    bmp1 = New Bitmap(bmp1, 幅, 高)
+                    Dim bmp元 As Bitmap = bmp1
+                    bmp1 = New Bitmap(bmp元, 幅, 高)
+                    bmp元.Dispose()
                 End If
                 Return bmp1
 
@@ -275,6 +290,7 @@ Module 画像処理関係
 
                 ' The result is exactly 幅 by 高, so the aspect ratio is not kept.
                 Dim bmp1 As Bitmap = bmp.GetThumbnailImage(幅, 高, AddressOf dummy, System.IntPtr.Zero)
+                bmp.Dispose()
 
                 Return bmp1
 
