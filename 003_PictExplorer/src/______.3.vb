@@ -1,4 +1,6 @@
 Public Class 設定フォーム
+    Private 設定戻し As Action
+
     Public Sub New()
 
         ' この呼び出しはデザイナーで必要です。
@@ -9,6 +11,18 @@ Public Class 設定フォーム
         Call 表示更新２から５()
     End Sub
     Private Sub 初期表示()
+        Dim 元トリミング自動 = 設定.Default.トリミング自動
+        Dim 元タイトル欄 = 設定.Default.タイトル欄を表示しない
+        Dim 元コメントフォント = 設定.Default.コメントフォント
+        Dim 元印刷フォント = 設定.Default.印刷フォント
+        Dim 元画面フォント = 設定.Default.画面フォント
+        設定戻し = Sub()
+                       設定.Default.トリミング自動 = 元トリミング自動
+                       設定.Default.タイトル欄を表示しない = 元タイトル欄
+                       設定.Default.コメントフォント = 元コメントフォント
+                       設定.Default.印刷フォント = 元印刷フォント
+                       設定.Default.画面フォント = 元画面フォント
+                   End Sub
         ' NumericUpDown.Value throws if a stored value is outside the designer limits, such as
         ' コメント行数 outside 5 to 30.
         Me.コメント高.Value = 設定.Default.setコメント高
@@ -19,6 +33,7 @@ Public Class 設定フォーム
         Me.NDトリミング.Value = 設定.Default.トリミングサイズ
     End Sub
     Private Sub Cancel_Button_Click(sender As Object, e As EventArgs) Handles Cancel_Button.Click
+        Call 設定戻し()
         Me.DialogResult = DialogResult.Cancel
         Me.Close()
     End Sub
