@@ -64,7 +64,7 @@ Public Class カラーボタン
     Private Sub UpdateIcon(PaintColor As Color)
         img = CType(Me.Image, Bitmap)
         ' Images narrower than 2 or shorter than 5 pixels are left unpainted.
-        If img.Width < 2 OrElse img.Height < 5 Then Exit Sub
+        If img Is Nothing OrElse img.Width < 2 OrElse img.Height < 5 Then Exit Sub
         Dim x As Integer, y As Integer
         For x = 0 To img.Width - 1
             ' Paints the bottom four rows across the full width, so a 16x16 image gets rows 12 to
