@@ -82,6 +82,8 @@ Public Class 本棚の本クラス
             Dim 描画数字s = "-"
             e.Graphics.DrawString(描画数字s, ヨコフォント, Brushes.Black, ヨコ文字レクト, ヨコ文字フォーマット)
         End If
+        タテ文字フォーマット.Dispose()
+        ヨコ文字フォーマット.Dispose()
 
 
 
