@@ -116,7 +116,7 @@ Public Class カタログ要素クラス
         ' Drops saved entries whose JPEG is gone, or hidden, from the folder.
         Dim 削除対象リスト As New List(Of String)
         For Each 要素 In 写真順配列
-            If ファイルリスト.Contains(要素.ファイル名) = False Then
+            If ファイルリスト.Exists(Function(名) StrComp(名, 要素.ファイル名, CompareMethod.Text) = 0) = False Then
                 削除対象リスト.Add(要素.ファイル名)
             End If
         Next
