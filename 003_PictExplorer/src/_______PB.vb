@@ -122,11 +122,13 @@ Public Class オートシェイプPB
                     作ったグラフィック.DrawLine(作ったペンWhite, sPos.X, sPos.Y, ePos.X, ePos.Y)
                     作ったグラフィック.DrawLine(作ったペンブラック, sPos.X, sPos.Y, ePos.X, ePos.Y)
                 Case 図形オブジェクト.図形の種類.四角, 図形オブジェクト.図形の種類.文字
-                    作ったグラフィック.DrawRectangle(作ったペンWhite, sPos.X, sPos.Y, widht, hight)
-                    作ったグラフィック.DrawRectangle(作ったペンブラック, sPos.X, sPos.Y, widht, hight)
+                    作ったグラフィック.DrawRectangle(作ったペンWhite, Math.Min(sPos.X, ePos.X), Math.Min(sPos.Y, ePos.Y), Math.Abs(widht), Math.Abs(hight))
+                    作ったグラフィック.DrawRectangle(作ったペンブラック, Math.Min(sPos.X, ePos.X), Math.Min(sPos.Y, ePos.Y), Math.Abs(widht), Math.Abs(hight))
             End Select
             ePos = e
             作ったグラフィック.Dispose()
+            作ったペンWhite.Dispose()
+            作ったペンブラック.Dispose()
         End If
         Exit Sub
     End Sub
@@ -175,11 +177,18 @@ Public Class オートシェイプPB
                 If 仮点コレクション.Count > 1 Then
                     作ったグラフィック.DrawLines(作ったペン, 仮点コレクション.ToArray)
                 End If
+                作ったペン.Dispose()
+                作ったグラフィック.Dispose()
                 Return
             Case Else
 
         End Select
 
+
+        If e.Button <> MouseButtons.Left OrElse IsNothing(sPos) Then
+            setドローモード(図形オブジェクト.図形の種類.ノーマル)
+            Exit Sub
+        End If
 
         Dim widht As Integer = ePos.X - sPos.X
         Dim hight As Integer = ePos.Y - sPos.Y
@@ -197,7 +206,7 @@ Public Class オートシェイプPB
                 Dim testRect As Rectangle = New Rectangle(sPos.X - widht, sPos.Y - hight, widht * 2, hight * 2)
                 作ったオブジェクト = New 図形オブジェクト(ドローモード, Me.Size, testRect)
             Case 図形オブジェクト.図形の種類.四角, 図形オブジェクト.図形の種類.文字
-                Dim testRect As Rectangle = New Rectangle(sPos.X, sPos.Y, widht, hight)
+                Dim testRect As Rectangle = New Rectangle(Math.Min(sPos.X, ePos.X), Math.Min(sPos.Y, ePos.Y), Math.Abs(widht), Math.Abs(hight))
                 作ったオブジェクト = New 図形オブジェクト(ドローモード, Me.Size, testRect)
             Case 図形オブジェクト.図形の種類.直線, 図形オブジェクト.図形の種類.矢印
                 Dim p1 As Point = New Point(sPos.X, sPos.Y)
