@@ -156,6 +156,7 @@ Public Class 図形オブジェクト
         Dim x間隔 As Integer = 対象位置.X - 中心位置.X
         Dim y間隔 As Integer = -(対象位置.Y - 中心位置.Y)
         Dim r As Decimal = Math.Pow((x間隔 ^ 2) + (y間隔 ^ 2), 0.5)
+        If r = 0 Then Return 対象位置
         Dim s As Decimal = x間隔 / r
         ' Asin only yields -90 to 90 degrees, so the quadrant d is needed to place the angle
         ' within 0 to 360.
@@ -415,6 +416,7 @@ Public Class 図形オブジェクト
                         文字サイズ2 = (文字サイズ1 * キャンパスレクト.Width) / 1000       '文字サイズを可変にする
                         フォント名 = 文字列情報._フォント.Name
                         フォントスタイル = 文字列情報._フォント.Style
+                        フォント.Dispose()
                         フォント = New Font(フォント名, 文字サイズ2, フォントスタイル)   '生成したフォントオブジェクト
                     Else
                         調整終わった = True
@@ -440,6 +442,7 @@ Public Class 図形オブジェクト
                 文字サイズ2 = (文字サイズ1 * キャンパスレクト.Width) / 1000       '文字サイズを可変にする
                 フォント名 = 文字列情報._フォント.Name
                 フォントスタイル = 文字列情報._フォント.Style
+                フォント.Dispose()
                 フォント = New Font(フォント名, 文字サイズ2, フォントスタイル)   '生成したフォントオブジェクト
                 While 調整終わった = False
                     計測サイズ = g.MeasureString(文字列情報._文字列, フォント, New Point(0, 0), sf).ToSize
@@ -449,6 +452,7 @@ Public Class 図形オブジェクト
                         文字サイズ2 = (文字サイズ1 * キャンパスレクト.Width) / 1000       '文字サイズを可変にする
                         フォント名 = 文字列情報._フォント.Name
                         フォントスタイル = 文字列情報._フォント.Style
+                        フォント.Dispose()
                         フォント = New Font(フォント名, 文字サイズ2, フォントスタイル)   '生成したフォントオブジェクト
                     Else
                         調整終わった = True
@@ -466,6 +470,9 @@ Public Class 図形オブジェクト
 
                 g.DrawString(文字列情報._文字列, フォント, brush, r, sf)        '文字列を描画
         End Select
+        フォント.Dispose()
+        brush.Dispose()
+        sf.Dispose()
     End Sub
     ''' <summary>
     ''' Picks white when the mean of R, G and B is below 100, otherwise black. For example,
@@ -559,8 +566,8 @@ Public Class 図形オブジェクト
         Dim ブラシ As Object = New SolidBrush(Color.FromArgb(_半透明, 背景色))
         ' Nothing is 0 here too. A stored 360 still rotates, which draws the same as no rotation.
         If _回転量 <> Nothing Then
-            ' The pivot uses X and Y without 引数レクト.Location, while the box r includes it.
-            Call Me.RotateAt(g, X + Width / 2, Y + Height / 2, _回転量)
+            ' The pivot adds 引数レクト.Location, as the box r does.
+            Call Me.RotateAt(g, X + 引数レクト.X + Width / 2, Y + 引数レクト.Y + Height / 2, _回転量)
         End If
         Select Case 形状
             Case 図形の種類.楕円
@@ -595,8 +602,9 @@ Public Class 図形オブジェクト
                     Case 端部の形状.円形
                         ペン.StartCap = Drawing2D.LineCap.RoundAnchor
                     Case 端部の形状.矢印
-                        ペン.CustomStartCap = _
-                            New Drawing2D.AdjustableArrowCap(矢印サイズ, 矢印サイズ)
+                        Using 仮キャップ As New Drawing2D.AdjustableArrowCap(矢印サイズ, 矢印サイズ)
+                            ペン.CustomStartCap = 仮キャップ
+                        End Using
                     Case Else
                         ペン.StartCap = Drawing2D.LineCap.NoAnchor
                 End Select
@@ -604,8 +612,9 @@ Public Class 図形オブジェクト
                     Case 端部の形状.円形
                         ペン.EndCap = Drawing2D.LineCap.RoundAnchor
                     Case 端部の形状.矢印
-                        ペン.CustomEndCap = _
-                            New Drawing2D.AdjustableArrowCap(矢印サイズ, 矢印サイズ)
+                        Using 仮キャップ As New Drawing2D.AdjustableArrowCap(矢印サイズ, 矢印サイズ)
+                            ペン.CustomEndCap = 仮キャップ
+                        End Using
                     Case Else
                         ペン.EndCap = Drawing2D.LineCap.NoAnchor
                 End Select
@@ -626,8 +635,9 @@ Public Class 図形オブジェクト
                     Case 端部の形状.円形
                         ペン.StartCap = Drawing2D.LineCap.RoundAnchor
                     Case 端部の形状.矢印
-                        ペン.CustomStartCap = _
-                            New Drawing2D.AdjustableArrowCap(矢印サイズ, 矢印サイズ)
+                        Using 仮キャップ As New Drawing2D.AdjustableArrowCap(矢印サイズ, 矢印サイズ)
+                            ペン.CustomStartCap = 仮キャップ
+                        End Using
                     Case Else
                         ペン.StartCap = Drawing2D.LineCap.NoAnchor
                 End Select
@@ -636,8 +646,9 @@ Public Class 図形オブジェクト
                     Case 端部の形状.円形
                         ペン.EndCap = Drawing2D.LineCap.RoundAnchor
                     Case 端部の形状.矢印
-                        ペン.CustomEndCap = _
-                            New Drawing2D.AdjustableArrowCap(矢印サイズ, 矢印サイズ)
+                        Using 仮キャップ As New Drawing2D.AdjustableArrowCap(矢印サイズ, 矢印サイズ)
+                            ペン.CustomEndCap = 仮キャップ
+                        End Using
                     Case Else
                         ペン.EndCap = Drawing2D.LineCap.NoAnchor
                 End Select
@@ -683,6 +694,8 @@ Public Class 図形オブジェクト
         If _回転量 <> Nothing Then
             g.ResetTransform()
         End If
+        ペン.Dispose()
+        CType(ブラシ, IDisposable).Dispose()
     End Sub
     ''' <summary>
     ''' オブジェクトを回転する
@@ -756,11 +769,11 @@ Public Class 図形オブジェクト
     Public Sub 形状to割合(指定サイズ As Size)
         Select Case 形状
             Case 図形の種類.四角, 図形の種類.円, 図形の種類.楕円, 図形の種類.文字
-                ' A box larger than the canvas in one dimension stores 1 for both its size ratio
-                ' and its position ratio in that dimension.
+                ' A box larger than the canvas in one dimension stores 1 for its size ratio in
+                ' that dimension; its position ratio is worked out as usual.
                 If 指定サイズ.Height < Height Then
                     高割合 = 1
-                    Y割合 = 1
+                    Y割合 = Top / 指定サイズ.Height
                 Else
                     高割合 = Height / 指定サイズ.Height
                     ' For example, Top 150 on a 600-pixel canvas gives 0.25.
@@ -768,7 +781,7 @@ Public Class 図形オブジェクト
                 End If
                 If 指定サイズ.Width < Width Then
                     幅割合 = 1
-                    X割合 = 1
+                    X割合 = Left / 指定サイズ.Width
                 Else
                     幅割合 = Width / 指定サイズ.Width
                     X割合 = Left / 指定サイズ.Width
