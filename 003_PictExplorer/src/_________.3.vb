@@ -178,7 +178,7 @@ Module モジュール文字印刷
                                     ''次の行へ
                                 Case Else
                                     ''一般
-                                    文s = 文s.Substring(0, 文s.Length - 1) ''１文字減らす
+                                    If 文s.Length > 1 Then 文s = 文s.Substring(0, 文s.Length - 1) Else I += 1 ''１文字減らす
                             End Select
                     End Select
                     Exit Do
@@ -215,7 +215,7 @@ Module モジュール文字印刷
 
         ''上余白用補正
         ''印刷範囲の高さいっぱいに印刷すると，2/3ぐらいが印刷される。
-        Dim 余白 As Single = (改h - Ft.GetHeight) * 2 / 3
+        Dim 余白 As Single = (改h - Ft.GetHeight(e.Graphics)) * 2 / 3
 
         ''印刷エリア左端
         Dim 印LFT = 印刷範囲.X
@@ -278,7 +278,7 @@ Module モジュール文字印刷
                                     ''次の行へ
                                 Case Else
                                     ''一般
-                                    文s = 文s.Substring(0, 文s.Length - 1) ''１文字減らす
+                                    If 文s.Length > 1 Then 文s = 文s.Substring(0, 文s.Length - 1) Else I += 1 ''１文字減らす
                             End Select
                     End Select
                     Exit Do
