@@ -38,7 +38,9 @@ Public Class 拡大写真表示フォーム
             ドラッグしてません = True
         End If
         Dim caPath_user As String = IO.Path.Combine(標準.パス取得ユーザーアプリフォルダ(), "マウス閉じた手.cur")
+        Dim 前のカーソル As Cursor = Me.PIC1.Cursor
         Me.PIC1.Cursor = New Cursor(caPath_user)
+        If 前のカーソル IsNot Nothing Then 前のカーソル.Dispose()
     End Sub
     Private Sub PIC1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PIC1.MouseLeave
         Me.Cursor = Cursors.Default
@@ -60,7 +62,9 @@ Public Class 拡大写真表示フォーム
 
     Private Sub PIC1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PIC1.MouseUp
         Dim caPath_user As String = IO.Path.Combine(標準.パス取得ユーザーアプリフォルダ(), "マウス開いた手.cur")
+        Dim 前のカーソル As Cursor = Me.PIC1.Cursor
         Me.PIC1.Cursor = New Cursor(caPath_user)
+        If 前のカーソル IsNot Nothing Then 前のカーソル.Dispose()
 
         ' The click point is in PIC1 coordinates, so PIC1.Size is the reference size.
         If e.Button = MouseButtons.Right Then
@@ -93,7 +97,7 @@ Public Class 拡大写真表示フォーム
         拡大率 = 率
         ' Shrink by 0.8 until the pixel count is at most 48,000,000; e.g. 8000x6000 at rate 2 goes
         ' 1.6, 1.28, 1.024, then 0.8192, giving 6554x4915.
-        Do While 画像幅 * 画像高さ > 48000000
+        Do While CLng(画像幅) * 画像高さ > 48000000
             率 = CDec(率 * 0.8)
 
             拡大率 = 率
@@ -107,7 +111,9 @@ Public Class 拡大写真表示フォーム
         If 率 >= 1 Then
             PIC1.AutoSize = False
             PIC1.SizeMode = PictureBoxSizeMode.StretchImage
+            Dim 前の画像 As Image = PIC1.Image
             PIC1.Image = 元のイメージ
+            If 前の画像 IsNot Nothing AndAlso 前の画像 IsNot 元のイメージ Then 前の画像.Dispose()
             PIC1.Size = New Size(画像幅, 画像高さ)
 
             ' Put that fraction of the picture at the middle of the working area, so the clicked
@@ -117,7 +123,9 @@ Public Class 拡大写真表示フォーム
         ElseIf 率 < 1 Then
             PIC1.AutoSize = True
             PIC1.SizeMode = PictureBoxSizeMode.AutoSize
+            Dim 前の画像 As Image = PIC1.Image
             PIC1.Image = 画像処理関係.高画質縮小画像取得_fromイメージ(元のイメージ, 画像幅, 画像高さ)
+            If 前の画像 IsNot Nothing AndAlso 前の画像 IsNot 元のイメージ Then 前の画像.Dispose()
 
             PIC1.Left = CInt(Lb_スクリーンサイズ_.Width / 2 - CDec(CDec(PIC1.Image.Width) * 幅比))
             PIC1.Top = CInt(Lb_スクリーンサイズ_.Height / 2 - CDec(CDec(PIC1.Image.Height) * 高さ比))
