@@ -68,6 +68,8 @@ Public Class アルバム編集フォーム
         Dim rect As New Rectangle(ラベル位置.Left - PictureBox1.Left, ラベル位置.Top, ラベル位置.Width, ラベル位置.Height)   '文字を描画する範囲を決定
 
         e.Graphics.DrawString(alTitel, addr, Brushes.Black, rect, sf)
+        sf.Dispose()
+        addr.Dispose()
 
     End Sub
 
@@ -618,6 +620,10 @@ Public Class アルバム編集フォーム
 
     'BackgroundWorker1の処理が完了したときに発生する
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles 影で働くクラスくん.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MsgBox("フォルダ一覧の更新に失敗しました" & vbCrLf & e.Error.Message)
+            Exit Sub
+        End If
         Call 画面更新_呼び出し()
 
     End Sub
