@@ -27,7 +27,7 @@ Public Class 電子納品ダイアログエクセル2
         ' この呼び出しはデザイナーで必要です。
         InitializeComponent()
         ' InitializeComponent() 呼び出しの後で初期化を追加します。
-        設定.Default.エクセルシート設定 = 1
+        If 設定.Default.写真帳_表示形式 <> 3 AndAlso 設定.Default.写真帳_表示形式 <> 4 Then 設定.Default.エクセルシート設定 = 1
         ' Stored values below the spinner minimums are replaced by defaults before they are
         ' loaded, since setting a NumericUpDown Value below its Minimum throws. A page count under
         ' 1 becomes 100, the all-pages choice.
