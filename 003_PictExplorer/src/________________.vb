@@ -141,6 +141,8 @@ Public Class ファイル一括処理ダイアログクラス
 
         If MsgBox(Li.Count & "　個のファイルを削除します。" & vbCrLf & "よろしいですか？",
                MsgBoxStyle.YesNo) = MsgBoxResult.No Then
+            P3プログレスフォーム.Close()
+            P3プログレスフォーム.Dispose()
             Exit Sub
         End If
 
