@@ -69,6 +69,10 @@ Public Class 出力Tests
 
     <Fact>
     Public Sub 写真帳をPDFとエクセルとホームページに出力すると写真とタイトルが入る()
+        Dim メモ As New ファイルプロパティクラス(写真帳.fileフルパスlist(0))
+        メモ.読込("")
+        メモ.cmt = "かぶり厚さ<50mm"
+        メモ.メモ保存("")
         Using New ダイアログに答える()
             保存先にする("PDF") : Call New PDF出力クラス().PDF全体出力(二冊(), New アルバム型)
             保存先にする("新") : Call New 新エクセル出力クラス().全体出力(二冊(), New アルバム型)
@@ -87,6 +91,8 @@ Public Class 出力Tests
                 Dim 頁 As IXLWorksheet = ブック.Worksheet("01")
                 Assert.Equal(タイトル(0), 頁.Cell("D2").GetString())
                 Assert.Equal(3, 頁.Pictures.Count)
+                ' 従来の出力は写真の番号も書く（新しい出力は設定で書くかを決める）
+                If エクセル.Contains("/従来/") Then Assert.Equal("№ 1", 頁.Cell("D1").GetString())
             End Using
         Next
         Using 目次 As New XLWorkbook(New MemoryStream(File.ReadAllBytes(出力されたファイル("従来", "000-目次.xls").Single())))
@@ -96,8 +102,18 @@ Public Class 出力Tests
         Dim ページ As String = File.ReadAllText(出力されたファイル("HP", "001001.htm").Single(), Encoding.GetEncoding(932))
         Assert.Contains(タイトル(0), ページ)
         Assert.Contains("../pics/001/1.jpg", ページ)
+        Assert.Contains("かぶり厚さ&lt;50mm", ページ)
         Dim pics As String = Path.Combine(Path.GetDirectoryName(Path.GetDirectoryName(出力されたファイル("HP", "001001.htm").Single())), "pics", "001")
         Assert.Equal(タイトル.Length, Directory.GetFiles(pics).Length)
+
+        ' 読めない写真があっても PDF は最後まで書かれる
+        Dim 壊れた写真 As String = Path.Combine(写真フォルダ, "壊れ.jpg")
+        File.WriteAllBytes(壊れた写真, {&HFF, &HD8, &HFF, &HE0})
+        Dim 壊れた写真帳 As New 写真帳要素クラス(写真フォルダ, New List(Of String) From {壊れた写真}) With {.出力ID = "001"}
+        Using New ダイアログに答える()
+            保存先にする("壊れ") : Call New PDF出力クラス().PDF全体出力(New List(Of 写真帳要素クラス) From {壊れた写真帳}, New アルバム型)
+        End Using
+        Assert.True(PDFに画像がある(出力されたファイル("壊れ", "001-*.pdf").Single()))
     End Sub
 
     <Fact>

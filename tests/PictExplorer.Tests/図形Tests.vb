@@ -4,9 +4,9 @@ Imports System.Windows.Forms
 Public Class 図形Tests
 
     'PB上のマウス操作をそのまま起こす
-    Private Shared Sub マウス(対象 As Control, 名前 As String, x As Integer, y As Integer)
+    Private Shared Sub マウス(対象 As Control, 名前 As String, x As Integer, y As Integer, Optional ボタン As MouseButtons = MouseButtons.Left)
         Dim 処理 = GetType(Control).GetMethod(名前, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        処理.Invoke(対象, New Object() {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
+        処理.Invoke(対象, New Object() {New MouseEventArgs(ボタン, 1, x, y, 0)})
     End Sub
 
     <Fact>
@@ -40,6 +40,24 @@ Public Class 図形Tests
         次の画面.図形コレクション.削除(読んだ図形)
         次の画面.Close()
         Assert.False(File.Exists(図形ファイル))
+
+        '右クリックは描かずに描く形を解き、左上へ引いても同じ四角になる
+        Dim 三つ目の画面 As New SForm(写真, 一覧, Nothing)
+        三つ目の画面.Show()
+        三つ目の画面.PB1.setドローモード(図形オブジェクト.図形の種類.四角)
+        マウス(三つ目の画面.PB1, "OnMouseUp", 70, 70, MouseButtons.Right)
+        Assert.Equal(図形オブジェクト.図形の種類.ノーマル, 三つ目の画面.PB1.ドローモード)
+        Assert.Equal(0, 三つ目の画面.図形コレクション.Count)
+        三つ目の画面.PB1.setドローモード(図形オブジェクト.図形の種類.四角)
+        マウス(三つ目の画面.PB1, "OnMouseDown", 60, 50)
+        マウス(三つ目の画面.PB1, "OnMouseUp", 10, 20)
+        Dim 左上へ引いた図形 As 図形オブジェクト = 三つ目の画面.図形コレクション.選択(New Point(30, 30), 三つ目の画面.PB1.Size)
+        Assert.Equal(New Rectangle(10, 20, 50, 30), New Rectangle(左上へ引いた図形.Location, 左上へ引いた図形.size))
+
+        '回した図形もその真ん中のクリックで選べる
+        左上へ引いた図形.回転量 = 45
+        Assert.Same(左上へ引いた図形, 三つ目の画面.図形コレクション.選択(New Point(35, 35), 三つ目の画面.PB1.Size))
+        三つ目の画面.Close()
         Directory.Delete(フォルダ, True)
     End Sub
 
