@@ -1,9 +1,0 @@
-Partial Public Class FmMain
-    Inherits Form
-
-
-
-
-
-
-End Class
