@@ -424,22 +424,20 @@ Public Class HP出力クラス
                     End Select
 
                     '縮小拡大表示するので、オリジナル画像ファイルサイズを知らなければならない
-                    Dim imgXsize As Integer
-                    Dim imgYsize As Integer
+                    Dim 写真元高さ As Integer
+                    Dim 写真元幅 As Integer
                     Try
                         Using fs As FileStream = System.IO.File.OpenRead(写真ファイルフルパス)
                             Using Img As System.Drawing.Image = System.Drawing.Image.FromStream(fs, False, False)
-                            ' imgXsize receives the height and imgYsize the width, and every ratio
-                            ' below keeps that pairing.
-                            imgXsize = Img.Height
-                            imgYsize = Img.Width
+                            写真元高さ = Img.Height
+                            写真元幅 = Img.Width
                             End Using
                         End Using
                     Catch ex As Exception
                         ' If the photo cannot be opened or decoded, a 3:4 height-to-width ratio is
                         ' assumed so the layout can still be computed. This also covers a missing
                         ' photo that was replaced by the placeholder.
-                        imgXsize = 3 : imgYsize = 4 'あくまでも仮の値。
+                        写真元高さ = 3 : 写真元幅 = 4 'あくまでも仮の値。
                     End Try
 
                     ' Fits the photo inside the box while keeping its shape. With the 240 x 180
@@ -447,20 +445,20 @@ Public Class HP出力クラス
                     ' by height: 180 high and CInt(3000 * 180 / 4000) = 135 wide. A photo 3000
                     ' high and 4000 wide (0.75) is not greater, so it takes the width: 240 wide
                     ' and 180 high.
-                    Dim 高さ比較 As Double = imgXsize / imgYsize
+                    Dim 高さ比較 As Double = 写真元高さ / 写真元幅
                     Dim 横幅比較 As Double = CInt(HP類_母艦写真高さ) / CInt(HP類_母艦写真幅)
-                    Dim WindowsMediaPlayer As String
-                    Dim WindowsMediaPlayerWidth As String
+                    Dim 写真表示高さ As String
+                    Dim 写真表示幅 As String
                     If 高さ比較 > 横幅比較 Then
-                        WindowsMediaPlayer = HP類_母艦写真高さ
-                        WindowsMediaPlayerWidth = CInt(imgYsize * CInt(HP類_母艦写真高さ) / imgXsize).ToString
+                        写真表示高さ = HP類_母艦写真高さ
+                        写真表示幅 = CInt(写真元幅 * CInt(HP類_母艦写真高さ) / 写真元高さ).ToString
                     Else
-                        WindowsMediaPlayerWidth = HP類_母艦写真幅
-                        WindowsMediaPlayer = CInt(imgXsize * CInt(HP類_母艦写真幅) / imgYsize).ToString
+                        写真表示幅 = HP類_母艦写真幅
+                        写真表示高さ = CInt(写真元高さ * CInt(HP類_母艦写真幅) / 写真元幅).ToString
                     End If
 
                     SW.WriteLine("<tr><td align='center' valign='middle' width='" & HP類_母艦写真幅 & "' ><a href='" & 写真ファイル_HP上の場所 & "' target='_blank'>")
-                    SW.WriteLine("<img src='" & 写真ファイル_HP上の場所 & "' width='" & WindowsMediaPlayerWidth & "' height='" & WindowsMediaPlayer & "' border='0'></a></td>")
+                    SW.WriteLine("<img src='" & 写真ファイル_HP上の場所 & "' width='" & 写真表示幅 & "' height='" & 写真表示高さ & "' border='0'></a></td>")
                     SW.WriteLine("<td valign='top'>")
                     SW.WriteLine("<table width='" & HP類_テーブル横幅 & "' height='" & HP類_横表_子写真高さ & "' border='1' cellpadding='0' cellspacing='1' bordercolor='#999999' bgcolor='#FFFFFF'>")
                     'タイトル入力ブロック
@@ -475,36 +473,36 @@ Public Class HP出力クラス
                         SW.WriteLine("　</td></tr>")
 
                         '縮小拡大表示するので、オリジナル画像ファイルサイズを知らなければならない
-                        Dim 豆オリジナルImgXsize As Integer
-                        Dim 豆オリジナルImgYsize As Integer
+                        Dim 豆図元高さ As Integer
+                        Dim 豆図元幅 As Integer
                         Using fs As FileStream = System.IO.File.OpenRead(編集済み豆図フルパス)
                             Try
                                 Using Img As System.Drawing.Image = System.Drawing.Image.FromStream(fs, False, False)
-                                豆オリジナルImgXsize = Img.Height
-                                豆オリジナルImgYsize = Img.Width
+                                豆図元高さ = Img.Height
+                                豆図元幅 = Img.Width
                                 End Using
                             Catch ex As Exception
-                                豆オリジナルImgXsize = 3 : 豆オリジナルImgYsize = 4 'あくまでも仮の値。
+                                豆図元高さ = 3 : 豆図元幅 = 4 'あくまでも仮の値。
                             End Try
                         End Using
 
-                        Dim 豆高さ比較 As Double = 豆オリジナルImgXsize / 豆オリジナルImgYsize
+                        Dim 豆高さ比較 As Double = 豆図元高さ / 豆図元幅
                         ' The sketch is fitted the same way into a box コメント高さ high and 表内テーブル横幅
                         ' wide, which is 70 x 250 for viewing. A sketch 300 high and 400 wide
                         ' (0.75 > 0.28) becomes 70 high and CInt(400 * 70 / 300) = 93 wide.
                         Dim 豆横幅比較 As Double = CInt(HP類_コメント高さ) / CInt(HP類_表内テーブル横幅)
-                        Dim 豆WindowsMediaPlayer As String
-                        Dim 豆WindowsMediaPlayerWidth As String
+                        Dim 豆図表示高さ As String
+                        Dim 豆図表示幅 As String
                         If 豆高さ比較 > 豆横幅比較 Then
-                            豆WindowsMediaPlayer = HP類_コメント高さ
-                            豆WindowsMediaPlayerWidth = CInt(豆オリジナルImgYsize * CInt(HP類_コメント高さ) / 豆オリジナルImgXsize).ToString
+                            豆図表示高さ = HP類_コメント高さ
+                            豆図表示幅 = CInt(豆図元幅 * CInt(HP類_コメント高さ) / 豆図元高さ).ToString
                         Else
-                            豆WindowsMediaPlayerWidth = HP類_表内テーブル横幅
-                            豆WindowsMediaPlayer = CInt(豆オリジナルImgXsize * CInt(HP類_表内テーブル横幅) / 豆オリジナルImgYsize).ToString
+                            豆図表示幅 = HP類_表内テーブル横幅
+                            豆図表示高さ = CInt(豆図元高さ * CInt(HP類_表内テーブル横幅) / 豆図元幅).ToString
                         End If
 
                         SW.WriteLine("<tr><td  align='center' height='" & HP類_コメント高さ & "'  valign='top' class='unnamed2'><a href='" & 写真ファイル_HP上の場所_豆図 & "' target='_blank'>")
-                        SW.WriteLine("<img src='" & 写真ファイル_HP上の場所_豆図 & "' width='" & 豆WindowsMediaPlayerWidth & "' height='" & 豆WindowsMediaPlayer & "' border='0'></a>")
+                        SW.WriteLine("<img src='" & 写真ファイル_HP上の場所_豆図 & "' width='" & 豆図表示幅 & "' height='" & 豆図表示高さ & "' border='0'></a>")
                         SW.WriteLine("<br>" & wk_nmb)
                         SW.WriteLine("</td></tr>")
                     Else
