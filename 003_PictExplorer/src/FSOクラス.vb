@@ -51,7 +51,6 @@ Module FSOクラス
         Using fs As New FileStream(path, FileMode.Open, FileAccess.Read)
             Dim bf As New BinaryFormatter()
             obj = bf.Deserialize(fs)
-            fs.Close()
         End Using
 
         Return obj
@@ -71,7 +70,6 @@ Module FSOクラス
             Using fs As New FileStream(path, FileMode.Create, FileAccess.Write)
                 Dim bf As New BinaryFormatter()
                 bf.Serialize(fs, obj)
-                fs.Close()
             End Using
         Catch ex As Exception
             Return False
