@@ -67,8 +67,7 @@ Module 画像処理関係
         Dim w As Integer
         Dim h As Integer
         Try
-            Using fs As System.IO.FileStream = System.IO.File.OpenRead(フルパス)
-                Dim bmp As Image = Image.FromStream(fs, False, False)
+            Using fs As System.IO.FileStream = System.IO.File.OpenRead(フルパス), bmp As Image = Image.FromStream(fs, False, False)
 
                 ' The longer side becomes 長辺, and square images take the Else branch. For example,
                 ' 3000x2000 with 長辺 800 gives 800x533, since 533.33 is rounded on assignment to
@@ -86,7 +85,6 @@ Module 画像処理関係
                 g.InterpolationMode = System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic
                 g.DrawImage(bmp, rctImage)
                 g.Dispose()
-                bmp.Dispose()
                 Return bmpResize
             End Using
         Catch ex As Exception
@@ -125,8 +123,7 @@ Module 画像処理関係
 
     Function 高画質縮小画像取得(ByVal フルパス As String, ByVal 幅 As Integer, ByVal 高 As Integer) As Bitmap
         Try
-            Using fs As System.IO.FileStream = System.IO.File.OpenRead(フルパス)
-                Dim bmp As Image = Image.FromStream(fs, False, False)
+            Using fs As System.IO.FileStream = System.IO.File.OpenRead(フルパス), bmp As Image = Image.FromStream(fs, False, False)
                 Dim b元高さ As Integer = bmp.Height()    '幅高さを取得する
                 Dim b元幅 As Integer = bmp.Width()
 
@@ -154,7 +151,6 @@ Module 画像処理関係
                 grp.InterpolationMode = System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic
                 grp.DrawImage(bmp, rctImage)
                 grp.Dispose()
-                bmp.Dispose()
                 Return bmpResize
             End Using
         Catch ex As Exception
@@ -285,12 +281,10 @@ Module 画像処理関係
     Function サムネイル取得中速(フルパス As String, 幅 As Integer, 高 As Integer) As Bitmap
         Try
 
-            Using fs As System.IO.FileStream = System.IO.File.OpenRead(フルパス)
-                Dim bmp As Image = Image.FromStream(fs, False, False)
+            Using fs As System.IO.FileStream = System.IO.File.OpenRead(フルパス), bmp As Image = Image.FromStream(fs, False, False)
 
                 ' The result is exactly 幅 by 高, so the aspect ratio is not kept.
                 Dim bmp1 As Bitmap = bmp.GetThumbnailImage(幅, 高, AddressOf dummy, System.IntPtr.Zero)
-                bmp.Dispose()
 
                 Return bmp1
 
