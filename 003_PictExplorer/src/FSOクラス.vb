@@ -50,11 +50,32 @@ Module FSOクラス
         Dim obj As Object
         Using fs As New FileStream(path, FileMode.Open, FileAccess.Read)
             Dim bf As New BinaryFormatter()
+            bf.Binder = New 保存する型だけ読むバインダー()
             obj = bf.Deserialize(fs)
         End Using
 
         Return obj
     End Function
+
+    ''' <summary>
+    ''' このプログラムが保存する型（自分の型と、その中の文字列・数値・列挙体・リスト・座標・色・フォント）だけを読み込み、ほかの型なら読まずに例外にする
+    ''' </summary>
+    Private Class 保存する型だけ読むバインダー
+        Inherits System.Runtime.Serialization.SerializationBinder
+
+        Public Overrides Function BindToType(assemblyName As String, typeName As String) As Type
+            Dim 型 As Type = Type.GetType(typeName & ", " & assemblyName, True)
+            If Not 読んでよい型(型) Then Throw New System.Runtime.Serialization.SerializationException("読み込めない型です：" & typeName)
+            Return 型
+        End Function
+
+        Private Shared Function 読んでよい型(型 As Type) As Boolean
+            If 型.IsArray Then Return 読んでよい型(型.GetElementType())
+            If 型.IsGenericType Then Return 型.GetGenericTypeDefinition() Is GetType(List(Of )) AndAlso 読んでよい型(型.GetGenericArguments()(0))
+            If 型.Assembly Is GetType(保存する型だけ読むバインダー).Assembly OrElse 型.IsPrimitive OrElse 型.IsEnum Then Return True
+            Return {GetType(String), GetType(Decimal), GetType(Drawing.Point), GetType(Drawing.PointF), GetType(Drawing.RectangleF), GetType(Drawing.Color), GetType(Drawing.Font)}.Contains(型)
+        End Function
+    End Class
 
     Public Function SaveToBinaryFile(ByVal obj As Object, ByVal path As String) As Boolean
 

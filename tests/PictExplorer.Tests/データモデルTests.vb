@@ -38,6 +38,12 @@ Public Class データモデルTests
         Assert.Equal(書く.パブ_親フォルダフルパスリスト, 読む.パブ_親フォルダフルパスリスト)
         Assert.Equal("市道改良", 読む.パブ_表紙型.表紙2工事名称)
 
+        ' 保存する型でないものを書いたファイルは、その型を作らずに断る
+        Dim ほかのファイル = Path.Combine(アルバムフォルダ, "ほか.pxh")
+        FSOクラス.SaveToBinaryFile(New Uri("http://localhost/"), ほかのファイル)
+        Assert.Throws(Of Runtime.Serialization.SerializationException)(Function() FSOクラス.LoadFromBinaryFile(ほかのファイル))
+        Assert.False(FSOクラス.既存ファイル開く_表紙設定ファイル(ほかのファイル, 読む))
+
         読む.指定フォルダリストを親フォルダから除外する(New List(Of String) From {Path.Combine(アルバムフォルダ, "A")})
         Assert.Equal({Path.Combine(アルバムフォルダ, "B")}, 読む.パブ_親フォルダフルパスリスト)
     End Sub
