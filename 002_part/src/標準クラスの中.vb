@@ -254,7 +254,7 @@ Public Class 標準クラスの中
     Public Function 判定システム上書込不可ならtrue(ByVal パス As String) As Boolean
         Dim strファイル As String
         Dim bln結果flg As Boolean = False
-        strファイル = Path.Combine(パス, "T.txt")
+        strファイル = Path.Combine(パス, Path.GetRandomFileName())
         Try
             Dim sw As New StreamWriter(strファイル, True)
             sw.WriteLine("")

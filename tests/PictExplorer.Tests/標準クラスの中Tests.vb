@@ -45,8 +45,10 @@ Public Class 標準クラスの中Tests
         Assert.Equal(2, 標準.拡張子のファイル個数取得(d, "jpg"))
         Assert.Equal(3, 標準.拡張子のファイル個数取得(d, ".jpg", "png"))
         Assert.Equal(0, 標準.拡張子のファイル個数取得(Path.Combine(d, "無い"), "jpg"))
+        File.WriteAllText(Path.Combine(d, "T.txt"), "利用者のメモ")
         Assert.False(標準.判定システム上書込不可ならtrue(d))
+        Assert.Equal("利用者のメモ", File.ReadAllText(Path.Combine(d, "T.txt")))
         Assert.True(標準.判定システム上書込不可ならtrue(Path.Combine(d, "無い")))
-        Assert.Equal(4, Directory.GetFiles(d).Length)
+        Assert.Equal(5, Directory.GetFiles(d).Length)
     End Sub
 End Class
