@@ -78,10 +78,13 @@ Public Class ファイル一括処理ダイアログクラス
         Dim diInfo As New System.IO.DirectoryInfo(引フォルダフルパス)
         Dim fiInfo() As System.IO.FileInfo
 
-        fiInfo = diInfo.GetFiles("*.PXB", System.IO.SearchOption.AllDirectories)
-        For Each Fi As System.IO.FileInfo In fiInfo
-            Li.Add(Fi.FullName)
-        Next
+        ' The .PXB files have no box of their own, so they are taken only when every box is checked.
+        If 全部オンです() Then
+            fiInfo = diInfo.GetFiles("*.PXB", System.IO.SearchOption.AllDirectories)
+            For Each Fi As System.IO.FileInfo In fiInfo
+                Li.Add(Fi.FullName)
+            Next
+        End If
 
         If Me.ChMMZ.Checked Then
             fiInfo = diInfo.GetFiles("*.MMZ", System.IO.SearchOption.AllDirectories)

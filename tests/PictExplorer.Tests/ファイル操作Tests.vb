@@ -92,6 +92,24 @@ Public Class ファイル操作Tests
     End Sub
 
     <Fact>
+    Public Sub 一括削除はチェックした種類の付属ファイルだけを消す()
+        Dim 写真 As String = 写真を作る(Path.Combine(フォルダ, "子"), "a.jpg")(0)
+        File.WriteAllText(写真 & ".MMZ", "豆図")
+        File.WriteAllText(写真 & ".ZKI", "図形")
+        File.WriteAllText(Path.Combine(フォルダ, "棚.PXB"), "本棚")
+        設定.Default.dir現在 = フォルダ
+
+        Using ダイアログ As New ファイル一括処理ダイアログクラス, 答え As New ダイアログに答える()
+            ダイアログ.Show()
+            ダイアログ.ChMMZ.Checked = True
+            ダイアログ.Button1.PerformClick()
+        End Using
+
+        Assert.Equal({"a.jpg", "a.jpg.ZKI"}, Directory.GetFiles(Path.GetDirectoryName(写真)).Select(Function(p) Path.GetFileName(p)).OrderBy(Function(n) n, StringComparer.Ordinal))
+        Assert.True(File.Exists(Path.Combine(フォルダ, "棚.PXB")))
+    End Sub
+
+    <Fact>
     Public Sub 表示中のフォルダを削除すると親フォルダを表示する()
         Dim 現場 As String = Path.Combine(フォルダ, "現場")
         写真を作る(現場, "a.jpg")
