@@ -7,13 +7,13 @@ Public Class PDF生成クラス
 
 		Dim doc As New iTextSharp.text.Document()
 
-		Dim fileName As String = "三枚写真描画テスト.pdf"
+		Dim fileName As String = 引数PDFファイル保存先
 		Dim writer As iTextSharp.text.pdf.PdfWriter = iTextSharp.text.pdf.PdfWriter.GetInstance(doc, New System.IO.FileStream(fileName, System.IO.FileMode.Create))
 		doc.Open()
 		Dim PDF出力設定 As New PDF出力設定クラス(doc)
 
 		Dim ページの総数 As Integer = 3
-		For k As Integer = 0 To ページの総数
+		For k As Integer = 0 To ページの総数 - 1
 
 			If k Mod 3 = 0 Then
 				doc.NewPage()
@@ -33,7 +33,6 @@ Public Class PDF生成クラス
 		Dim 画質 As Int32 = 引数PDF出力設定.画質
 		Dim 長辺 As Int32 = 引数PDF出力設定.長辺
 
-		フルパス = "画像" & 枚目 & ".jpg"
 		画質 = 75
 		長辺 = 2000
 		品質とサイズを指定してJPG保存(フルパス, 仮保存ファイル名, 長辺, 画質)
@@ -298,12 +297,16 @@ Public Class PDF生成クラス
 				g.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
 
 				g.DrawImage(original, re)
+				g.Dispose()
+				original.Dispose()
 
 
 				Return bmp
 
 			End Using
 		Catch ex As Exception
+			If w = 0 Then w = 長辺
+			If h = 0 Then h = 長辺
 			Dim bmp As New Bitmap(w, h)
 			Return bmp
 
